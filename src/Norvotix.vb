@@ -431,7 +431,7 @@ Public Class Norvotix
                         irarow.Item("OZNAKA") = "BGU"
                     End If
                     If NullFunc.ToString(irarow.Item("k2"), "") = "000" Then
-                        irarow.Item("k2") = "k4"
+                        irarow.Item("k2") = irarow.Item("k4")
                     End If
 
                     If NullFunc.ToString(irarow.Item("k2"), "") = "000" Then
@@ -718,7 +718,7 @@ Public Class Norvotix
                     newtemprow.Item("KONTOK") = "1204"
                 ElseIf subinstr = "K" Then
                     newtemprow.Item("KONTOK") = "1205"
-                ElseIf subinstr = "C" Then
+                ElseIf subinstr = "Č" Then
                     newtemprow.Item("KONTOK") = "1100"
                 End If
                 newtemprow.EndEdit()
@@ -1030,7 +1030,6 @@ Public Class Norvotix
                 .Bands(0).Columns("PARTNER").CellActivation = Infragistics.Win.UltraWinGrid.Activation.AllowEdit
                 .Bands(0).Columns("PARTNER").CellClickAction = Infragistics.Win.UltraWinGrid.CellClickAction.EditAndSelectText
                 .Bands(0).Columns("PARTNER").CellDisplayStyle = Infragistics.Win.UltraWinGrid.CellDisplayStyle.FullEditorDisplay
-                MsgBox("jesam2")
             End If
         End With
 

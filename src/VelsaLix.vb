@@ -130,10 +130,10 @@ Public Class VelsaLix
 
                 Next
 
-            End If
 
             MsgBox("Podaci su uspješno izvezeni!", MsgBoxStyle.Critical Or MsgBoxStyle.Question Or MsgBoxStyle.Information, "Informacija")
             Application.Exit()
+            End If
 
         Catch ex As Exception
             MsgBox(ex.Message & ex.StackTrace, MsgBoxStyle.Critical, "Greška")
