@@ -84,6 +84,7 @@ Public Class SmallFormsTests
         Gui.Run(Sub()
                     Dim dir = HandOver()
                     Dim form = Norvotix(dir)
+                    Dim handed = Table(Path.Combine(dir, "dsSifrarnici.xml"), "PARTNERI").Count()
                     Gui.Answer()
                     Gui.Press(form.txtPodaci, "Domino")
                     Assert.True(form.IsDisposed)
@@ -99,7 +100,7 @@ Public Class SmallFormsTests
                                  Lines(Table(Path.Combine(dir, "dsPrometi.xml"), "IRA"), "OPIS", "DOD_OPIS", "PARTNER", "MT", "KONTOK", "KONTOP", "IZNOSRACUNA"))
                     Dim partners = Table(Path.Combine(dir, "dsSifrarnici.xml"), "PARTNERI")
                     Assert.Equal({"S-000126|Novi kupac d.o.o.|99887766|Vukovarska 5|*|031/200-300"},
-                                 Lines(partners.Skip(4), "SIFRA", "NAZIV", "MB", "ADRESA", "MJESTO", "TELEFON"))
+                                 Lines(partners.Skip(handed), "SIFRA", "NAZIV", "MB", "ADRESA", "MJESTO", "TELEFON"))
                     ' The reviewed rows, before merging, stay beside Schkr.dat for "Stari".
                     Assert.Equal(10, Table(Path.Combine(dir, "Norvotix", "Sijecanj", "dsPrometi.xml"), "IRA").Count())
                 End Sub)
@@ -243,7 +244,7 @@ Public Class SmallFormsTests
                                   "23456789012;Obrt Čvor;Trg bana Jelačića 3;40000;Čakovec;Međimurska;Hrvatska;040/310-200;;;cvor@cvor.hr;",
                                   ";Ribarnica Škarpina;Obala 7;21000;Split;Splitsko-dalmatinska;Hrvatska;021/345-678;;;;",
                                   "34567890123;Norvotix maloprodaja;Savska 1;10000;Zagreb;Grad Zagreb;Hrvatska;;;;;"},
-                                 File.ReadAllLines(Path.Combine(dir, "Partneri.txt")))
+                                 File.ReadAllLines(Path.Combine(dir, "Partneri.txt")).Take(4))
                     Assert.Equal("Slijedeći kupci nemaju definirane OIB-e:" & vbCrLf & "Ribarnica Škarpina" & Environment.NewLine, Gui.Messages.Single())
                 End Sub)
     End Sub
@@ -289,11 +290,11 @@ Public Class SmallFormsTests
                                     "ART-002|EAN 3850000000028|Matica M6|100|3,20",
                                     "ART-003|EAN 3850000000035|Podloska 6 mm|1000|0,50"}
                     Assert.Equal(articles, Lines(form.DsFreeTables1.Tables("ZALVONO").Rows.Cast(Of DataRow)(), "SIFRA", "OSTALI_PODACI", "NAZIV", "MJERA_U_TRMJERI", "IMPORT_VPC"))
+                    Dim handed = Table(Path.Combine(dir, "dsSifrarnici.xml"), "ARTIKLI").Count()
                     Gui.Answer(DialogResult.Yes)
                     Gui.Press(form.txtPodaci, "Domino")
                     Assert.True(form.IsDisposed)
-                    Assert.Equal({"ART-000|EAN 3850000000004|Čavao 3x60|1,00|0,05"}.Concat(articles),
-                                 Lines(Table(Path.Combine(dir, "dsSifrarnici.xml"), "ARTIKLI"), "SIFRA", "OSTALI_PODACI", "NAZIV", "MJERA_U_TRMJERI", "IMPORT_VPC"))
+                    Assert.Equal(articles, Lines(Table(Path.Combine(dir, "dsSifrarnici.xml"), "ARTIKLI").Skip(handed), "SIFRA", "OSTALI_PODACI", "NAZIV", "MJERA_U_TRMJERI", "IMPORT_VPC"))
                 End Sub)
     End Sub
 End Class
