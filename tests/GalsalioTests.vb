@@ -1,3 +1,4 @@
+Imports System.Data.SqlClient
 Imports DominoConverter
 Imports NPOI.SS.UserModel
 
@@ -92,8 +93,42 @@ Public Class GalsalioTests
         Return form
     End Function
 
+    ''' <summary>
+    ''' A new catalog on the SQL Server stand-in, named in GlobFunc as Main names it, with employees
+    ''' 101 Horvat Ana (hour coefficient 1,2) and 102 Kovač Ivo, and pay types 100, 100-02 (for
+    ''' MT 02), 300 and 400.
+    ''' </summary>
+    Private Shared Function Database() As String
+        Dim cs = SqlStandIn.NewCatalog("Galsalio")
+        Dim parts As New SqlConnectionStringBuilder(cs)
+        GlobFunc.SQLHost = parts.DataSource
+        GlobFunc.SQLDB = parts.InitialCatalog
+        GlobFunc.SQLUSER = parts.UserID
+        GlobFunc.SQLPASSWORD = parts.Password
+        For Each radnik In {New Object() {"101", "Ana", "Horvat", 1.2D}, New Object() {"102", "Ivo", "Kovač ", 1D}}
+            SqlStandIn.Execute(cs, "INSERT INTO RADNICI (SIFRA, IME, PREZIME, KOEFICIJENT_SATA) VALUES (@p0, @p1, @p2, @p3)", radnik)
+        Next
+        For Each naknada In {New Object() {"100", "Redovni rad", 1.5D, "0"}, New Object() {"100-02", "Redovni rad MT 02", 1D, "0"},
+                             New Object() {"300", "Bolovanje", 0.7D, "0"}, New Object() {"400", "Nagrada", 1D, "1"}}
+            SqlStandIn.Execute(cs, "INSERT INTO NAKNADE_PLACA (SIFRA, NAZIV, NALOG_ZA_PLACANJE, OSLOBODJENO_POSEBNOG_POREZA, KOEFICIJENT_DOHOTKA, BRUTO_NETO, MINULI_RAD, M4P, " &
+                               "VRSTA_PLACE, REGOS_OSNOVAOSIGURANJA_CID, REGOS_OSNOVAOSIGURANJA_SIFRA, REGOS_OSNOVAOSIGURANJA_OPIS, IDD_KOLONA, ID1_KOLONA, UMANJENJE_PRIMITKA, " &
+                               "PAUSALNI_IZDATAK, KONTO_OBVEZE_CID, KONTO_OBVEZE, KONTO_OBVEZE_OPIS, KONTO_TROSKA_CID, KONTO_TROSKA, KONTO_TROSKA_OPIS, ER1, JOPPD_PRIMICI_SIFRA, " &
+                               "JOPPD_STJECATELJ_PRIMITKA_SIFRA, JOPPD_OPCINA_RADA, JOPPD_OZNAKA_MJESECA, USERCREATED, DATECREATED, USERMODIFIED, DATEMODIFIED) VALUES " &
+                               "(@p0, @p1, 1, 0, @p2, 'BRUTO', 1, '1', 'Plaća', NULL, '', '', 1, 1, 0, 0, NULL, '', '', NULL, '', '', 0, '0001', '0001', 1, @p3, " &
+                               "'SYSTEM', '2024-01-01', '', '2024-01-01')", naknada)
+        Next
+        Return cs
+    End Function
+
+    ''' <summary>The named columns of each row joined with "|", decimals without trailing zeros, dates as d.M.yyyy.</summary>
     Private Shared Function Lines(rows As IEnumerable(Of DataRow), ParamArray columns() As String) As String()
-        Return rows.Select(Function(r) String.Join("|", columns.Select(Function(c) Convert.ToString(r(c))))).ToArray()
+        Return rows.Select(Function(r) String.Join("|", columns.Select(Function(c) If(TypeOf r(c) Is Decimal, CDec(r(c)).ToString("0.######"), If(TypeOf r(c) Is Date, CDate(r(c)).ToString("d.M.yyyy"), Convert.ToString(r(c))))))).ToArray()
+    End Function
+
+    Private Shared Function Table(file As String, name As String) As IEnumerable(Of DataRow)
+        Dim ds As New DataSet()
+        ds.ReadXml(file)
+        Return ds.Tables(name).Rows.Cast(Of DataRow)()
     End Function
 
     Private Shared Function GridRows(form As Galsalio) As IEnumerable(Of DataRow)
@@ -110,13 +145,13 @@ Public Class GalsalioTests
                     Assert.Empty(Gui.Messages)
                     ' Plain: hours at the base rate of column F, with the ST- fraction as percent.
                     ' Italic: an amount with the hours to its left. Bold: an amount only.
-                    Assert.Equal({"01|101|Horvat Ana|100|0|10|160|10,0",
+                    Assert.Equal({"01|101|Horvat Ana|100|0|10|160|10",
                                   "01|101|Horvat Ana|300|250,5|0|16|0",
                                   "01|101|Horvat Ana|400|500|0|0|0",
                                   "02|102|Kovač Ivo|100|0|12,345|7,5|0",
                                   "02|102|Kovač Ivo|400|100|0|0|0"},
                                  Lines(GridRows(form), "MT", "RADNIK_SIFRA", "RADNIK_PREZIME_IME", "NAKNADE_PLACE_SIFRA", "IZNOS", "OSNOVNA_SATNICA", "SATI", "STIMULACIJA_POSTO"))
-                    Assert.All(GridRows(form), Sub(r) Assert.Equal(New Date(2024, 1, 1) & "|" & New Date(2024, 1, 31), r("DATUMOD") & "|" & r("DATUMDO")))
+                    Assert.Equal({"1.1.2024|31.1.2024"}, Lines(GridRows(form), "DATUMOD", "DATUMDO").Distinct())
                 End Sub)
     End Sub
 
@@ -131,6 +166,78 @@ Public Class GalsalioTests
                     Gui.Press(form, "Izbor datoteke")
                     Assert.Equal("Datoteka nije ispravna. Kolona A1 mora biti mjesto troška.", Gui.Messages.Single())
                     Assert.Empty(GridRows(form))
+                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Domino_writes_PLACE_PODSTA_rows_with_rate_and_amount_and_exits()
+        Gui.Run(Sub()
+                    Dim dir = HandOver()
+                    Database()
+                    Dim form = Galsalio(dir)
+                    Gui.Answer(PaySheet(Path.Combine(dir, "place.xls")))
+                    Gui.Press(form, "Izbor datoteke")
+                    Gui.Press(form, "Preuzmi u Domino IS")
+                    Assert.Empty(Gui.Messages)
+                    Assert.Empty(Application.OpenForms)
+                    Dim file = Path.Combine(dir, "dsPrometi.xml")
+                    ' The rows of the earlier import are gone. Hours at the base rate: rate = F x
+                    ' income coefficient x hour coefficient (10 x 1,5 x 1,2), amount = hours x rate
+                    ' rounded to cents (7,5 x 12,345 = 92,5875); pay type 100-02 wins for MT 02.
+                    ' Italic and bold cells carry their amount.
+                    Assert.Equal({"100|Redovni rad|1|101|01|160|10|18|2880|10|2880|1,2|1,5|0",
+                                  "300|Bolovanje|1|101|01|16|0|0|250,5|0|250,5|1,2|0,7|0",
+                                  "400|Nagrada|1|101|01|0|0|0|500|0|500|1,2|1|1",
+                                  "100-02|Redovni rad MT 02|2|102|02|7,5|12,345|12,345|92,59|0|92,59|1|1|0",
+                                  "400|Nagrada|2|102|02|0|0|0|100|0|100|1|1|1"},
+                                 Lines(Table(file, "PLACE_PODSTA"), "NAKNADE_PLACE_SIFRA", "NAKNADE_PLACE_NAZIV", "RADNIK_CID", "RADNIK_SIFRA", "MT", "SATI", "SATNICA_OSNOVNA",
+                                       "SATNICA", "NAKNADA", "STIMULACIJA_POSTO", "NAKNADA_UKUPNO", "KOEFICIJENT_SATA", "KOEFICIJENT_DOHOTKA", "JOPPD_OZNAKA_MJESECA"))
+                    Assert.All(Table(file, "PLACE_PODSTA"), Sub(r) Assert.Equal("BRUTO|SYSTEM|1.1.2024|31.1.2024",
+                                                                                Lines({r}, "BRUTO_NETO", "USERCREATED", "DATUM_OD", "DATUM_DO").Single()))
+                    ' The other tables of the hand-over file are written back as they were.
+                    Assert.Equal(2, Table(file, "NARUDZBE_ZAG").Count())
+                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Domino_stops_at_an_employee_whose_name_does_not_match()
+        Gui.Run(Sub()
+                    Dim dir = HandOver()
+                    Database()
+                    Dim file = Path.Combine(dir, "dsPrometi.xml")
+                    Dim before = IO.File.ReadAllText(file)
+                    Dim form = Galsalio(dir)
+                    Gui.Answer(PaySheet(Path.Combine(dir, "place.xlsx"), "Horvath"))
+                    Gui.Press(form, "Izbor datoteke")
+                    Gui.Press(form, "Preuzmi u Domino IS")
+                    Assert.Equal("Radnik sa šifrom 101 ima drugačije ime/prezime." & vbNewLine & "Horvat Ana se razlikuje od Horvath Ana.", Gui.Messages.Single())
+                    Assert.Equal(before, IO.File.ReadAllText(file))
+                    Assert.True(form.Visible)
+                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TableAdapters_fill_seeded_rows_and_a_missing_table_raises_an_error()
+        Gui.Run(Sub()
+                    Dim cs = Database()
+                    ' The form's Load writes GalsalioSpecificConnectionString, which its adapters read.
+                    Dim form = Galsalio(HandOver())
+                    Dim konto = SqlStandIn.Execute(cs, "INSERT INTO KONTA (OPIS) VALUES ('Obveze za plaće'); SELECT SCOPE_IDENTITY()")
+                    SqlStandIn.Execute(cs, "UPDATE NAKNADE_PLACA SET KONTO_OBVEZE_CID = @p0, KONTO_OBVEZE = '2300', KONTO_OBVEZE_OPIS = 'Obveze za plaće' WHERE SIFRA = '400'", konto)
+                    Dim ds = form.DsGalsalio1
+                    Assert.Equal(2, form.TARadnici.Fill(ds.RADNICI))
+                    Assert.Equal({"1|101|Ana|Horvat|1,2", "2|102|Ivo|Kovač |1"}, Lines(ds.RADNICI.Rows.Cast(Of DataRow)(), "CID", "SIFRA", "IME", "PREZIME", "KOEFICIJENT_SATA"))
+                    Assert.Equal(4, form.TANaknade_Placa.Fill(ds.NAKNADE_PLACA))
+                    Dim nagrada = ds.NAKNADE_PLACA.Single(Function(r) r.SIFRA = "400")
+                    Assert.Equal("Nagrada|1|BRUTO|True|False|2300|Obveze za plaće|0001|1|1.1.2024",
+                                 Lines({nagrada}, "NAZIV", "KOEFICIJENT_DOHOTKA", "BRUTO_NETO", "MINULI_RAD", "ER1", "KONTO_OBVEZE", "KONTO_OBVEZE_OPIS", "JOPPD_PRIMICI_SIFRA",
+                                       "JOPPD_OZNAKA_MJESECA", "DATECREATED").Single())
+                    Assert.Equal(CInt(konto), nagrada.KONTO_OBVEZE_CID)
+                    Assert.True(nagrada.IsKONTO_TROSKA_CIDNull())
+
+                    SqlStandIn.Execute(cs, "DROP TABLE NAKNADE_PLACA")
+                    Dim missing = Assert.Throws(Of SqlException)(Sub() form.TANaknade_Placa.Fill(ds.NAKNADE_PLACA))
+                    Assert.Equal(208, missing.Number)
                 End Sub)
     End Sub
 
