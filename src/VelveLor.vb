@@ -18,7 +18,7 @@ Public Class VelveLor
 #Region "btnRun.Click"
     Private Sub btnRun_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnRun.Click
 
-        My.Settings.VelveLorSpecificConnectionString = "Data Source=" & SQLHost & _
+        My.Settings("VelveLorSpecificConnectionString") = "Data Source=" & SQLHost & _
             ";Initial Catalog=" & SQLDB & _
             ";application name=DOMINO BYPASS TRIGGERS" & _
             ";Persist Security Info=False;User ID=" & SQLUSER & _
@@ -27,7 +27,7 @@ Public Class VelveLor
         ' Trims the last seven characters from SQLDB, so this string points at a different catalog
         ' on the same host. A 12-character name keeps its first 5 characters. A name shorter than
         ' seven characters makes Substring throw before anything is saved.
-        My.Settings.VelveLorConnectionString = "Data Source=" & SQLHost & _
+        My.Settings("VelveLorConnectionString") = "Data Source=" & SQLHost & _
             ";Initial Catalog=" & SQLDB.Substring(0, SQLDB.Length - 7) & _
             ";application name=DOMINO BYPASS TRIGGERS" & _
             ";Persist Security Info=False;User ID=" & SQLUSER & _
