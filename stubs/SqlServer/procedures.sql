@@ -39,3 +39,71 @@ BEGIN
            @Neto AS NETO, @PP_Razlika AS PP_RAZLIKA, @Neto AS ZAISPLATU;
     RETURN 0;
 END
+
+GO
+
+-- Invoices the clients' CRM system hands to the ERP's import procedures (IMPORT_IRA_TOL,
+-- IMPORT_URA_TOL, IMPORT_IRA_VELVELOR): one row per invoice; KNJIGA is IRA (issued) or URA
+-- (received), LOC_ID the shop that issued it, PARTNER_ID the partner's number in the CRM.
+CREATE TABLE CRM_RACUNI (
+    CID INT IDENTITY(1,1) PRIMARY KEY,
+    KNJIGA varchar(3),
+    LOC_ID int,
+    BROJ varchar(50),
+    DATUM datetime,
+    PARTNER_ID varchar(15),
+    PARTNER_NAZIV varchar(50),
+    PARTNER_OIB varchar(11),
+    IZNOS decimal(14,2)
+);
+GO
+
+-- Issued invoices of shop @LocID dated in @DatumOd..@DatumDo whose partner, the CRM number behind
+-- the shop's prefix @LocPrefix, is not in PARTNERI; each row carries the shop and its MT.
+CREATE PROCEDURE dbo.IMPORT_IRA_TOL
+    @DatumOd datetime,
+    @DatumDo datetime,
+    @LocID int,
+    @LocPrefix varchar(15),
+    @MT varchar(15)
+AS
+BEGIN
+    SELECT r.LOC_ID, @MT AS MT, r.BROJ, r.DATUM, @LocPrefix + r.PARTNER_ID AS PARTNER_SIFRA, r.PARTNER_NAZIV, r.PARTNER_OIB, r.IZNOS
+    FROM CRM_RACUNI r
+    WHERE r.KNJIGA = 'IRA' AND r.LOC_ID = @LocID AND r.DATUM >= @DatumOd AND r.DATUM <= @DatumDo
+      AND NOT EXISTS (SELECT 1 FROM PARTNERI p WHERE p.SIFRA = @LocPrefix + r.PARTNER_ID)
+    ORDER BY r.DATUM, r.BROJ;
+    RETURN 0;
+END
+GO
+
+-- Received invoices dated in @DatumOd..@DatumDo whose partner (PARTNERI.SIFRA = the CRM number)
+-- is not in PARTNERI.
+CREATE PROCEDURE dbo.IMPORT_URA_TOL
+    @DatumOd datetime,
+    @DatumDo datetime
+AS
+BEGIN
+    SELECT r.BROJ, r.DATUM, r.PARTNER_ID AS PARTNER_SIFRA, r.PARTNER_NAZIV, r.PARTNER_OIB, r.IZNOS
+    FROM CRM_RACUNI r
+    WHERE r.KNJIGA = 'URA' AND r.DATUM >= @DatumOd AND r.DATUM <= @DatumDo
+      AND NOT EXISTS (SELECT 1 FROM PARTNERI p WHERE p.SIFRA = r.PARTNER_ID)
+    ORDER BY r.DATUM, r.BROJ;
+    RETURN 0;
+END
+GO
+
+-- Issued invoices dated in @DatumOd..@DatumDo whose partner (PARTNERI.SIFRA = the CRM number) is
+-- not in PARTNERI.
+CREATE PROCEDURE dbo.IMPORT_IRA_VELVELOR
+    @DatumOd datetime,
+    @DatumDo datetime
+AS
+BEGIN
+    SELECT r.BROJ, r.DATUM, r.PARTNER_ID AS PARTNER_SIFRA, r.PARTNER_NAZIV, r.PARTNER_OIB, r.IZNOS
+    FROM CRM_RACUNI r
+    WHERE r.KNJIGA = 'IRA' AND r.DATUM >= @DatumOd AND r.DATUM <= @DatumDo
+      AND NOT EXISTS (SELECT 1 FROM PARTNERI p WHERE p.SIFRA = r.PARTNER_ID)
+    ORDER BY r.DATUM, r.BROJ;
+    RETURN 0;
+END
