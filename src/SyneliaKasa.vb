@@ -163,6 +163,7 @@ Public Class SyneliaKasa
                 .VRSTA_PRODAJE = ""
                 .VRSTA_RACUNA = 1
                 .VRIJEME_IZDAVANJA = DateTime.Parse(racun.VRIJEME_IZDAVANJA)
+                .ZASTITNI_KOD = racun.ZASTITNI_KOD
                 .ZATVOREN = True
                 zagCid += 1
                 DsSynelia1.SYNELIA_KASA_ZAG.Rows.Add(zagRow)

@@ -112,8 +112,8 @@ Public Class SyneliaTests
                     Assert.Equal({"Operacija je izvršena."}, Gui.Messages)
                     Assert.Equal(0, form.DsSynelia1.SYNELIA_KASA_ZAG.Count)
                     ' Each item carries the CID its receipt got in KASA_ZAG.
-                    Dim stored = {"101|45,00|G|JIR-101|A1", "101|45,00|G|JIR-101|A2", "101|45,00|G|JIR-101|A3", "102|32,00|K|JIR-102|A2", "102|32,00|K|JIR-102|A3"}
-                    Const Sql = "SELECT z.BROJ, z.IZNOS_RACUNA, z.PLACANJE_A_SIFRA, z.JIR, s.ARTIKL_SIFRA FROM KASA_STA s INNER JOIN KASA_ZAG z ON z.CID = s.PARENT_CID ORDER BY s.CID"
+                    Dim stored = {"101|45,00|G|ZK101|JIR-101|A1", "101|45,00|G|ZK101|JIR-101|A2", "101|45,00|G|ZK101|JIR-101|A3", "102|32,00|K|ZK102|JIR-102|A2", "102|32,00|K|ZK102|JIR-102|A3"}
+                    Const Sql = "SELECT z.BROJ, z.IZNOS_RACUNA, z.PLACANJE_A_SIFRA, z.ZASTITNI_KOD, z.JIR, s.ARTIKL_SIFRA FROM KASA_STA s INNER JOIN KASA_ZAG z ON z.CID = s.PARENT_CID ORDER BY s.CID"
                     Assert.Equal(stored, Query(db, Sql))
                     Assert.Equal(5, CInt(SqlStandIn.Execute(db, "SELECT COUNT(*) FROM KASA_STA")))
 
