@@ -3,7 +3,7 @@ Imports System.Web
 
 Public Class TELNEREX_SMS
 
-    Private SMSServer As String = "http://gw.mobitelmedia.hr:8080"
+    Private SMSServer As String = My.Settings.TELNEREX_SMSGatewayUrl
     Public SenderInfo As String = "GALBELIX"
 
 
@@ -32,7 +32,7 @@ Public Class TELNEREX_SMS
             Dim objMyClient As WebClient = New WebClient()
 
             ' Only the text is URL-encoded; "+" is stripped from the number.
-            Dim Url As String = String.Concat(SMSServer, "/sms/5192?source=", Me.SenderInfo, "&dest=", txtMobileNumber.Text.Trim.Replace("+", ""), "&text=", HttpUtility.UrlEncode(txtSMS.Text.Trim))
+            Dim Url As String = String.Concat(SMSServer, "?source=", Me.SenderInfo, "&dest=", txtMobileNumber.Text.Trim.Replace("+", ""), "&text=", HttpUtility.UrlEncode(txtSMS.Text.Trim))
 
             Dim SenderResult As String = objMyClient.DownloadString(Url)
             Dim intResult As Integer = 0

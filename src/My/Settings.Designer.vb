@@ -165,6 +165,15 @@ Namespace My
                 Return CType(Me("TelroFen_SpecificConnectionString"),String)
             End Get
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://gw.mobitelmedia.hr:8080/sms/5192")>  _
+        Public ReadOnly Property TELNEREX_SMSGatewayUrl() As String
+            Get
+                Return CType(Me("TELNEREX_SMSGatewayUrl"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 
