@@ -143,6 +143,7 @@ Partial Public Class GalbeLixZagreb
                 '- da svi proizvodi imaju earn base i retail cijene iste
                 '- da svi proizvodi imaju razlike između earn base i retail iznosa
                 'ostala kombinacija nije dopuštena
+                bsOrdr.Filter = "D1='" + drOrd.Item("P1") + "'"
                 If DistributorType <> DistributorTypeEnum.Obrt Then
                     Dim RetailCijeneSu As VrstaGalbelixZagrebStavke = VrstaGalbelixZagrebStavke.Unknown
                     For Each ordRowView As DataRowView In bsOrdr.List
@@ -461,8 +462,8 @@ Partial Public Class GalbeLixZagreb
                     Dim ukupanIznosStavki As Decimal = 0
 
                     For Each drDomstav As DataRow In dtDomSta.Rows
-                        ' UKUPNO is summed over every row in dtDomSta at this point.
-                        ukupanIznosStavki += drDomstav.Item("UKUPNO")
+                        ' UKUPNO is summed over this order's rows only.
+                        If drDomstav.Item("PARENT_REPLICATION_ID").Equals(drDominoZag.Item("REPLICATION_ID")) Then ukupanIznosStavki += drDomstav.Item("UKUPNO")
                     Next
 
                     Dim hmsUkupno As Decimal = icTotal.Value
