@@ -1,0 +1,75 @@
+Imports DominoConverter
+
+Public Class GalbeLixOstaliTests
+
+    ''' <summary>The screen as MainProcMgr.Main starts it for /SubType=GALBELIX:market.</summary>
+    Private Shared Function Screen(dir As String, market As MarketInfoEnum, type As ConvertAndImportTargetType) As GalbeLixOstali
+        Return New GalbeLixOstali With {.WaitForExit = True, .DataPath = dir & "\", .Type = type, .Market = market}
+    End Function
+
+    <Fact>
+    Public Sub Xml_order_is_split_into_stock_and_advance_invoices_and_handed_to_Domino()
+        Gui.Run(Sub()
+                    Dim dir = GalbeLixData.ExampleFolder()
+                    Dim form = Screen(dir, MarketInfoEnum.Bosna, ConvertAndImportTargetType.Racuni)
+                    Gui.Answer(Path.Combine(dir, "NTS_Dummy_1001.XML"))
+                    Gui.Open(form)
+                    Assert.Empty(Gui.Messages)
+                    Gui.Press(form, "Domino")
+
+                    Dim prometi As New DataSet(), sifrarnici As New DataSet()
+                    prometi.ReadXml(Path.Combine(dir, "dsPrometi.xml"))
+                    sifrarnici.ReadXml(Path.Combine(dir, "dsSifrarnici.xml"))
+                    Dim zag = prometi.Tables("VPIZLAZI_ZAG").Rows.Cast(Of DataRow)().ToList()
+                    Assert.Equal({1, 2}, zag.Select(Function(r) CInt(r("VRSTA_RACUNA"))))
+                    Assert.Equal({"Ambulantna", "Predujam"}, zag.Select(Function(r) CStr(r("TIP"))))
+                    Assert.True(zag.All(Function(r) CStr(r("PARTNER")) = "D777" AndAlso CStr(r("PLACANJE_NAZIV")) = "Gotovina"))
+                    Assert.Contains("Tel: 38761123456", CStr(zag(0)("NAPOMENA")))
+                    Dim lines = Function(header As DataRow) prometi.Tables("VPIZLAZI_STA").Rows.Cast(Of DataRow)().
+                                    Where(Function(s) s("PARENT_REPLICATION_ID").Equals(header("REPLICATION_ID"))).
+                                    Select(Function(s) String.Format("{0} {1:0.##} {2:0.00}", s("ARTIKL_SIFRA"), s("KOLICINA"), s("PW"))).ToList()
+                    Assert.Equal({"A100 2 157,00", "A200 1 30,00", "U900 1 10,00"}, lines(zag(0)))
+                    Assert.Equal({"A200 3 90,00"}, lines(zag(1)))
+                    Assert.Equal(8D, CDec(prometi.Tables("LAGER").Select("ARTIKL_SIFRA='A100'")(0)("KOLICINA")))
+                    Dim partner = sifrarnici.Tables("PARTNERI").Select("SIFRA='D777'").Single()
+                    Assert.Equal("Amra Hodžić", partner("NAZIV"))
+                    Assert.Equal("71000", partner("POSTA"))
+                    Assert.Equal("NTS_Dummy_1001.XML", prometi.Tables("FileRemoveHolder").Rows(0)("FileName"))
+                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Xml_that_is_no_regular_order_is_renamed_to_bak()
+        Gui.Run(Sub()
+                    Dim dir = GalbeLixData.ExampleFolder()
+                    Dim source = Path.Combine(dir, "NTS_Dummy_1001.XML")
+                    File.WriteAllText(Path.Combine(dir, "NTS_Dummy_1002.XML"), File.ReadAllText(source).Replace("RSO", "RET"))
+                    Dim form = Screen(dir, MarketInfoEnum.Srbija, ConvertAndImportTargetType.Racuni)
+                    Gui.Answer(Path.Combine(dir, "NTS_Dummy_1002.XML"))
+                    Gui.Open(form)
+                    Assert.Contains("ne prestavlja regularnu narudžbu", Gui.Messages.Single())
+                    Assert.False(File.Exists(Path.Combine(dir, "NTS_Dummy_1002.XML")))
+                    Assert.True(File.Exists(Path.Combine(dir, "nts_dummy_1002.bak")))
+                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Txt_pair_is_imported_into_the_till_with_surcharges()
+        Gui.Run(Sub()
+                    Dim dir = GalbeLixData.ExampleFolder()
+                    Dim form = Screen(dir, MarketInfoEnum.Slovenija, ConvertAndImportTargetType.Kasa)
+                    Gui.Answer(Nothing, Path.Combine(dir, "5YR3001.TXT"))
+                    Gui.Open(form)
+                    form.chkForceTxt.Checked = True
+                    Gui.Press(form, "Izbor")
+                    Assert.Empty(Gui.Messages)
+
+                    Dim prometi = CType(GetType(GalbeLixOstali).GetField("dsPrometi", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(form), DataSet)
+                    Dim zag = prometi.Tables("KASA_ZAG").Rows.Cast(Of DataRow)().ToList()
+                    Assert.Equal({217.5D, 21.75D}, zag.Select(Function(r) CDec(r("UKUPNO"))))
+                    Assert.True(zag.All(Function(r) CStr(r("PARTNER")) = "D500" AndAlso CStr(r("PLACANJE_A_NAZIV")) = "Gotovina"))
+                    Assert.Equal(108.75D, CDec(prometi.Tables("KASA_STA").Select("ARTIKL_SIFRA='A100'").Single()("CIJENA")))
+                    Assert.StartsWith("F1;F2;F3", File.ReadAllText(Path.Combine(dir, "5Y3001.TXT")))
+                End Sub)
+    End Sub
+End Class
