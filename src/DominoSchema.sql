@@ -114,6 +114,28 @@ CREATE TABLE GRUPE (
     SIFRA varchar(15)
 );
 
+-- The distributor list file (HRDS_<PC>.txt, one customer a line, fields split at "|") as the
+-- procedure dbo.TELNEREX_DistributorListUpdater loads it before updating PARTNERI and RADNICI.
+CREATE TABLE HRDS_UVOZ (
+    SIFRA varchar(15),
+    PREZIME varchar(50),
+    IME varchar(50),
+    SREDNJE_IME varchar(50),
+    OIB varchar(11),
+    MIROVINSKI_STUP varchar(1),
+    VRSTA varchar(1),
+    OZNAKA1 varchar(15),
+    OZNAKA2 varchar(15),
+    ADRESA varchar(50),
+    MJESTO varchar(50),
+    POSTA varchar(15),
+    ADRESA_DOSTAVE varchar(50),
+    MJESTO_DOSTAVE varchar(50),
+    POSTA_DOSTAVE varchar(15),
+    NAZIV_OBRTA varchar(50),
+    KRAJ varchar(1)
+);
+
 CREATE TABLE Izuzeci (
     CID INT IDENTITY(1,1) PRIMARY KEY,
     Datum datetime,
@@ -521,7 +543,8 @@ CREATE TABLE POREZI_DOPRINOSI (
     MIOI decimal(5,2),
     MIOII decimal(5,2),
     ZO decimal(5,2),
-    POREZ decimal(5,2)
+    POREZ decimal(5,2),
+    NAZIV varchar(50)
 );
 
 CREATE TABLE PRNALOZI_ZAG (

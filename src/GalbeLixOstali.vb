@@ -106,9 +106,9 @@ Public Class GalbeLixOstali
         Dim VolumePointsOnDemand As Decimal = 0
         Dim Row As DataRow
 
-        ' The points of this import come from VPIZLAZI_STA lines, quantity times the article's
+        ' The points of this import come from its KASA_STA lines, quantity times the article's
         ' volume point value.
-        For Each Row In dsPrometi.Tables("VPIZLAZI_STA").Rows
+        For Each Row In dsPrometi.Tables("KASA_STA").Rows
             VolumePointsOnDemand += (Row("KOLICINA") * TaHelper1.VolumePointArtiklValue(CStr(Row("ARTIKL_SIFRA"))))
         Next Row
 

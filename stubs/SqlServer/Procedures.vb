@@ -6,6 +6,7 @@
 '   DECLARE @v type [= expr], ...        SET @v = expr        SELECT @v = expr, ... [FROM ...]
 '   IF condition statement [ELSE statement]                   BEGIN statements END
 '   RETURN [expr]                        SET option (ignored)
+'   EXEC (expr): the string's statements   BULK INSERT table FROM 'file' WITH (FIELDTERMINATOR = 'x')
 '   anything else: run by SQLite (rewritten by TSql) with the variables bound as parameters; a
 '   SELECT sends its rows to the client. OUTPUT parameters and the RETURN value go back to the client.
 
@@ -231,9 +232,47 @@ Friend Class Executor
             Returned = True
         ElseIf t(0).IsWord("SELECT") AndAlso t.Count > 3 AndAlso t(1).Kind = TokKind.Var AndAlso t(2).IsSym("=") Then
             SelectInto(t)
+        ElseIf (t(0).IsWord("EXEC") OrElse t(0).IsWord("EXECUTE")) AndAlso t.Count > 2 AndAlso t(1).IsSym("(") Then
+            RunAll(Parse(TSql.Lex(CStr(Scalar(t.GetRange(1, t.Count - 1))))))
+        ElseIf t(0).IsWord("BULK") AndAlso t.Count > 4 AndAlso t(1).IsWord("INSERT") Then
+            BulkInsert(t)
         Else
             RunSql(t)
         End If
+    End Sub
+
+    ' BULK INSERT table FROM 'file' [WITH (FIELDTERMINATOR = 'x', ...)]: each non-empty line of the
+    ' file (UTF-8; other options are ignored) becomes a row, its fields split at the terminator (a tab
+    ' by default) filling the table's columns in order. A Windows path is read with this system's
+    ' separators.
+    Private Sub BulkInsert(t As List(Of Tok))
+        Dim table = t(2).Name
+        Dim unquote = Function(k As Tok) k.Text.Substring(1, k.Text.Length - 2).Replace("''", "'")
+        Dim fileName = unquote(t(t.FindIndex(Function(k) k.IsWord("FROM")) + 1)).Replace("\"c, Path.DirectorySeparatorChar)
+        Dim at = t.FindIndex(Function(k) k.IsWord("FIELDTERMINATOR"))
+        Dim separator = If(at > 0, unquote(t(at + 2)), vbTab)
+        Dim columns As New List(Of String)
+        Using cmd = Conn.CreateCommand()
+            cmd.CommandText = "PRAGMA table_info([" & table & "])"
+            Using r = cmd.ExecuteReader()
+                While r.Read()
+                    columns.Add(r.GetString(1))
+                End While
+            End Using
+        End Using
+        Dim count = 0
+        For Each line In File.ReadAllLines(fileName, Encoding.UTF8).Where(Function(l) l.Trim() <> "")
+            Dim fields = line.Split({separator}, StringSplitOptions.None).Take(columns.Count).ToList()
+            Using cmd = Conn.CreateCommand()
+                cmd.CommandText = "INSERT INTO [" & table & "] (" & String.Join(", ", columns.Take(fields.Count).Select(Function(c) "[" & c & "]")) &
+                                  ") VALUES (" & String.Join(", ", fields.Select(Function(f, i) "@f" & i)) & ")"
+                For i = 0 To fields.Count - 1
+                    cmd.Parameters.Add(New SqliteParameter("@f" & i, fields(i)))
+                Next
+                count += cmd.ExecuteNonQuery()
+            End Using
+        Next
+        If Output IsNot Nothing Then Output.Done(DoneToken, &H11, &HC3, count)
     End Sub
 
     ' SELECT @a = x, @b = y [FROM ...]: the values of the last row; no row leaves the variables as they were.

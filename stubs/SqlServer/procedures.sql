@@ -39,3 +39,108 @@ BEGIN
            @Neto AS NETO, @PP_Razlika AS PP_RAZLIKA, @Neto AS ZAISPLATU;
     RETURN 0;
 END
+
+GO
+
+-- ISO 7064 MOD 11,10 check of an OIB: the first ten digits followed by the check digit computed
+-- from them, so a valid OIB comes back unchanged; '' for anything but eleven digits.
+CREATE PROCEDURE dbo.iso7064
+    @OIB varchar(11)
+AS
+BEGIN
+    DECLARE @Ostatak int = 10;
+    IF LEN(@OIB) <> 11 OR ISNUMERIC(@OIB) = 0 OR CHARINDEX('.', @OIB) > 0 OR CHARINDEX(',', @OIB) > 0 OR CHARINDEX('-', @OIB) > 0
+    BEGIN
+        SELECT '' AS OIB;
+        RETURN 0;
+    END
+    SET @Ostatak = (@Ostatak + CAST(SUBSTRING(@OIB, 1, 1) AS int)) % 10; IF @Ostatak = 0 SET @Ostatak = 10; SET @Ostatak = @Ostatak * 2 % 11;
+    SET @Ostatak = (@Ostatak + CAST(SUBSTRING(@OIB, 2, 1) AS int)) % 10; IF @Ostatak = 0 SET @Ostatak = 10; SET @Ostatak = @Ostatak * 2 % 11;
+    SET @Ostatak = (@Ostatak + CAST(SUBSTRING(@OIB, 3, 1) AS int)) % 10; IF @Ostatak = 0 SET @Ostatak = 10; SET @Ostatak = @Ostatak * 2 % 11;
+    SET @Ostatak = (@Ostatak + CAST(SUBSTRING(@OIB, 4, 1) AS int)) % 10; IF @Ostatak = 0 SET @Ostatak = 10; SET @Ostatak = @Ostatak * 2 % 11;
+    SET @Ostatak = (@Ostatak + CAST(SUBSTRING(@OIB, 5, 1) AS int)) % 10; IF @Ostatak = 0 SET @Ostatak = 10; SET @Ostatak = @Ostatak * 2 % 11;
+    SET @Ostatak = (@Ostatak + CAST(SUBSTRING(@OIB, 6, 1) AS int)) % 10; IF @Ostatak = 0 SET @Ostatak = 10; SET @Ostatak = @Ostatak * 2 % 11;
+    SET @Ostatak = (@Ostatak + CAST(SUBSTRING(@OIB, 7, 1) AS int)) % 10; IF @Ostatak = 0 SET @Ostatak = 10; SET @Ostatak = @Ostatak * 2 % 11;
+    SET @Ostatak = (@Ostatak + CAST(SUBSTRING(@OIB, 8, 1) AS int)) % 10; IF @Ostatak = 0 SET @Ostatak = 10; SET @Ostatak = @Ostatak * 2 % 11;
+    SET @Ostatak = (@Ostatak + CAST(SUBSTRING(@OIB, 9, 1) AS int)) % 10; IF @Ostatak = 0 SET @Ostatak = 10; SET @Ostatak = @Ostatak * 2 % 11;
+    SET @Ostatak = (@Ostatak + CAST(SUBSTRING(@OIB, 10, 1) AS int)) % 10; IF @Ostatak = 0 SET @Ostatak = 10; SET @Ostatak = @Ostatak * 2 % 11;
+    SELECT SUBSTRING(@OIB, 1, 10) + CAST((11 - @Ostatak) % 10 AS varchar(1)) AS OIB;
+    RETURN 0;
+END
+GO
+
+-- Loads the distributor list file @FileName in @Folder (HRDS_<PC>.txt, written by "Spremi kupca":
+-- SIFRA|PREZIME|IME||OIB|pension pillar 1/2/R|type 1/2/3|DS|DS|address|place|postal code|delivery
+-- address|place|postal code|trade name|) and brings PARTNERI up to it: the name (for a craftsman,
+-- type 2, the trade name, with the person in NAZIV2), OIB, address, place and type (EKSTERNA_SIFRA);
+-- customers not there yet are added. Type 1 customers, paid as "drugi dohodak", also get their
+-- RADNICI row with the contract of their pension pillar; a new worker is not REGOS verified.
+CREATE PROCEDURE dbo.TELNEREX_DistributorListUpdater
+    @Folder varchar(255),
+    @FileName varchar(255)
+AS
+BEGIN
+    DECLARE @Sql varchar(1000);
+    DELETE FROM HRDS_UVOZ;
+    SET @Sql = 'BULK INSERT HRDS_UVOZ FROM ''' + @Folder + '\' + @FileName + ''' WITH (FIELDTERMINATOR = ''|'', CODEPAGE = ''65001'')';
+    EXEC (@Sql);
+
+    UPDATE PARTNERI SET
+        NAZIV = (SELECT CASE WHEN H.VRSTA = '2' THEN H.NAZIV_OBRTA ELSE H.IME + ' ' + H.PREZIME END FROM HRDS_UVOZ H WHERE H.SIFRA = PARTNERI.SIFRA),
+        NAZIV2 = (SELECT CASE WHEN H.VRSTA = '2' THEN H.IME + ' ' + H.PREZIME ELSE '' END FROM HRDS_UVOZ H WHERE H.SIFRA = PARTNERI.SIFRA),
+        OIB = (SELECT H.OIB FROM HRDS_UVOZ H WHERE H.SIFRA = PARTNERI.SIFRA),
+        ADRESA = (SELECT H.ADRESA FROM HRDS_UVOZ H WHERE H.SIFRA = PARTNERI.SIFRA),
+        MJESTO = (SELECT H.MJESTO FROM HRDS_UVOZ H WHERE H.SIFRA = PARTNERI.SIFRA),
+        MJESTO_CID = (SELECT (SELECT MIN(M.CID) FROM MJESTA M WHERE M.KOD = H.POSTA) FROM HRDS_UVOZ H WHERE H.SIFRA = PARTNERI.SIFRA),
+        EKSTERNA_SIFRA = (SELECT H.VRSTA FROM HRDS_UVOZ H WHERE H.SIFRA = PARTNERI.SIFRA),
+        USERMODIFIED = 'HRDS', DATEMODIFIED = GETDATE()
+    WHERE SIFRA IN (SELECT H.SIFRA FROM HRDS_UVOZ H);
+    INSERT INTO PARTNERI (SIFRA, NAZIV, NAZIV2, AKTIVAN, CLAN_GRUPACIJE, MB, OIB, PDVID, GLN, R1R2,
+        STRANAC, PRAVNI_SUBJEKT, ADRESA, MJESTO_CID, MJESTO, TELEFON, MOBITEL, FAX, ZIRO,
+        BANKA_SIFRA, BANKA, KONTAKT, EMAIL, WWW, RABAT, MINMARZA, MATRICA_AKTIVNA, ODGODA,
+        DOZVOLA_KASNJENJA, LIMIT_PLACANJA, TUZENA, POREZNA_VRSTA, PARENT_PARTNERI_SIFRA,
+        KOMERCIJALIST_SIFRA, NAPOMENA, EKSTERNA_SIFRA, KREDITOR, USERCREATED, DATECREATED,
+        USERMODIFIED, DATEMODIFIED)
+    SELECT H.SIFRA, CASE WHEN H.VRSTA = '2' THEN H.NAZIV_OBRTA ELSE H.IME + ' ' + H.PREZIME END,
+        CASE WHEN H.VRSTA = '2' THEN H.IME + ' ' + H.PREZIME ELSE '' END, 1, 0, '', H.OIB, '', '',
+        0, 0, '', H.ADRESA, (SELECT MIN(M.CID) FROM MJESTA M WHERE M.KOD = H.POSTA), H.MJESTO, '',
+        '', '', '', '', '', '', '', '', 0, 0, 0, 0, 0, 0, 0, '', '', '', '', H.VRSTA, 0, 'HRDS',
+        GETDATE(), 'HRDS', GETDATE()
+    FROM HRDS_UVOZ H WHERE H.SIFRA NOT IN (SELECT P.SIFRA FROM PARTNERI P);
+
+    UPDATE RADNICI SET
+        IME = (SELECT H.IME FROM HRDS_UVOZ H WHERE H.SIFRA = RADNICI.SIFRA),
+        PREZIME = (SELECT H.PREZIME FROM HRDS_UVOZ H WHERE H.SIFRA = RADNICI.SIFRA),
+        OIB = (SELECT H.OIB FROM HRDS_UVOZ H WHERE H.SIFRA = RADNICI.SIFRA),
+        ADRESA = (SELECT H.ADRESA FROM HRDS_UVOZ H WHERE H.SIFRA = RADNICI.SIFRA),
+        MJESTO_STAN_KOD = (SELECT H.POSTA FROM HRDS_UVOZ H WHERE H.SIFRA = RADNICI.SIFRA),
+        MJESTO_STAN_NAZIV = (SELECT H.MJESTO FROM HRDS_UVOZ H WHERE H.SIFRA = RADNICI.SIFRA),
+        PD_UGOVORI_CID = (SELECT (SELECT MIN(PD.CID) FROM POREZI_DOPRINOSI PD WHERE PD.NAZIV = CASE H.MIROVINSKI_STUP WHEN '1' THEN 'Drugi dohodak - I. stup' WHEN '2' THEN 'Drugi dohodak - I. i II. stup' ELSE 'Drugi dohodak - umirovljenici' END) FROM HRDS_UVOZ H WHERE H.SIFRA = RADNICI.SIFRA),
+        PD_UGOVORI_NAZIV = (SELECT CASE H.MIROVINSKI_STUP WHEN '1' THEN 'Drugi dohodak - I. stup' WHEN '2' THEN 'Drugi dohodak - I. i II. stup' ELSE 'Drugi dohodak - umirovljenici' END FROM HRDS_UVOZ H WHERE H.SIFRA = RADNICI.SIFRA),
+        USERMODIFIED = 'HRDS', DATEMODIFIED = GETDATE()
+    WHERE SIFRA IN (SELECT H.SIFRA FROM HRDS_UVOZ H WHERE H.VRSTA = '1');
+    INSERT INTO RADNICI (SIFRA, IME, PREZIME, MBG, OIB, RADNO_MJESTO, OSOBNI_BROJ_OSIGURANIKA,
+        HZZO_BROJ, SPREMA_OZNAKA, MT_SIFRA, MT_OPIS, ADRESA, OPCINA_STAN_SIFRA, OPCINA_STAN_NAZIV,
+        MJESTO_STAN_KOD, MJESTO_STAN_NAZIV, OPCINA_RADA_SIFRA, OPCINA_RADA_NAZIV,
+        POREZNA_UPRAVA_NAZIV, POREZNA_UPRAVA_SIFRA, ZUPANIJA_NAZIV, ZUPANIJA_SIFRA, TELEFON,
+        MOBITEL, EMAIL, NAZIV_ALT, ADRESA_ALT, MJESTO_ALT_KOD, MJESTO_ALT_NAZIV,
+        INDEKS_OSOBNOG_ODBITKA, IDENTIFIKATOR_IP, KOEFICIJENT_SATA, BANKA_SIFRA,
+        SIFRA_KOMITENTA_U_BANCI, TEKUCI_RACUN, OVRHA_BANKA_SIFRA, OVRHA_TEKUCI_RACUN, ZIRO_RACUN,
+        POJEDINACNI_VIRMAN, REGOS_INVALIDNOST_SIFRA, REGOS_INVALIDNOST_OPIS, REGOS_ZDRAVSTVO_SIFRA,
+        REGOS_ZDRAVSTVO_OPIS, REGOS_STAZ_SIFRA, REGOS_STAZ_OPIS, GODINA_STAZA, MJESECI_RADA,
+        DANA_STAZA, PD_UGOVORI_CID, PD_PLACE_NAZIV, PD_HONORARI_NAZIV, PD_UGOVORI_NAZIV,
+        POSEBAN_STATUS, SATI_U_DANU, PREMIJA_ZIVOTNO, PREMIJA_ZDRAVSTVO, PREMIJA_MIO, ZANIMANJE,
+        IME_OCA, IME_MAJKE, SPOL, MJESTO_RODJENJA, OPCINA_RODJENJA_SIFRA, OPCINA_RODJENJA_NAZIV,
+        RADNO_VRIJEME, RADNA_KNJIZICA_SERIJSKI_BROJ, RADNA_KNJIZICA_REG_BROJ,
+        OPCINA_RADNA_KNJIZICA_NAZIV, ERV, USERCREATED, DATECREATED, USERMODIFIED, DATEMODIFIED)
+    SELECT H.SIFRA, H.IME, H.PREZIME, '', H.OIB, '', '', '', '', '', '', H.ADRESA, '', '', H.POSTA,
+        H.MJESTO, '', '', '', '', '', '', '', '', '', '', '', '', '', 0, 0, 0, '', '', '', '', '',
+        '', 0, '', '', '', '', '', '', 0, 0, 0,
+        (SELECT MIN(PD.CID) FROM POREZI_DOPRINOSI PD WHERE PD.NAZIV = CASE H.MIROVINSKI_STUP WHEN '1' THEN 'Drugi dohodak - I. stup' WHEN '2' THEN 'Drugi dohodak - I. i II. stup' ELSE 'Drugi dohodak - umirovljenici' END),
+        '', '',
+        CASE H.MIROVINSKI_STUP WHEN '1' THEN 'Drugi dohodak - I. stup' WHEN '2' THEN 'Drugi dohodak - I. i II. stup' ELSE 'Drugi dohodak - umirovljenici' END,
+        '', 0, 0, 0, 0, '', '', '', '', '', '', '', '', '', '', '', 0, 'HRDS', GETDATE(), 'HRDS',
+        GETDATE()
+    FROM HRDS_UVOZ H WHERE H.VRSTA = '1' AND H.SIFRA NOT IN (SELECT R.SIFRA FROM RADNICI R);
+    RETURN 0;
+END
