@@ -54,8 +54,14 @@ Public Class GalbeLixOstaliTests
     End Sub
 
     <Fact>
-    Public Sub Txt_pair_is_imported_into_the_till_with_surcharges()
+    Public Sub Txt_pair_goes_to_the_till_and_Domino_warns_when_the_year_passes_5000_volume_points()
         Gui.Run(Sub()
+                    Dim db = GalbeLixData.Database()
+                    ' D500 has 4985 points this year: 199 x A100 at the till and 1 x A300 on an invoice
+                    SqlStandIn.Execute(db, "INSERT INTO ARTIKLI (SIFRA, VOLUMEN) VALUES ('A100', 25); INSERT INTO ARTIKLI (SIFRA, VOLUMEN) VALUES ('A300', 10); " &
+                                           "INSERT INTO KASA_ZAG (PARTNER, DATUM) VALUES ('D500', '2025-03-01'); INSERT INTO KASA_STA (PARENT_CID, ARTIKL_CID, KOLICINA) VALUES (1, 1, 199); " &
+                                           "INSERT INTO KASA_ZAG (PARTNER, DATUM) VALUES ('D500', '2024-12-31'); INSERT INTO KASA_STA (PARENT_CID, ARTIKL_CID, KOLICINA) VALUES (2, 1, 50); " &
+                                           "INSERT INTO VPIZLAZI_ZAG (PARTNER, DATUM) VALUES ('D500', '2025-02-01'); INSERT INTO VPIZLAZI_STA (PARENT_CID, ARTIKL_CID, KOLICINA) VALUES (1, 2, 1)")
                     Dim dir = GalbeLixData.ExampleFolder()
                     Dim form = Screen(dir, MarketInfoEnum.Slovenija, ConvertAndImportTargetType.Kasa)
                     Gui.Answer(Nothing, Path.Combine(dir, "5YR3001.TXT"))
@@ -63,13 +69,39 @@ Public Class GalbeLixOstaliTests
                     form.chkForceTxt.Checked = True
                     Gui.Press(form, "Izbor")
                     Assert.Empty(Gui.Messages)
+                    Assert.StartsWith("F1;F2;F3", File.ReadAllText(Path.Combine(dir, "5Y3001.TXT")))
+                    ' this import adds 2 x A100 and 1 x A300: 60 points
+                    Gui.Press(form, "Domino")
+                    Assert.Equal("Preuzimanje narudžbe je upitno, jer se premašuje 5000 Volumepoint-a!", Gui.Messages.Single())
 
-                    Dim prometi = CType(GetType(GalbeLixOstali).GetField("dsPrometi", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(form), DataSet)
+                    Dim prometi As New DataSet()
+                    prometi.ReadXml(Path.Combine(dir, "dsPrometi.xml"))
                     Dim zag = prometi.Tables("KASA_ZAG").Rows.Cast(Of DataRow)().ToList()
                     Assert.Equal({217.5D, 21.75D}, zag.Select(Function(r) CDec(r("UKUPNO"))))
                     Assert.True(zag.All(Function(r) CStr(r("PARTNER")) = "D500" AndAlso CStr(r("PLACANJE_A_NAZIV")) = "Gotovina"))
                     Assert.Equal(108.75D, CDec(prometi.Tables("KASA_STA").Select("ARTIKL_SIFRA='A100'").Single()("CIJENA")))
-                    Assert.StartsWith("F1;F2;F3", File.ReadAllText(Path.Combine(dir, "5Y3001.TXT")))
+                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Sms_buttons_send_each_market_its_text_currency_and_account()
+        Gui.Run(Sub()
+                    GalbeLixData.Database()
+                    Dim before = GalbeLixData.SentSms().Count
+                    For Each market In {MarketInfoEnum.Bosna, MarketInfoEnum.Makedonija, MarketInfoEnum.Srbija, MarketInfoEnum.Slovenija, MarketInfoEnum.Hrvatska}
+                        Dim form = Screen(GalbeLixData.ExampleFolder(), market, ConvertAndImportTargetType.Racuni)
+                        form.WaitForExit = False
+                        Gui.Open(form)
+                        GalbeLixData.Copy("PURCHASER ID: D100", "ORDER ID: 555", "TOTAL RETAIL WITH VAT: 120.50", "TOTAL VOLUME POINTS: 30.00")
+                        Gui.Answer(New Action(Of Form)(Sub(f) f.BeginInvoke(New Action(Sub() Gui.Press(f, "Šalji")))))
+                        Gui.Press(form, "ZAHTJEV")
+                        form.Dispose()
+                    Next
+                    Assert.Equal({"GALBELIX" & vbTab & "385911111111" & vbTab & "Molimo uplatite 120,50 BAM na racun 1000000000000001 s pozivom na broj  555. Hvala.",
+                                  "GALBELIX" & vbTab & "385911111111" & vbTab & "Ve molime uplatete 120,50 MKD na smetka 200000000000002 so povikuvacki broj  555. Vi blagodarime.",
+                                  "GALBELIX" & vbTab & "385911111111" & vbTab & "Molimo uplatite 120,50 RSD na racun 100-0000000000003-00 sa pozivom na broj  555. Hvala.",
+                                  "GALBELIX" & vbTab & "385911111111" & vbTab & "Prosimo, placajte 120,50 EUR na racun 0000-0000-0000-004 s sklicem  555. Hvala."},
+                                 GalbeLixData.SentSms().Skip(before))
                 End Sub)
     End Sub
 End Class
