@@ -468,7 +468,7 @@ Public Class GalbeLixOstali
 
                 ' NAPOMENA holds, one per line: invoice number, volume points, discount rate as a
                 ' fraction (e.g. 0.25), source file name and phone.
-                ZaglavljeDataRow("NAPOMENA") = StavkaXMLDataRow("InvoiceNumber").ToString() & vbCrLf & Math.Round(StavkaXMLDataRow("TotalVolumePoint"), 2).ToString() & vbCrLf & Math.Round(StavkaXMLDataRow("DiscountRate"), 2).ToString() & vbCrLf & "Izvor: " & txtPodaci.Text & vbCrLf & "Tel: " & If(StavkaXMLDataRow.Table.Columns.Contains("Phone"), StavkaXMLDataRow("Phone"), "")
+                ZaglavljeDataRow("NAPOMENA") = StavkaXMLDataRow("InvoiceNumber").ToString() & vbCrLf & Math.Round(StavkaXMLDataRow("TotalVolumePoint"), 2).ToString() & vbCrLf & Math.Round(StavkaXMLDataRow("DiscountRate"), 2).ToString() & vbCrLf & "Izvor: " & txtPodaci.Text & vbCrLf & "Tel: " & StavkaXMLDataRow("Phone")
                 ZaglavljeDataRow("NARUDZBA") = StavkaXMLDataRow("ORDERNUMBER")
                 ZaglavljeDataRow("PARTNER_NAZIV") = StavkaXMLDataRow("BillingName1").ToString.Replace(";", " ")
                 If VrstaBaze = "VPIZLAZI" Then
@@ -1443,6 +1443,7 @@ Public Class GalbeLixOstali
                 .DataType = GetType(System.Decimal)
             End With
             ExcelTable.Columns.Add(dc)
+            ExcelTable.Columns.Add("Phone", GetType(System.String))
             dsImported.Tables.Add(ExcelTable)
 
             dc = New DataColumn()
