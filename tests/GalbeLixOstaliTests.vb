@@ -10,7 +10,7 @@ Public Class GalbeLixOstaliTests
     <Fact>
     Public Sub Xml_order_is_split_into_stock_and_advance_invoices_and_handed_to_Domino()
         Gui.Run(Sub()
-                    Dim dir = GalbeLixData.ExampleFolder()
+                    Dim dir = Erp.HandOver("GalbeLix")
                     Dim form = Screen(dir, MarketInfoEnum.Bosna, ConvertAndImportTargetType.Racuni)
                     Gui.Answer(Path.Combine(dir, "NTS_Dummy_1001.XML"))
                     Gui.Open(form)
@@ -41,7 +41,7 @@ Public Class GalbeLixOstaliTests
     <Fact>
     Public Sub Xml_that_is_no_regular_order_is_renamed_to_bak()
         Gui.Run(Sub()
-                    Dim dir = GalbeLixData.ExampleFolder()
+                    Dim dir = Erp.HandOver("GalbeLix")
                     Dim source = Path.Combine(dir, "NTS_Dummy_1001.XML")
                     File.WriteAllText(Path.Combine(dir, "NTS_Dummy_1002.XML"), File.ReadAllText(source).Replace("RSO", "RET"))
                     Dim form = Screen(dir, MarketInfoEnum.Srbija, ConvertAndImportTargetType.Racuni)
@@ -62,7 +62,7 @@ Public Class GalbeLixOstaliTests
                                            "INSERT INTO KASA_ZAG (PARTNER, DATUM) VALUES ('D500', '2025-03-01'); INSERT INTO KASA_STA (PARENT_CID, ARTIKL_CID, KOLICINA) VALUES (1, 1, 199); " &
                                            "INSERT INTO KASA_ZAG (PARTNER, DATUM) VALUES ('D500', '2024-12-31'); INSERT INTO KASA_STA (PARENT_CID, ARTIKL_CID, KOLICINA) VALUES (2, 1, 50); " &
                                            "INSERT INTO VPIZLAZI_ZAG (PARTNER, DATUM) VALUES ('D500', '2025-02-01'); INSERT INTO VPIZLAZI_STA (PARENT_CID, ARTIKL_CID, KOLICINA) VALUES (1, 2, 1)")
-                    Dim dir = GalbeLixData.ExampleFolder()
+                    Dim dir = Erp.HandOver("GalbeLix")
                     Dim form = Screen(dir, MarketInfoEnum.Slovenija, ConvertAndImportTargetType.Kasa)
                     Gui.Answer(Nothing, Path.Combine(dir, "5YR3001.TXT"))
                     Gui.Open(form)
@@ -89,7 +89,7 @@ Public Class GalbeLixOstaliTests
                     GalbeLixData.Database()
                     Dim before = GalbeLixData.SentSms().Count
                     For Each market In {MarketInfoEnum.Bosna, MarketInfoEnum.Makedonija, MarketInfoEnum.Srbija, MarketInfoEnum.Slovenija, MarketInfoEnum.Hrvatska}
-                        Dim form = Screen(GalbeLixData.ExampleFolder(), market, ConvertAndImportTargetType.Racuni)
+                        Dim form = Screen(Erp.HandOver("GalbeLix"), market, ConvertAndImportTargetType.Racuni)
                         form.WaitForExit = False
                         Gui.Open(form)
                         GalbeLixData.Copy("PURCHASER ID: D100", "ORDER ID: 555", "TOTAL RETAIL WITH VAT: 120.50", "TOTAL VOLUME POINTS: 30.00")

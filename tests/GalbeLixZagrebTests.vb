@@ -1,19 +1,7 @@
 Imports DominoConverter
 
-''' <summary>The ERP's example files and the SMS gateway stand-in, for the GalbeLix screens.</summary>
+''' <summary>The SMS gateway stand-in and the ERP catalog for the GalbeLix screens.</summary>
 Friend Module GalbeLixData
-    Friend ReadOnly Root As String = Path.GetFullPath(Path.Combine(Path.GetDirectoryName(GetType(GalbeLixData).Assembly.Location), "..", "..", "..", ".."))
-
-    ''' <summary>A fresh copy of stubs/Domino/GalbeLix, as the ERP hands the folder over.</summary>
-    Friend Function ExampleFolder() As String
-        Dim dir = Path.Combine(Path.GetTempPath(), "galbelix_" & Guid.NewGuid().ToString("N"))
-        Directory.CreateDirectory(dir)
-        For Each f In Directory.GetFiles(Path.Combine(Root, "stubs", "Domino", "GalbeLix"))
-            File.Copy(f, Path.Combine(dir, Path.GetFileName(f)))
-        Next
-        Return dir
-    End Function
-
     Private messagesFile As String
 
     ''' <summary>
@@ -101,7 +89,7 @@ Public Class GalbeLixZagrebTests
     Public Sub Paste_and_calculate_follows_the_customer_type()
         Gui.Run(Sub()
                     GalbeLixData.Database()
-                    Dim form = Screen(GalbeLixData.ExampleFolder(), ConvertAndImportTargetType.Racuni)
+                    Dim form = Screen(Erp.HandOver("GalbeLix"), ConvertAndImportTargetType.Racuni)
                     Gui.Open(form)
                     ' a worker: the additional discount above 25 % is second income, taxed through KASA_DrugiDohodak
                     Assert.Equal(928.88D, Paste(form, "D100", Amounts))
@@ -123,14 +111,14 @@ Public Class GalbeLixZagrebTests
     Public Sub Bad_oib_or_missing_address_stops_the_calculation_and_the_save()
         Gui.Run(Sub()
                     GalbeLixData.Database()
-                    Dim form = Screen(GalbeLixData.ExampleFolder(), ConvertAndImportTargetType.Racuni)
+                    Dim form = Screen(Erp.HandOver("GalbeLix"), ConvertAndImportTargetType.Racuni)
                     Gui.Open(form)
                     Assert.Equal(0D, Paste(form, "D900", Amounts))
                     Assert.StartsWith("OIB broj nije ispravan!", Gui.Messages.Single())
                     Assert.Equal(0D, Paste(form, "D901", Amounts))
                     Assert.StartsWith("Ulica i kućni broj nisu ispravni!", Gui.Messages.Single())
 
-                    GlobFunc.ExternalDataLocation = GalbeLixData.ExampleFolder()
+                    GlobFunc.ExternalDataLocation = Erp.HandOver("GalbeLix")
                     form.icOIB.Text = "12345678901"
                     Gui.Answer()
                     form.btnAddDistributor.PerformClick()
@@ -143,8 +131,8 @@ Public Class GalbeLixZagrebTests
     Public Sub Saved_customer_reaches_the_distributor_list_and_regos_confirms_the_worker()
         Gui.Run(Sub()
                     Dim db = GalbeLixData.Database()
-                    GlobFunc.ExternalDataLocation = GalbeLixData.ExampleFolder()
-                    Dim form = Screen(GalbeLixData.ExampleFolder(), ConvertAndImportTargetType.Racuni)
+                    GlobFunc.ExternalDataLocation = Erp.HandOver("GalbeLix")
+                    Dim form = Screen(Erp.HandOver("GalbeLix"), ConvertAndImportTargetType.Racuni)
                     Gui.Open(form)
                     Paste(form, "D400", "TOTAL RETAIL: 100.00")
                     form.icFirstName.Text = "Đuro"
@@ -176,7 +164,7 @@ Public Class GalbeLixZagrebTests
     Public Sub Craftsman_orders_are_imported_one_invoice_each_and_handed_to_Domino()
         Gui.Run(Sub()
                     GalbeLixData.Database()
-                    Dim dir = GalbeLixData.ExampleFolder()
+                    Dim dir = Erp.HandOver("GalbeLix")
                     Dim form = Screen(dir, ConvertAndImportTargetType.Racuni)
                     Gui.Open(form)
                     Paste(form, "D200", Amounts)
@@ -203,7 +191,7 @@ Public Class GalbeLixZagrebTests
     Public Sub Till_orders_keep_their_own_lines_and_the_pasted_total_corrects_its_order()
         Gui.Run(Sub()
                     GalbeLixData.Database()
-                    Dim dir = GalbeLixData.ExampleFolder()
+                    Dim dir = Erp.HandOver("GalbeLix")
                     Dim form = Screen(dir, ConvertAndImportTargetType.Kasa)
                     Gui.Open(form)
                     Assert.Equal(91.25D, Paste(form, "D300", "DISCOUNT %: 8.75", "TOTAL RETAIL: 80.00", "DISCOUNT AMOUNT: 7.00"))
@@ -228,7 +216,7 @@ Public Class GalbeLixZagrebTests
         Gui.Run(Sub()
                     Dim db = GalbeLixData.Database()
                     SqlStandIn.Execute(db, "INSERT INTO KASA_ZAG (NARUDZBA, PARTNER) VALUES ('O1001', 'D200')")
-                    Dim dir = GalbeLixData.ExampleFolder()
+                    Dim dir = Erp.HandOver("GalbeLix")
                     Dim form = Screen(dir, ConvertAndImportTargetType.Racuni)
                     Gui.Open(form)
                     Paste(form, "D200", Amounts)
@@ -251,7 +239,7 @@ Public Class GalbeLixZagrebTests
         Gui.Run(Sub()
                     Dim db = GalbeLixData.Database()
                     Dim before = GalbeLixData.SentSms().Count
-                    Dim form = Screen(GalbeLixData.ExampleFolder(), ConvertAndImportTargetType.Racuni, waitForExit:=False)
+                    Dim form = Screen(Erp.HandOver("GalbeLix"), ConvertAndImportTargetType.Racuni, waitForExit:=False)
                     Gui.Open(form)
                     GalbeLixData.Copy({"PURCHASER ID: D100"}.Concat(Amounts).ToArray())
                     Dim shownNumber As String = Nothing

@@ -7,30 +7,6 @@ Imports NPOI.SS.UserModel
 ''' run on a copy of stubs/Domino as the ERP leaves it in the /PATH folder.
 ''' </summary>
 Public Class GalsalioTests
-    Implements IDisposable
-
-    Private Shared ReadOnly Scratch As String = Path.Combine(Path.GetTempPath(), "galsalio-tests")
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        If Directory.Exists(Scratch) Then Directory.Delete(Scratch, True)
-    End Sub
-
-    ''' <summary>A fresh copy of stubs/Domino.</summary>
-    Private Shared Function HandOver() As String
-        Dim root = Path.GetDirectoryName(GetType(GalsalioTests).Assembly.Location)
-        Do Until Directory.Exists(Path.Combine(root, "stubs", "Domino"))
-            root = Path.GetDirectoryName(root)
-        Loop
-        Dim source = Path.Combine(root, "stubs", "Domino")
-        Dim target = Path.Combine(Scratch, Guid.NewGuid().ToString("N"))
-        For Each file In Directory.GetFiles(source, "*", SearchOption.AllDirectories)
-            Dim copy = target & file.Substring(source.Length)
-            Directory.CreateDirectory(Path.GetDirectoryName(copy))
-            IO.File.Copy(file, copy)
-        Next
-        Return target
-    End Function
-
     ''' <summary>A cell value written in a bold (or else italic) font.</summary>
     Private Class Styled
         Public Value As Object, Bold As Boolean
@@ -138,7 +114,7 @@ Public Class GalsalioTests
     <Fact>
     Public Sub Izbor_turns_plain_italic_and_bold_pay_cells_into_grid_rows()
         Gui.Run(Sub()
-                    Dim dir = HandOver()
+                    Dim dir = Erp.HandOver()
                     Dim form = Galsalio(dir)
                     Gui.Answer(PaySheet(Path.Combine(dir, "place.xlsx")))
                     Gui.Press(form, "Izbor datoteke")
@@ -158,7 +134,7 @@ Public Class GalsalioTests
     <Fact>
     Public Sub Izbor_refuses_a_sheet_without_MT_in_A1()
         Gui.Run(Sub()
-                    Dim dir = HandOver()
+                    Dim dir = Erp.HandOver()
                     Dim form = Galsalio(dir)
                     Gui.Answer(Sheet(Path.Combine(dir, "place.xls"),
                                      {"Mjesto", "Šifra", "Prezime", "Ime", "OIB", "Satnica", "Sati", "Od", "Do", "100"},
@@ -172,7 +148,7 @@ Public Class GalsalioTests
     <Fact>
     Public Sub Domino_writes_PLACE_PODSTA_rows_with_rate_and_amount_and_exits()
         Gui.Run(Sub()
-                    Dim dir = HandOver()
+                    Dim dir = Erp.HandOver()
                     Database()
                     Dim form = Galsalio(dir)
                     Gui.Answer(PaySheet(Path.Combine(dir, "place.xls")))
@@ -202,7 +178,7 @@ Public Class GalsalioTests
     <Fact>
     Public Sub Domino_stops_at_an_employee_whose_name_does_not_match()
         Gui.Run(Sub()
-                    Dim dir = HandOver()
+                    Dim dir = Erp.HandOver()
                     Database()
                     Dim file = Path.Combine(dir, "dsPrometi.xml")
                     Dim before = IO.File.ReadAllText(file)
@@ -221,7 +197,7 @@ Public Class GalsalioTests
         Gui.Run(Sub()
                     Dim cs = Database()
                     ' The form's Load writes GalsalioSpecificConnectionString, which its adapters read.
-                    Dim form = Galsalio(HandOver())
+                    Dim form = Galsalio(Erp.HandOver())
                     Dim konto = SqlStandIn.Execute(cs, "INSERT INTO KONTA (OPIS) VALUES ('Obveze za plaće'); SELECT SCOPE_IDENTITY()")
                     SqlStandIn.Execute(cs, "UPDATE NAKNADE_PLACA SET KONTO_OBVEZE_CID = @p0, KONTO_OBVEZE = '2300', KONTO_OBVEZE_OPIS = 'Obveze za plaće' WHERE SIFRA = '400'", konto)
                     Dim ds = form.DsGalsalio1

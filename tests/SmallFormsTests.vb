@@ -9,21 +9,6 @@ Public Class SmallFormsTests
 
     Private Shared ReadOnly Scratch As String = Path.Combine(Path.GetTempPath(), "smallforms-tests")
 
-    ''' <summary>A fresh copy of stubs/Domino: the ERP's hand-over files and the clients' own files.</summary>
-    Private Shared Function HandOver() As String
-        Dim root = Path.GetDirectoryName(GetType(SmallFormsTests).Assembly.Location)
-        Do Until Directory.Exists(Path.Combine(root, "stubs", "Domino"))
-            root = Path.GetDirectoryName(root)
-        Loop
-        Dim source = Path.Combine(root, "stubs", "Domino")
-        Dim target = Path.Combine(Scratch, Guid.NewGuid().ToString("N"))
-        For Each file In Directory.GetFiles(source, "*", SearchOption.AllDirectories)
-            Dim copy = target & file.Substring(source.Length)
-            Directory.CreateDirectory(Path.GetDirectoryName(copy))
-            IO.File.Copy(file, copy)
-        Next
-        Return target
-    End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
         If Directory.Exists(Scratch) Then Directory.Delete(Scratch, True)
@@ -55,7 +40,7 @@ Public Class SmallFormsTests
     <Fact>
     Public Sub Norvotix_Izbor_turns_the_dat_files_into_IRA_rows_with_their_partners()
         Gui.Run(Sub()
-                    Dim dir = HandOver()
+                    Dim dir = Erp.HandOver()
                     Dim form = Norvotix(dir)
                     ' BAR and BRU up to number 100000 are left out; GU becomes BGU and BRU/BGU are
                     ' negated; customers are found by MB, EKSTERNA_SIFRA or "S-" code, else NEPOZNAT;
@@ -82,7 +67,7 @@ Public Class SmallFormsTests
     <Fact>
     Public Sub Norvotix_Domino_writes_the_booked_IRA_rows_and_new_partners_and_exits()
         Gui.Run(Sub()
-                    Dim dir = HandOver()
+                    Dim dir = Erp.HandOver()
                     Dim form = Norvotix(dir)
                     Dim handed = Table(Path.Combine(dir, "dsSifrarnici.xml"), "PARTNERI").Count()
                     Gui.Answer()
@@ -109,7 +94,7 @@ Public Class SmallFormsTests
     <Fact>
     Public Sub Norvotix_Excel_exports_the_grid_to_a_workbook()
         Gui.Run(Sub()
-                    Dim dir = HandOver()
+                    Dim dir = Erp.HandOver()
                     Dim form = Norvotix(dir)
                     Dim file = Path.Combine(dir, "Podaci.xml")
                     Gui.Answer(file)
@@ -125,7 +110,7 @@ Public Class SmallFormsTests
     <Fact>
     Public Sub Norvotix_Stari_reopens_an_earlier_conversion_with_the_users_choices()
         Gui.Run(Sub()
-                    Dim dir = HandOver()
+                    Dim dir = Erp.HandOver()
                     Dim form = Norvotix(dir)
                     form.gridZaglavlja.Rows(3).Cells("PARTNER").Value = "K-00102"
                     Gui.Answer()
@@ -145,7 +130,7 @@ Public Class SmallFormsTests
     <Fact>
     Public Sub Norvotix_OZNAKA_rules_and_accounts()
         Gui.Run(Sub()
-                    Dim dir = HandOver()
+                    Dim dir = Erp.HandOver()
                     Dim folder = Path.Combine(dir, "Norvotix", "Sijecanj")
                     Dim row = Function(broj As Integer, oznaka As String, k2 As String, k4 As String, partner As String, mpw As String) _
                                   String.Join(";", {"20240115", oznaka, "1", k2, "01", k4, mpw, partner, "20240130", "", broj.ToString(), "KN", "0.00", "1.000000", "0.00", "0.00", mpw, "", "", "", ""})
@@ -185,7 +170,7 @@ Public Class SmallFormsTests
     <Fact>
     Public Sub RalveVio_Izbor_reads_the_text_file_and_Domino_writes_IRA_and_IRA_OSTALO()
         Gui.Run(Sub()
-                    Dim dir = HandOver()
+                    Dim dir = Erp.HandOver()
                     Dim form As New RalveVio With {.DataPath = dir & "\"}
                     Gui.Answer(Path.Combine(dir, "RalveVio", "IRA_2401.txt"))
                     Gui.Open(form)
@@ -231,7 +216,7 @@ Public Class SmallFormsTests
     <Fact>
     Public Sub TaskInterface_Isporuci_writes_Racuni_and_Partneri()
         Gui.Run(Sub()
-                    Dim dir = HandOver()
+                    Dim dir = Erp.HandOver()
                     Dim form As New TaskInterface With {.DataPath = dir & "\"}
                     Gui.Open(form)
                     Gui.Answer(dir)
@@ -252,7 +237,7 @@ Public Class SmallFormsTests
     <Fact>
     Public Sub VelsaLix_Isporuci_writes_one_windows_1250_file_per_order()
         Gui.Run(Sub()
-                    Dim dir = HandOver()
+                    Dim dir = Erp.HandOver()
                     Dim target = Directory.CreateDirectory(Path.Combine(dir, "Narudzbe")).FullName
                     Dim form As New VelsaLix With {.DataPath = dir & "\"}
                     Gui.Open(form)
@@ -279,7 +264,7 @@ Public Class SmallFormsTests
     <Fact>
     Public Sub ZalvoNo_Izbor_reads_zalvono_txt_and_Domino_appends_the_articles()
         Gui.Run(Sub()
-                    Dim dir = HandOver()
+                    Dim dir = Erp.HandOver()
                     Dim form As New ZalvoNo With {.DataPath = dir & "\"}
                     Gui.Open(form)
                     Gui.Answer(Path.Combine(dir, "ZalvoNo", "zalvono.txt"))

@@ -6,30 +6,6 @@ Imports DominoConverter
 ''' folder's dsPrometi.xml.
 ''' </summary>
 Public Class TelroFenTests
-    Implements IDisposable
-
-    Private Shared ReadOnly Scratch As String = Path.Combine(Path.GetTempPath(), "telrofen-tests")
-
-    ''' <summary>A fresh copy of stubs/Domino: the ERP's hand-over files and the invoice file.</summary>
-    Private Shared Function HandOver() As String
-        Dim root = Path.GetDirectoryName(GetType(TelroFenTests).Assembly.Location)
-        Do Until Directory.Exists(Path.Combine(root, "stubs", "Domino"))
-            root = Path.GetDirectoryName(root)
-        Loop
-        Dim source = Path.Combine(root, "stubs", "Domino")
-        Dim target = Path.Combine(Scratch, Guid.NewGuid().ToString("N"))
-        For Each file In Directory.GetFiles(source, "*", SearchOption.AllDirectories)
-            Dim copy = target & file.Substring(source.Length)
-            Directory.CreateDirectory(Path.GetDirectoryName(copy))
-            IO.File.Copy(file, copy)
-        Next
-        Return target
-    End Function
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        If Directory.Exists(Scratch) Then Directory.Delete(Scratch, True)
-    End Sub
-
     ''' <summary>
     ''' Inserts a row given as column/value pairs that, like the ERP's rows, holds a value in every
     ''' column the typed table requires ("", 0, False or now).
@@ -81,7 +57,7 @@ Public Class TelroFenTests
     <Fact>
     Public Sub Search_button_previews_the_invoices_with_partners_and_articles_from_the_database()
         Gui.Run(Sub()
-                    Dim dir = HandOver()
+                    Dim dir = Erp.HandOver()
                     Database()
                     Dim form = Load(dir, Path.Combine(dir, "TelroFen", "Racuni.xml"))
                     Assert.Empty(Gui.Messages)
@@ -102,7 +78,7 @@ Public Class TelroFenTests
     <Fact>
     Public Sub Uvezi_appends_the_previewed_rows_to_dsPrometi_and_exits()
         Gui.Run(Sub()
-                    Dim dir = HandOver()
+                    Dim dir = Erp.HandOver()
                     Database()
                     Dim form = Load(dir, Path.Combine(dir, "TelroFen", "Racuni.xml"))
                     Gui.Press(form, "Uvezi")
@@ -127,7 +103,7 @@ Public Class TelroFenTests
     <Fact>
     Public Sub Partners_are_found_by_OIB_else_PDVID_and_unknown_ones_are_inserted_with_the_next_numeric_code()
         Gui.Run(Sub()
-                    Dim dir = HandOver()
+                    Dim dir = Erp.HandOver()
                     Dim db = Database()
                     ' Codes that are not plain numbers under nine characters do not count.
                     Insert(db, "PARTNERI", "SIFRA", "K-900", "OIB", "55555555555")
@@ -150,7 +126,7 @@ Public Class TelroFenTests
     <Fact>
     Public Sub An_invoice_whose_partner_has_neither_OIB_nor_PDVID_shows_its_message_and_empties_the_preview()
         Gui.Run(Sub()
-                    Dim dir = HandOver()
+                    Dim dir = Erp.HandOver()
                     Database()
                     Dim file = Path.Combine(dir, "TelroFen", "Racuni.xml")
                     IO.File.WriteAllText(file, IO.File.ReadAllText(file).Replace("<PDVID>ATU12345678</PDVID>", "<PDVID xsi:nil=""true"" />"))
