@@ -11,6 +11,7 @@ Imports System.Collections.Concurrent
 Public Module Gui
     Private ReadOnly work As New BlockingCollection(Of Action)
     Private uiThread As Thread
+    Private stuck As Boolean
     Private ReadOnly replies As New Queue(Of Object)
     Private ReadOnly handled As New HashSet(Of Form)
     Private ReadOnly flags As BindingFlags = BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public
@@ -19,6 +20,7 @@ Public Module Gui
     Public ReadOnly Messages As New List(Of String)
 
     Public Sub Run(body As Action)
+        If stuck Then Throw New TimeoutException("An earlier test left a dialog open.")
         SyncLock work
             If uiThread Is Nothing Then
                 uiThread = New Thread(AddressOf Pump) With {.IsBackground = True}
@@ -41,7 +43,11 @@ Public Module Gui
                          done.Set()
                      End Try
                  End Sub)
-        If Not done.Wait(TimeSpan.FromMinutes(3)) Then Throw New TimeoutException("The form did not finish.")
+        If Not done.Wait(TimeSpan.FromMinutes(3)) Then
+            ' the UI thread is still stuck in that test's dialog, so the later tests fail at once
+            stuck = True
+            Throw New TimeoutException("The form did not finish.")
+        End If
         If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
     End Sub
 
@@ -88,6 +94,8 @@ Public Module Gui
     Private Sub Pump()
         Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("hr-HR")
         Thread.CurrentThread.CurrentUICulture = Thread.CurrentThread.CurrentCulture
+        ' Mono's file dialog opens in the desktop folder and refuses every answer where there is none
+        Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory))
         Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
         AddHandler timer.Tick, AddressOf AnswerDialogs
         timer.Start()
@@ -127,7 +135,9 @@ Public Module Gui
                         f.DialogResult = DialogResult.Cancel
                     ElseIf TypeOf dialog Is FileDialog Then
                         CType(GetType(FileDialog).GetField("fileNameComboBox", flags).GetValue(dialog), ComboBox).Text = CStr(reply)
-                        CType(GetType(FileDialog).GetField("openSaveButton", flags).GetValue(dialog), Button).PerformClick()
+                        ' clicked after this tick, so that a message box the dialog shows is answered too
+                        Dim openSave = CType(GetType(FileDialog).GetField("openSaveButton", flags).GetValue(dialog), Button)
+                        f.BeginInvoke(New Action(AddressOf openSave.PerformClick))
                     Else
                         GetType(FolderBrowserDialog).GetField("selectedPath", flags).SetValue(dialog, CStr(reply))
                         f.DialogResult = DialogResult.OK
