@@ -95,7 +95,8 @@ Public Module Gui
         Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("hr-HR")
         Thread.CurrentThread.CurrentUICulture = Thread.CurrentThread.CurrentCulture
         ' Mono's file dialog opens in the desktop folder and refuses every answer where there is none
-        Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory))
+        Dim desktop = Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory)
+        If desktop <> "" Then Directory.CreateDirectory(desktop)
         Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
         AddHandler timer.Tick, AddressOf AnswerDialogs
         timer.Start()
