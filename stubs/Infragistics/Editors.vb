@@ -194,6 +194,10 @@ Namespace Infragistics.Win.UltraWinEditors
             ButtonsRight = New EditorButtonsCollection(AddressOf Added)
             Box.Dock = DockStyle.Fill
             _owner.Controls.Add(Box)
+            ' the editor passes its focus, tab stop and back colour on to the box
+            AddHandler _owner.GotFocus, Sub(sender As Object, e As EventArgs) Box.Focus()
+            AddHandler _owner.TabStopChanged, Sub(sender As Object, e As EventArgs) Box.TabStop = _owner.TabStop
+            AddHandler _owner.BackColorChanged, Sub(sender As Object, e As EventArgs) Box.BackColor = _owner.BackColor
         End Sub
 
         Private Sub Added(ByVal button As EditorButton)
@@ -347,21 +351,6 @@ Namespace Infragistics.Win.UltraWinEditors
 
         Public Shadows Sub [Select]()
             _frame.Box.Select()
-        End Sub
-
-        Protected Overrides Sub OnGotFocus(ByVal e As EventArgs)
-            MyBase.OnGotFocus(e)
-            _frame.Box.Focus()
-        End Sub
-
-        Protected Overrides Sub OnTabStopChanged(ByVal e As EventArgs)
-            MyBase.OnTabStopChanged(e)
-            _frame.Box.TabStop = TabStop
-        End Sub
-
-        Protected Overrides Sub OnBackColorChanged(ByVal e As EventArgs)
-            MyBase.OnBackColorChanged(e)
-            _frame.Box.BackColor = BackColor
         End Sub
 
         Protected Overrides ReadOnly Property DefaultSize As Size
@@ -536,21 +525,6 @@ Namespace Infragistics.Win.UltraWinEditors
             If MaxValue IsNot Nothing AndAlso number > Convert.ToDecimal(MaxValue) Then Return ToNumber(MaxValue)
             Return value
         End Function
-
-        Protected Overrides Sub OnGotFocus(ByVal e As EventArgs)
-            MyBase.OnGotFocus(e)
-            _frame.Box.Focus()
-        End Sub
-
-        Protected Overrides Sub OnTabStopChanged(ByVal e As EventArgs)
-            MyBase.OnTabStopChanged(e)
-            _frame.Box.TabStop = TabStop
-        End Sub
-
-        Protected Overrides Sub OnBackColorChanged(ByVal e As EventArgs)
-            MyBase.OnBackColorChanged(e)
-            _frame.Box.BackColor = BackColor
-        End Sub
 
         Protected Overrides ReadOnly Property DefaultSize As Size
             Get
