@@ -204,10 +204,10 @@ Public Class AlroRen
                     Return
                 End Try
 
-            End If
 
             MsgBox("Podaci su uspješno izvezeni!", MsgBoxStyle.Critical + MsgBoxStyle.Question + MsgBoxStyle.Information, "Informacija")
             Application.Exit()
+            End If
 
         Catch ex As Exception
             MsgBox(ex.Message & ex.StackTrace, MsgBoxStyle.Critical, "Greška")

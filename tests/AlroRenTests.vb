@@ -53,9 +53,15 @@ Public Class AlroRenTests
                     Dim cid = Invoice(db)
                     Period(db)
                     Dim form = Start(db, cid)
+                    ' a cancelled folder dialog writes nothing and leaves the screen open
+                    Gui.Answer(New Object() {Nothing})
+                    Gui.Press(form.txtPodaci, "Isporuči")
+                    Assert.Empty(Gui.Messages)
+                    Assert.True(form.Visible)
+                    Assert.Empty(Directory.GetFiles(folder))
+
                     Gui.Answer(folder)
                     Gui.Press(form.txtPodaci, "Isporuči")
-
                     Assert.Equal({"Podaci su uspješno izvezeni!"}, Gui.Messages)
                     Dim bytes = File.ReadAllBytes(Path.Combine(folder, "17.txt"))
                     Assert.Contains(CByte(&HC8), bytes)     ' "Č" in windows-1250
