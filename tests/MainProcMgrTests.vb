@@ -79,4 +79,28 @@ Public Class MainProcMgrTests
                     Assert.Equal({"Vrsta interface-a nije ispravno upisana (/SubType=RACUNI:VRSTA)!"}, Gui.Messages)
                 End Sub)
     End Sub
+
+    ''' <summary>
+    ''' Main keeps the config file's connection strings unless the SQL host names an ERP server.
+    ''' .NET Framework reads a connection-string setting from connectionStrings, Mono from
+    ''' applicationSettings: the program's config file must carry each one in both, pointing here.
+    ''' </summary>
+    <Fact>
+    Public Sub The_config_file_gives_every_connection_string_to_both_runtimes()
+        Dim map As New Configuration.ExeConfigurationFileMap With {
+            .ExeConfigFilename = GetType(MainProcMgr).Assembly.Location & ".config"}
+        Dim config = Configuration.ConfigurationManager.OpenMappedExeConfiguration(map, Configuration.ConfigurationUserLevel.None)
+        Dim settings = CType(config.GetSection("applicationSettings/DominoConverter.My.MySettings"), Configuration.ClientSettingsSection).Settings
+        Dim names = GetType(Global.DominoConverter.My.MySettings).GetProperties().
+            Where(Function(p) p.GetCustomAttributes(GetType(Configuration.SpecialSettingAttribute), False).
+                      Cast(Of Configuration.SpecialSettingAttribute)().Any(Function(a) a.SpecialSetting = Configuration.SpecialSetting.ConnectionString)).
+            Select(Function(p) p.Name).ToList()
+        Assert.Equal(11, names.Count)
+        For Each name In names
+            Dim connection = config.ConnectionStrings.ConnectionStrings("DominoConverter.My.MySettings." & name).ConnectionString
+            Assert.StartsWith("Data Source=127.0.0.1,14330;", connection)
+            Assert.True(settings.Get(name) IsNot Nothing, name & " is not in applicationSettings")
+            Assert.Equal(connection, settings.Get(name).Value.ValueXml.InnerText)
+        Next
+    End Sub
 End Class
