@@ -29,6 +29,11 @@ Public Class SmallFormsTests
         Return CType(grid.DataSource, BindingSource).List.Cast(Of DataRowView)().Select(Function(v) v.Row)
     End Function
 
+    ''' <summary>The summary line the grid shows below itself.</summary>
+    Friend Shared Function Footer(grid As Infragistics.Win.UltraWinGrid.UltraGrid) As String
+        Return grid.Parent.Controls.OfType(Of Label)().Single(Function(l) l.Visible AndAlso l.Bounds.Top = grid.Bounds.Bottom).Text
+    End Function
+
     ''' <summary>Norvotix started as Main starts it; Shown asks for Schkr.dat and converts it.</summary>
     Private Shared Function Norvotix(dir As String) As Norvotix
         Dim form As New Norvotix With {.DataPath = dir & "\"}
@@ -60,6 +65,10 @@ Public Class SmallFormsTests
                     ' The partner combo shows the name of the chosen partner.
                     Assert.Equal("Trgovina Lipa d.o.o.", form.gridZaglavlja.Rows(0).Cells("PARTNER").FormattedValue)
                     Assert.StartsWith("Postoji jedan ili više partnera koji nisu pripasani!", Gui.Messages.Single())
+                    ' after the warning the grid shows only the rows with an unknown partner, totalled below it
+                    Assert.Equal({"Račun 1004", "Račun 1008"}, form.gridZaglavlja.Rows.Cast(Of DataGridViewRow)().Where(Function(r) r.Visible).
+                                     Select(Function(r) CStr(CType(r.DataBoundItem, DataRowView)("OPIS"))))
+                    Assert.Equal("UKUPNO:   Osnovica -20,00   PDV -4,40   Ukupno -24,40", Footer(form.gridZaglavlja))
                     Assert.StartsWith("Partner;Partner_naziv;", File.ReadAllText(Path.Combine(dir, "Norvotix", "Sijecanj", "Kunden.dat")))
                 End Sub)
     End Sub
@@ -92,7 +101,7 @@ Public Class SmallFormsTests
     End Sub
 
     <Fact>
-    Public Sub Norvotix_Excel_exports_the_grid_to_a_workbook()
+    Public Sub Norvotix_Excel_exports_the_rows_the_grid_shows_to_a_workbook()
         Gui.Run(Sub()
                     Dim dir = Erp.HandOver()
                     Dim form = Norvotix(dir)
@@ -101,9 +110,11 @@ Public Class SmallFormsTests
                     Gui.Press(form.txtPodaci, "Excel")
                     Dim sheet = NPOI.SS.UserModel.WorkbookFactory.Create(file).GetSheetAt(0)
                     Dim cells = Function(i As Integer) String.Join("|", sheet.GetRow(i).Cells.Select(Function(c) c.ToString()))
-                    Assert.Equal(10, sheet.LastRowNum)
+                    ' the grid shows the rows whose partner is unknown, and those are written
+                    Assert.Equal(2, sheet.LastRowNum)
                     Assert.Equal("Datum|Kupac|Jedinica|Račun broj|Vrsta računa|Ukupno|Osnovica|PDV|Norvotixov Kupac", cells(0))
-                    Assert.Equal("15.01.2024|K-00101|OJ-87|Račun 1001|AS|122|100|22|Trgovina Lipa", cells(1))
+                    Assert.Equal("16.01.2024|NEPOZNAT|OJ-87|Račun 1004|AS|12,2|10|2,2|Novi kupac d.o.o.", cells(1))
+                    Assert.Equal("16.01.2024|NEPOZNAT|OJ-87|Račun 1008|BGU|-36,6|-30|-6,6|Ribarnica Skarpina", cells(2))
                 End Sub)
     End Sub
 

@@ -2,8 +2,9 @@
 ' System.Windows.Forms.DataGridView: the grid shows its bound DataSource/DataMember, keeps the
 ' layout (bands, columns, overrides) that src reads and sets, applies column Hidden, Caption,
 ' Width, VisiblePosition, Format and the combo cell editor to the shown columns, and raises
-' InitializeLayout after binding and AfterRowActivate when the current row changes. Appearance,
-' scrolling, filtering, summary and drawing settings are kept as plain values.
+' InitializeLayout after binding and AfterRowActivate when the current row changes. It shows only
+' the rows that meet band 0's column filters and, below the grid, band 0's summaries over those
+' rows. Appearance, scrolling and drawing settings are kept as plain values.
 
 Namespace Infragistics.Win.UltraWinGrid
 
@@ -173,6 +174,7 @@ Namespace Infragistics.Win.UltraWinGrid
         Private _watched As BindingSource
         Private _currency As CurrencyManager
         Private _activeRow As Object
+        Private _footer As Label
 
         Public Event InitializeLayout(ByVal sender As Object, ByVal e As InitializeLayoutEventArgs)
         Public Event AfterRowActivate As EventHandler
@@ -269,6 +271,7 @@ Namespace Infragistics.Win.UltraWinGrid
                 _rebinding = False
             End Try
             HookCurrency()
+            ShowRows()
 
             If schema.Count > 0 AndAlso schema(0).Properties.Count > 0 Then RaiseEvent InitializeLayout(Me, New InitializeLayoutEventArgs(_layout))
         End Sub
@@ -454,10 +457,12 @@ Namespace Infragistics.Win.UltraWinGrid
             Finally
                 _rebinding = wasRebinding
             End Try
+            ShowRows()
         End Sub
 
         ''' <summary>
-        ''' Band 0's Override, else the layout's, decides editing, deleting and adding rows.
+        ''' Band 0's Override, else the layout's, decides editing, deleting and adding rows; a grid
+        ''' whose cells can't be updated has no row for adding either.
         ''' </summary>
         Friend Sub ApplyEditRights()
             Dim layoutOverride As UltraGridOverride = _layout.Override
@@ -471,7 +476,7 @@ Namespace Infragistics.Win.UltraWinGrid
 
             MyBase.ReadOnly = (update = DefaultableBoolean.False)
             AllowUserToDeleteRows = (delete <> DefaultableBoolean.False)
-            AllowUserToAddRows = (addNew = AllowAddNew.Yes)
+            AllowUserToAddRows = (addNew = AllowAddNew.Yes AndAlso Not MyBase.ReadOnly)
         End Sub
 
         Private Shared Function Resolve(ByVal first As UltraGridOverride, ByVal second As UltraGridOverride, ByVal getter As Func(Of UltraGridOverride, DefaultableBoolean)) As DefaultableBoolean
@@ -491,9 +496,15 @@ Namespace Infragistics.Win.UltraWinGrid
                 End If
             End If
             If cm IsNot _currency Then
-                If _currency IsNot Nothing Then RemoveHandler _currency.CurrentChanged, AddressOf Currency_CurrentChanged
+                If _currency IsNot Nothing Then
+                    RemoveHandler _currency.CurrentChanged, AddressOf Currency_CurrentChanged
+                    RemoveHandler _currency.ListChanged, AddressOf Currency_ListChanged
+                End If
                 _currency = cm
-                If _currency IsNot Nothing Then AddHandler _currency.CurrentChanged, AddressOf Currency_CurrentChanged
+                If _currency IsNot Nothing Then
+                    AddHandler _currency.CurrentChanged, AddressOf Currency_CurrentChanged
+                    AddHandler _currency.ListChanged, AddressOf Currency_ListChanged
+                End If
             End If
             _activeRow = ActiveItem(_currency)
         End Sub
@@ -512,6 +523,87 @@ Namespace Infragistics.Win.UltraWinGrid
             If row Is _activeRow Then Return
             _activeRow = row
             If row IsNot Nothing Then RaiseEvent AfterRowActivate(Me, EventArgs.Empty)
+        End Sub
+
+        ''' <summary>
+        ''' Rows added to the bound list, or a new list, meet the filters; any change moves the sums.
+        ''' </summary>
+        Private Sub Currency_ListChanged(ByVal sender As Object, ByVal e As ListChangedEventArgs)
+            If _rebinding Then Return
+            If e.ListChangedType = ListChangedType.Reset OrElse e.ListChangedType = ListChangedType.ItemAdded Then
+                ShowRows()
+            Else
+                UpdateFooter()
+            End If
+        End Sub
+
+        ''' <summary>
+        ''' Shows the bound rows that meet band 0's column filters and hides the others. The row
+        ''' at the list's position can't be hidden: the position moves to the first shown row, and
+        ''' where there is none, that row stays.
+        ''' </summary>
+        Friend Sub ShowRows()
+            Dim filters As ColumnFiltersCollection = _layout.Bands(0).ColumnFilters
+            Dim shown As New List(Of Boolean)
+            Dim first As Integer = -1
+            For Each row As DataGridViewRow In Rows
+                Dim bound As Boolean = Not row.IsNewRow AndAlso row.DataBoundItem IsNot Nothing
+                shown.Add(Not bound OrElse filters.Accepts(row.DataBoundItem))
+                If bound AndAlso first < 0 AndAlso shown(row.Index) Then first = row.Index
+            Next
+            Dim position As Integer = If(_currency Is Nothing, -1, _currency.Position)
+            If position >= 0 AndAlso position < shown.Count AndAlso Not shown(position) Then
+                If first >= 0 Then _currency.Position = first Else shown(position) = True
+            End If
+            For i As Integer = 0 To shown.Count - 1
+                If Rows(i).Visible <> shown(i) Then Rows(i).Visible = shown(i)
+            Next
+            UpdateFooter()
+        End Sub
+
+        ''' <summary>
+        ''' Band 0's summaries, in a line that the grid gives up at its bottom edge: the
+        ''' SummaryFooterCaption, then each summary's column caption and sum over the shown rows in
+        ''' its DisplayFormat.
+        ''' </summary>
+        Friend Sub UpdateFooter()
+            Dim band As UltraGridBand = _layout.Bands(0)
+            If _footer Is Nothing Then
+                If band.Summaries.Count = 0 OrElse Parent Is Nothing Then Return
+                _footer = New Label With {.AutoSize = False, .Height = FontHeight + 6, .TextAlign = ContentAlignment.MiddleLeft}
+                If Dock = DockStyle.None Then
+                    _footer.SetBounds(Left, Bottom - _footer.Height, Width, _footer.Height)
+                    _footer.Anchor = If((Anchor And AnchorStyles.Bottom) <> 0, AnchorStyles.Bottom, AnchorStyles.Top) Or (Anchor And (AnchorStyles.Left Or AnchorStyles.Right))
+                    Height -= _footer.Height
+                Else
+                    _footer.Dock = DockStyle.Bottom
+                End If
+                Parent.Controls.Add(_footer)
+                ' docked just before the grid, so it takes the strip below it
+                Parent.Controls.SetChildIndex(_footer, Parent.Controls.GetChildIndex(Me) + 1)
+            End If
+            Dim text As New List(Of String) From {band.SummaryFooterCaption}
+            For Each summary As SummarySettings In band.Summaries
+                text.Add(summary.SourceColumn.ShownCaption.Replace(vbCrLf, " ") & " " & String.Format(If(String.IsNullOrEmpty(summary.DisplayFormat), "{0}", summary.DisplayFormat), ShownSum(summary.SourceColumn)))
+            Next
+            _footer.Text = String.Join("   ", text)
+            _footer.Visible = Visible AndAlso band.Summaries.Count > 0
+        End Sub
+
+        Private Function ShownSum(ByVal column As UltraGridColumn) As Decimal
+            Dim total As Decimal = 0
+            If column.Descriptor Is Nothing Then Return total
+            For Each row As DataGridViewRow In Rows
+                If row.IsNewRow OrElse Not row.Visible OrElse row.DataBoundItem Is Nothing Then Continue For
+                Dim value As Object = column.Descriptor.GetValue(row.DataBoundItem)
+                If value IsNot Nothing AndAlso value IsNot DBNull.Value Then total += Convert.ToDecimal(value)
+            Next
+            Return total
+        End Function
+
+        Protected Overrides Sub OnVisibleChanged(ByVal e As EventArgs)
+            MyBase.OnVisibleChanged(e)
+            If _footer IsNot Nothing Then UpdateFooter()
         End Sub
 
         ''' <summary>
@@ -868,8 +960,8 @@ Namespace Infragistics.Win.UltraWinGrid
             End Get
         End Property
 
-        Public ReadOnly Property Summaries As New SummarySettingsCollection()
-        Public ReadOnly Property ColumnFilters As New ColumnFiltersCollection()
+        Public ReadOnly Property Summaries As New SummarySettingsCollection(Me)
+        Public ReadOnly Property ColumnFilters As New ColumnFiltersCollection(Me)
         Public Property SummaryFooterCaption As String
         Public Property ColHeaderLines As Integer
 
@@ -1141,25 +1233,46 @@ Namespace Infragistics.Win.UltraWinGrid
         Friend ReadOnly Property SummaryType As SummaryType
         Friend ReadOnly Property SourceColumn As UltraGridColumn
         Public ReadOnly Property Appearance As New Appearance()
+
+        Private _displayFormat As String
+
         Public Property DisplayFormat As String
+            Get
+                Return _displayFormat
+            End Get
+            Set(ByVal value As String)
+                _displayFormat = value
+                Dim grid As UltraGrid = SourceColumn.ShownBy
+                If grid IsNot Nothing Then grid.UpdateFooter()
+            End Set
+        End Property
     End Class
 
     Public Class SummarySettingsCollection
         Implements IEnumerable
 
+        Private ReadOnly _band As UltraGridBand
         Private ReadOnly _items As New List(Of SummarySettings)
 
-        Friend Sub New()
+        Friend Sub New(ByVal band As UltraGridBand)
+            _band = band
         End Sub
 
         Public Function Add(ByVal key As String, ByVal summaryType As SummaryType, ByVal sourceColumn As UltraGridColumn) As SummarySettings
             Dim summary As New SummarySettings(key, summaryType, sourceColumn)
             _items.Add(summary)
+            Changed()
             Return summary
         End Function
 
         Public Sub Clear()
             _items.Clear()
+            Changed()
+        End Sub
+
+        Private Sub Changed()
+            Dim grid As UltraGrid = _band.ShownBy
+            If grid IsNot Nothing Then grid.UpdateFooter()
         End Sub
 
         Public ReadOnly Property Count As Integer
@@ -1180,39 +1293,70 @@ Namespace Infragistics.Win.UltraWinGrid
     End Class
 
     Public Class ColumnFiltersCollection
+        Private ReadOnly _band As UltraGridBand
         Private ReadOnly _items As New Dictionary(Of String, ColumnFilter)(StringComparer.OrdinalIgnoreCase)
 
-        Friend Sub New()
+        Friend Sub New(ByVal band As UltraGridBand)
+            _band = band
         End Sub
 
         Default Public ReadOnly Property Item(ByVal key As String) As ColumnFilter
             Get
                 Dim filter As ColumnFilter = Nothing
                 If Not _items.TryGetValue(key, filter) Then
-                    filter = New ColumnFilter()
+                    filter = New ColumnFilter(_band)
                     _items(key) = filter
                 End If
                 Return filter
             End Get
         End Property
+
+        ''' <summary>
+        ''' A bound item is shown when its value in each filtered column meets all that column's
+        ''' conditions.
+        ''' </summary>
+        Friend Function Accepts(ByVal item As Object) As Boolean
+            For Each filter As KeyValuePair(Of String, ColumnFilter) In _items
+                If Not _band.Columns.Contains(filter.Key) Then Continue For
+                Dim descriptor As PropertyDescriptor = _band.Columns(filter.Key).Descriptor
+                If descriptor IsNot Nothing AndAlso Not filter.Value.FilterConditions.Accepts(descriptor.GetValue(item)) Then Return False
+            Next
+            Return True
+        End Function
     End Class
 
-    ''' <summary>
-    ''' Filter conditions are kept; the stand-in grid does not filter its rows by them.
-    ''' </summary>
     Public Class ColumnFilter
-        Public ReadOnly Property FilterConditions As New FilterConditionsCollection()
+        Friend Sub New(ByVal band As UltraGridBand)
+            FilterConditions = New FilterConditionsCollection(band)
+        End Sub
+
+        Public ReadOnly Property FilterConditions As FilterConditionsCollection
     End Class
 
     Public Class FilterConditionsCollection
+        Private ReadOnly _band As UltraGridBand
         Private ReadOnly _items As New List(Of KeyValuePair(Of FilterComparisionOperator, Object))
 
-        Friend Sub New()
+        Friend Sub New(ByVal band As UltraGridBand)
+            _band = band
         End Sub
 
         Public Sub Add(ByVal comparisionOperator As FilterComparisionOperator, ByVal compareValue As Object)
             _items.Add(New KeyValuePair(Of FilterComparisionOperator, Object)(comparisionOperator, compareValue))
+            Dim grid As UltraGrid = _band.ShownBy
+            If grid IsNot Nothing Then grid.ShowRows()
         End Sub
+
+        ''' <summary>
+        ''' Match: the value's text holds a match of the regular expression, case aside.
+        ''' </summary>
+        Friend Function Accepts(ByVal value As Object) As Boolean
+            For Each condition As KeyValuePair(Of FilterComparisionOperator, Object) In _items
+                If condition.Key = FilterComparisionOperator.Match AndAlso
+                   Not Text.RegularExpressions.Regex.IsMatch(Convert.ToString(value), Convert.ToString(condition.Value), Text.RegularExpressions.RegexOptions.IgnoreCase) Then Return False
+            Next
+            Return True
+        End Function
     End Class
 
 End Namespace
