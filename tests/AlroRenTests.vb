@@ -199,21 +199,15 @@ Public Class LanveMexVelveLorTests
                     Period("LanveMex", New dsLanveMex.KOMITENTIGODINEDataTable, db, #10/1/2023#, #9/30/2024#)
                     Crm(db, {}, "IRA|1|R1-1|2023-11-02|100", "IRA|1|R1-2|2023-11-03|105", "IRA|7|R7-1|2024-01-10|101")
                     Dim form = LanveMex(db, ConvertAndImportTargetType.KnjigaIra, #10/1/2023#, #9/30/2024#)
-                    Assert.Equal({"R1-1", "R1-2", "R7-1"}, GridShows(form.UltraGrid1, "BROJ"))
+                    Assert.Equal({"R1-1", "R1-2", "R7-1"}, SmallFormsTests.GridShows(form.UltraGrid1, "BROJ"))
                     ' the user adds partner 105 in Domino and runs the import again
                     Crm(db, {"105"})
                     Gui.Answer()
                     Gui.Press(form, "Pokreni preuzimanje")
                     Assert.Equal({NotFound}, Gui.Messages)
-                    Assert.Equal({"R1-1", "R7-1"}, GridShows(form.UltraGrid1, "BROJ"))
+                    Assert.Equal({"R1-1", "R7-1"}, SmallFormsTests.GridShows(form.UltraGrid1, "BROJ"))
                 End Sub)
     End Sub
-
-    ''' <summary>The rows the grid shows, the named columns joined with "|".</summary>
-    Private Shared Function GridShows(grid As Infragistics.Win.UltraWinGrid.UltraGrid, ParamArray columns() As String) As String()
-        Return grid.Rows.Cast(Of DataGridViewRow)().Where(Function(r) r.Visible AndAlso Not r.IsNewRow).
-            Select(Function(r) String.Join("|", columns.Select(Function(c) Convert.ToString(CType(r.DataBoundItem, DataRowView)(c))))).ToArray()
-    End Function
 
     <Fact>
     Public Sub LanveMex_KnjigaUra_lists_the_received_invoices_whose_partner_is_not_found()

@@ -30,8 +30,14 @@ Public Class SmallFormsTests
     End Function
 
     ''' <summary>The summary line the grid shows below itself.</summary>
-    Friend Shared Function Footer(grid As Infragistics.Win.UltraWinGrid.UltraGrid) As String
+    Private Shared Function Footer(grid As Infragistics.Win.UltraWinGrid.UltraGrid) As String
         Return grid.Parent.Controls.OfType(Of Label)().Single(Function(l) l.Visible AndAlso l.Bounds.Top = grid.Bounds.Bottom).Text
+    End Function
+
+    ''' <summary>The rows the grid shows, the named columns joined with "|".</summary>
+    Friend Shared Function GridShows(grid As Infragistics.Win.UltraWinGrid.UltraGrid, ParamArray columns() As String) As String()
+        Return grid.Rows.Cast(Of DataGridViewRow)().Where(Function(r) r.Visible AndAlso Not r.IsNewRow).
+            Select(Function(r) String.Join("|", columns.Select(Function(c) Convert.ToString(CType(r.DataBoundItem, DataRowView)(c))))).ToArray()
     End Function
 
     ''' <summary>Norvotix started as Main starts it; Shown asks for Schkr.dat and converts it.</summary>
@@ -66,8 +72,7 @@ Public Class SmallFormsTests
                     Assert.Equal("Trgovina Lipa d.o.o.", form.gridZaglavlja.Rows(0).Cells("PARTNER").FormattedValue)
                     Assert.StartsWith("Postoji jedan ili više partnera koji nisu pripasani!", Gui.Messages.Single())
                     ' after the warning the grid shows only the rows with an unknown partner, totalled below it
-                    Assert.Equal({"Račun 1004", "Račun 1008"}, form.gridZaglavlja.Rows.Cast(Of DataGridViewRow)().Where(Function(r) r.Visible).
-                                     Select(Function(r) CStr(CType(r.DataBoundItem, DataRowView)("OPIS"))))
+                    Assert.Equal({"Račun 1004", "Račun 1008"}, GridShows(form.gridZaglavlja, "OPIS"))
                     Assert.Equal("UKUPNO:   Osnovica -20,00   PDV -4,40   Ukupno -24,40", Footer(form.gridZaglavlja))
                     Assert.StartsWith("Partner;Partner_naziv;", File.ReadAllText(Path.Combine(dir, "Norvotix", "Sijecanj", "Kunden.dat")))
                 End Sub)
