@@ -388,10 +388,12 @@ Public Class GalbeLixOstali
             Dim OrdrTable As DataTable = dsImported.Tables("ORDR")
             Dim OrdTable As DataTable = dsImported.Tables("ORD")
 
-            ' The data source is cleared first so the binding picks up the ORDR table just
-            ' recreated in dsImported.
-            bsOrdr.DataSource = Nothing
-            bsOrdr.DataMember = ""
+            ' Each data source is cleared first so the bindings pick up the tables just
+            ' recreated in dsImported, dsSifrarnici and dsPrometi.
+            For Each Bs As BindingSource In {bsOrdr, bsTipovi, bsPartneri, bsArtikli, bsPorezi, bsPlacanja, bsLager, bsSkladista}
+                Bs.DataSource = Nothing
+                Bs.DataMember = ""
+            Next
             bsOrdr.DataSource = dsImported
             bsOrdr.DataMember = "ORDR"
             bsTipovi.DataSource = dsSifrarnici

@@ -84,6 +84,34 @@ Public Class GalbeLixOstaliTests
     End Sub
 
     <Fact>
+    Public Sub Second_import_in_the_same_window_takes_stock_and_partners_from_the_reloaded_tables()
+        Gui.Run(Sub()
+                    GalbeLixData.Database()
+                    Dim dir = Erp.HandOver("GalbeLix")
+                    ' a second order of D500 (not in PARTNERI), for 9 of the 10 A100 in LAGER
+                    File.WriteAllText(Path.Combine(dir, "5Y3002.TXT"), File.ReadAllText(Path.Combine(dir, "5Y3001.TXT")).Replace("SI3001", "SI3002"))
+                    File.WriteAllText(Path.Combine(dir, "5YR3002.TXT"), "SI3002;A100;9;100,00;;;;Shake vanilija;" & vbCrLf)
+                    Dim form = Screen(dir, MarketInfoEnum.Slovenija, ConvertAndImportTargetType.Kasa)
+                    Gui.Answer(New Object() {Nothing})
+                    Gui.Open(form)
+                    form.chkForceTxt.Checked = True
+                    For Each lines In {"5YR3001.TXT", "5YR3002.TXT"}
+                        Gui.Answer(Path.Combine(dir, lines))
+                        Gui.Press(form, "Izbor")
+                    Next
+                    Gui.Press(form, "Domino")
+
+                    Dim prometi As New DataSet(), sifrarnici As New DataSet()
+                    prometi.ReadXml(Path.Combine(dir, "dsPrometi.xml"))
+                    sifrarnici.ReadXml(Path.Combine(dir, "dsSifrarnici.xml"))
+                    Assert.Equal({1}, prometi.Tables("KASA_ZAG").Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("VRSTA_RACUNA"))))
+                    Assert.Equal(9D, CDec(prometi.Tables("KASA_STA").Rows.Cast(Of DataRow)().Single()("KOLICINA")))
+                    Assert.Equal(1D, CDec(prometi.Tables("LAGER").Select("ARTIKL_SIFRA='A100'")(0)("KOLICINA")))
+                    Assert.Single(sifrarnici.Tables("PARTNERI").Select("SIFRA='D500'"))
+                End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Sms_buttons_send_each_market_its_text_currency_and_account()
         Gui.Run(Sub()
                     GalbeLixData.Database()
