@@ -116,7 +116,7 @@ Public Class CoreTests
                     Gui.Answer()
                     Assert.Equal(0D, BugResolver.GetDecimalValue(DBNull.Value))
                     Assert.Equal(8.3D, BugResolver.GetDecimalValue(New Date(1899, 12, 30, 8, 30, 0)))
-                    Assert.Equal(8.5D, BugResolver.GetDecimalValue("30.12.1899 08:05:00"))
+                    Assert.Equal(8.05D, BugResolver.GetDecimalValue("30.12.1899 08:05:00"))
                     Assert.Equal(0D, BugResolver.GetDecimalValue(" , "))
                     Assert.Equal(12.75D, BugResolver.GetDecimalValue("12,75"))
                     Assert.Equal(3D, BugResolver.GetDecimalValue(3.0))
