@@ -3,8 +3,8 @@ Public Module Dates
     Dim strDate As String = intDate.ToString
     Dim dtDate As Date
 
-    ' Expects yyyyMMdd digits, rebuilt as dd.MM.yyyy for Date.Parse.
-    Return Date.Parse(strDate.Substring(6, 2) & "." & strDate.Substring(4, 2) & "." & strDate.Substring(0, 4))
+    ' Expects yyyyMMdd digits, rebuilt as dd.MM.yyyy for Date.ParseExact.
+    Return Date.ParseExact(strDate.Substring(6, 2) & "." & strDate.Substring(4, 2) & "." & strDate.Substring(0, 4), "dd.MM.yyyy", System.Globalization.CultureInfo.InvariantCulture)
 
   End Function
 End Module
