@@ -189,15 +189,15 @@ Partial Public Class GalbeLixZagreb
                     Dim AllowedDiscountRate As Decimal = AllowedDiscountRateForNormalProducts
 
                     Dim DiscountRate As Decimal = DiscountToDecimal(drOrdStav.Item("D13"))
-                    If NullFunc.ToDecimal(drOrdStav.Item("D10")) <> NullFunc.ToDecimal(drOrdStav.Item("D12")) Then ' stavke eksplicitno označene kao Special pregledavamo kao i sve ostale
+                    If NullFunc.ToDecimal(drOrdStav.Item("D10")) <> NullFunc.ToDecimal(drOrdStav.Item("D12")) AndAlso NullFunc.ToDecimal(drOrdStav.Item("D10")) <> 0 Then ' stavke eksplicitno označene kao Special pregledavamo kao i sve ostale
                         'Pošto imam discount stotinicu, i stvrnu Earn base vrijednost, izračunam naknadno discout
                         DiscountRate = Math.Round((DiscountToDecimal(drOrdStav.Item("D11")) / DiscountToDecimal(drOrdStav.Item("D10"))) * 100, 5, MidpointRounding.AwayFromZero)
                         ' Writing the rate back to D13 means the item loop below reads the
                         ' recalculated rate into RABAT_A or POPUST_POSTO.
                         drOrdStav.Item("D13") = DiscountRate 'zapisati ovo u podatke, tako da automatski prođe i u novu bazu kao što se inače zapisuje kod računa
                         drOrdStav.EndEdit()
-                        ' Lines with differing D10 and D12 are checked against the special limit;
-                        ' all others keep the normal limit.
+                        ' Lines with a nonzero D10 that differs from D12 are checked against the
+                        ' special limit; all others keep the normal limit.
                         AllowedDiscountRate = AllowedDiscountRateForSpecialProducts 'Sad sa limitom koji vrijedi za "specijale"
                         If VrstaBaze <> "VPIZLAZI" Then
                             drDominoZag("SERIJSKI_BROJ") = "13"

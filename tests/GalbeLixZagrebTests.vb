@@ -195,6 +195,8 @@ Public Class GalbeLixZagrebTests
                     Dim form = Screen(dir, ConvertAndImportTargetType.Kasa)
                     Gui.Open(form)
                     Assert.Equal(91.25D, Paste(form, "D300", "DISCOUNT %: 8.75", "TOTAL RETAIL: 80.00", "DISCOUNT AMOUNT: 7.00"))
+                    ' K2002 also holds a free line: a zero D10 with a retail D12; it gets no item row.
+                    File.AppendAllText(Path.Combine(dir, "HRSREGRPO_ORDR0001.TXT"), "K2002;A300;1;0,00;;1;L;Poklon;0;0,00;0,00;12,00;0%;" & vbLf)
                     Gui.Answer(Path.Combine(dir, "HRSREGRPO_ORDR0001.TXT"))
                     OpenImportTab(form)
                     Assert.Empty(Gui.Messages)
