@@ -272,9 +272,13 @@ Partial Public Class GalbeLixZagreb : Inherits BaseImporterForm
         ' Only the rate with no end date counts as current. At least one such row must exist for
         ' Vrsta, or List(0) throws.
         bsPorezi.Filter = "VRSTA='" + Vrsta + "' AND DATUMDO IS NULL"
-        Dim resStopaPdv As Decimal = CType(bsPorezi.List(0), DataRowView).Row("STOPA")
-        ' Resetting the filter matters because other lookups on bsPorezi expect the full table.
-        bsPorezi.Filter = ""
+        Dim resStopaPdv As Decimal
+        Try
+            resStopaPdv = CType(bsPorezi.List(0), DataRowView).Row("STOPA")
+        Finally
+            ' Resetting the filter matters because other lookups on bsPorezi expect the full table.
+            bsPorezi.Filter = ""
+        End Try
         Return resStopaPdv
     End Function
     Private Function PostojiLiSkladiste(ByVal Sifra As String) As Boolean
