@@ -62,7 +62,7 @@ Partial Public Class GalbeLixZagreb
             icCity.Value = red("MJESTO")
             ' Codes "1", "2" and "3" select options 0, 1 and 2. Index 0 is the natural person
             ' handled as a worker below.
-            icDistributorType.CheckedIndex = IIf("1,2,3".IndexOf(red("EKSTERNA_SIFRA").ToString) = -1, 1, Int32.Parse(red("EKSTERNA_SIFRA"))) - 1
+            icDistributorType.CheckedIndex = If(Array.IndexOf(New String() {"1", "2", "3"}, red("EKSTERNA_SIFRA").ToString) = -1, 1, Int32.Parse(red("EKSTERNA_SIFRA").ToString)) - 1
             ' For option 1 the person's name is in NAZIV2 and the trade name in NAZIV. The name
             ' splits at the first space, so "A B C" gives first name "A" and last name "B C".
             If icDistributorType.CheckedIndex = 1 Then
