@@ -182,9 +182,9 @@ Partial Public Class GalbeLixZagreb
                 icAddress.Value = r.Item("ADRESA")
                 icCity.Value = r.Item("MJESTO")
 
-                ' EKSTERNA_SIFRA 1, 2 or 3 selects option 0, 1 or 2, so "3" gives index 2. A value
-                ' not found in "1,2,3" selects option 0.
-                icDistributorType.CheckedIndex = IIf("1,2,3".IndexOf(r.Item("EKSTERNA_SIFRA").ToString) = -1, 1, Integer.Parse(r.Item("EKSTERNA_SIFRA"))) - 1
+                ' EKSTERNA_SIFRA 1, 2 or 3 selects option 0, 1 or 2, so "3" gives index 2. Any other
+                ' value, an empty one included, selects option 0.
+                icDistributorType.CheckedIndex = If(Array.IndexOf(New String() {"1", "2", "3"}, r.Item("EKSTERNA_SIFRA").ToString) = -1, 1, Integer.Parse(r.Item("EKSTERNA_SIFRA").ToString)) - 1
 
                 ' For option 1, NAZIV2 holds the person's name and NAZIV the business name.
                 ' Otherwise NAZIV holds the person's name and the business name is blanked.
