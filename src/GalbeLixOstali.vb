@@ -1940,7 +1940,7 @@ Public Class GalbeLixOstali
                     Dim Mbx As MsgBoxResult = MsgBox("Ispravili ste broj mobitela." & vbCrLf & "Želite li ga zapisati na tom distributeru?", MsgBoxStyle.YesNo, "Upit")
                     If Mbx = MsgBoxResult.Yes Then
                         Try
-                            TaHelper1.UpisiBrojMobitelaKupca("+" & frmSMS.txtMobileNumber.Text, Partner.Trim)
+                            TaHelper1.UpisiBrojMobitelaKupca("+" & frmSMS.txtMobileNumber.Text.Trim.Replace("+", ""), Partner.Trim)
                         Catch ex As Exception
                             MsgBox(ex.Message() & vbCrLf & ex.StackTrace.ToString(), MsgBoxStyle.Critical, "Greška")
                             Exit Sub

@@ -59,7 +59,7 @@ Partial Public Class GalbeLixZagreb
 					If MobileNumber.Replace("+", "") <> frmSendMessage.txtMobileNumber.Text.Trim.Replace("+", "") Then
 						If MsgBox("Ispravili ste broj mobitela." & vbNewLine & "Želite li ga zapisati na tom distributeru?", vbYesNo, "Upit") = MsgBoxResult.Yes Then
 							Try
-								TaHelper1.UpisiBrojMobitelaKupca("+" & frmSendMessage.txtMobileNumber.Text, icPartner.Text.Trim)
+								TaHelper1.UpisiBrojMobitelaKupca("+" & frmSendMessage.txtMobileNumber.Text.Trim.Replace("+", ""), icPartner.Text.Trim)
 							Catch ex As Exception
 								MsgBox(ex.Message & vbNewLine & ex.StackTrace.ToString, MsgBoxStyle.Critical, "Greška")
 							End Try
