@@ -48,13 +48,14 @@ Public Class Galsalio
         End If
 
         Dim tempLanveMex_Place As dsFreeTables.LanveMex_PlaceDataTable = DsFreeTables.LanveMex_Place
+        DsFreeTables.LanveMex_Place.Clear()
         Dim tempLanveMex_PlaceRow As dsFreeTables.LanveMex_PlaceRow = Nothing
 
         Dim CheckColumns As New Dictionary(Of String, String)()
         For Each rowdata As WorksheetRow In xlsWorksheet.Rows
             If rowdata.Index > 0 Then
                 ' Row 1 is the header row. Later rows with an empty column A are skipped.
-                If rowdata.Cells(0).Value IsNot Nothing AndAlso rowdata.Cells(0).Value <> "" Then
+                If rowdata.Cells(0).Value IsNot Nothing AndAlso rowdata.Cells(0).Value.ToString <> "" Then
                     For Each column As WorksheetColumn In xlsWorksheet.Columns
 
 
@@ -70,6 +71,7 @@ Public Class Galsalio
                                 ' A value under an empty header stops the import. The column
                                 ' number shown counts from 1.
                                 MsgBox("Nedostaje opis kolone br. " & (column.Index + 1).ToString & ".", vbCritical, "Greška")
+                                DsFreeTables.LanveMex_Place.Clear()
                                 Exit Sub
 
                             ElseIf xlsWorksheet.Rows(0).Cells(column.Index).Value.ToString.Trim = "*" Then
@@ -131,6 +133,7 @@ Public Class Galsalio
                                     ' its left, or the import stops.
                                     If rowdata.Cells(column.Index - 1).Value Is Nothing OrElse rowdata.Cells(column.Index - 1).Value = 0 Then
                                         MsgBox("Niste definirali sate bolovanja za radnika " & rowdata.Cells(2).Value.ToString & "!", , "Upozorenje")
+                                        DsFreeTables.LanveMex_Place.Clear()
                                         Exit Sub
                                     End If
                                     tempLanveMex_PlaceRow.SATI = rowdata.Cells(column.Index - 1).Value
@@ -370,6 +373,7 @@ Public Class Galsalio
             Next
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "Greška")
+            Exit Sub
         End Try
 
         ' Every validation failure above leaves with Exit Sub before this point, so a rejected

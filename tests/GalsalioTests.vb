@@ -132,6 +132,22 @@ Public Class GalsalioTests
     End Sub
 
     <Fact>
+    Public Sub Izbor_of_another_sheet_shows_only_its_rows_and_takes_numeric_cost_centres()
+        Gui.Run(Sub()
+                    Dim dir = Erp.HandOver()
+                    Dim form = Galsalio(dir)
+                    Gui.Answer(PaySheet(Path.Combine(dir, "place.xlsx")))
+                    Gui.Press(form, "Izbor datoteke")
+                    Gui.Answer(Sheet(Path.Combine(dir, "druga.xls"),
+                                     {"MT", "Šifra", "Prezime", "Ime", "OIB", "Satnica", "Sati", "Od", "Do", "100"},
+                                     {3, "103", "Babić", "Iva", "12345678903", 10, 8, 45292, 45322, 8}))
+                    Gui.Press(form, "Izbor datoteke")
+                    Assert.Empty(Gui.Messages)
+                    Assert.Equal({"3|103|Babić Iva|100|8"}, Lines(GridRows(form), "MT", "RADNIK_SIFRA", "RADNIK_PREZIME_IME", "NAKNADE_PLACE_SIFRA", "SATI"))
+                End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Izbor_refuses_a_sheet_without_MT_in_A1()
         Gui.Run(Sub()
                     Dim dir = Erp.HandOver()
