@@ -22,6 +22,7 @@ Class MainProcMgr
         If FindInterfaceType() = InterfaceTypeEnum.Unknown Then
             MsgBox("Vrsta interface-a nije ispravno upisana (/SubType=RACUNI:VRSTA)!", vbOKOnly, "Upozorenje")
             Application.Exit()
+            Return
         End If
 
 
@@ -322,14 +323,14 @@ Class MainProcMgr
     End Function
 
     ''' <summary>
-    ''' The first matching argument wins. The check ignores case, while the prefix removal below
-    ''' matches "/SQLHOST=" exactly as written.
+    ''' The first matching argument wins. The check ignores case, and so does the prefix removal
+    ''' below.
     ''' </summary>
     Public Shared Function FindSQLHost() As String
         Dim arg As String = ""
         For Each cmdarg As String In My.Application.CommandLineArgs
             If cmdarg.ToUpper.IndexOf("/SQLHOST=") >= 0 Then
-                arg = cmdarg.Replace("/SQLHOST=", "")
+                arg = cmdarg.Remove(cmdarg.ToUpper.IndexOf("/SQLHOST="), "/SQLHOST=".Length)
                 Return arg
             End If
         Next
@@ -340,7 +341,7 @@ Class MainProcMgr
         Dim arg As String = ""
         For Each cmdarg As String In My.Application.CommandLineArgs
             If cmdarg.ToUpper.IndexOf("/SQLDB=") >= 0 Then
-                arg = cmdarg.Replace("/SQLDB=", "")
+                arg = cmdarg.Remove(cmdarg.ToUpper.IndexOf("/SQLDB="), "/SQLDB=".Length)
                 Return arg
             End If
         Next
@@ -351,7 +352,7 @@ Class MainProcMgr
         Dim arg As String = ""
         For Each cmdarg As String In My.Application.CommandLineArgs
             If cmdarg.ToUpper.IndexOf("/SQLUSER=") >= 0 Then
-                arg = cmdarg.Replace("/SQLUSER=", "")
+                arg = cmdarg.Remove(cmdarg.ToUpper.IndexOf("/SQLUSER="), "/SQLUSER=".Length)
                 Return arg
             End If
         Next
@@ -362,7 +363,7 @@ Class MainProcMgr
         Dim arg As String = ""
         For Each cmdarg As String In My.Application.CommandLineArgs
             If cmdarg.ToUpper.IndexOf("/SQLPASSWORD=") >= 0 Then
-                arg = cmdarg.Replace("/SQLPASSWORD=", "")
+                arg = cmdarg.Remove(cmdarg.ToUpper.IndexOf("/SQLPASSWORD="), "/SQLPASSWORD=".Length)
                 Return arg
             End If
         Next
@@ -420,7 +421,7 @@ Class MainProcMgr
         Dim arg As String = ""
         For Each cmdarg As String In My.Application.CommandLineArgs
             If cmdarg.ToUpper.IndexOf("/EXTERNALDATALOCATION=") >= 0 Then
-                arg = cmdarg.Replace("/ExternalDataLocation=", "")
+                arg = cmdarg.Remove(cmdarg.ToUpper.IndexOf("/EXTERNALDATALOCATION="), "/EXTERNALDATALOCATION=".Length)
                 Return arg
             End If
         Next
@@ -437,9 +438,9 @@ Class MainProcMgr
         For Each cmdarg As String In My.Application.CommandLineArgs
             If cmdarg.ToUpper.IndexOf("/PATH") >= 0 Then
                 sArg = cmdarg.Trim.Substring(6).Replace("""", "")
-                ' The returned path always ends in a backslash, so callers can append file names
-                ' directly.
-                If sArg.Substring(sArg.Length - 1) <> "\" Then
+                ' A non-empty returned path always ends in a backslash, so callers can append file
+                ' names directly.
+                If sArg.Length > 0 AndAlso sArg.Substring(sArg.Length - 1) <> "\" Then
                     sArg += "\"
                 End If
                 arg = sArg

@@ -35,6 +35,10 @@ Public Class MainProcMgrTests
         Assert.True(MainProcMgr.FindWaitForExit())
         Assert.Equal("0", MainProcMgr.FindStaRow())
         Assert.Equal("", MainProcMgr.FindType())
+
+        StartedWith("/SubType=GalbelixZG", "/PATH=", "/SqlHost=erp-sql", "/SqlDb=Zagreb01", "/SqlUser=domino", "/SqlPassword=Tajna", "/EXTERNALDATALOCATION=/tmp/ext")
+        Assert.Equal("", MainProcMgr.FindDataPath())
+        Assert.Equal("erp-sql|Zagreb01|domino|Tajna|/tmp/ext", String.Join("|", MainProcMgr.FindSQLHost(), MainProcMgr.FindSQLDB(), MainProcMgr.FindSQLUSER(), MainProcMgr.FindSQLPASSWORD(), MainProcMgr.FindExternalDataLocation()))
     End Sub
 
     <Fact>
