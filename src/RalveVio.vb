@@ -105,6 +105,7 @@ Public Class RalveVio
 
         Next
 
+        Return True
     End Function
 
     Private Sub txtPodaci_EditorButtonClick(sender As Object, e As Infragistics.Win.UltraWinEditors.EditorButtonEventArgs) Handles txtPodaci.EditorButtonClick
@@ -116,8 +117,10 @@ Public Class RalveVio
         ElseIf e.Button Is Me.txtPodaci.ButtonsRight.Item(1) Then
             ShowStatus("Priprema za povrat podataka...")
             ' WriteSchema keeps column types, so the next ReadXml restores them.
-            dsSifrarnici.WriteXml(System.IO.Path.Combine(DataPath, "dsSifrarnici.xml"), XmlWriteMode.WriteSchema)
-            dsPrometi.WriteXml(System.IO.Path.Combine(DataPath, "dsPrometi.xml"), XmlWriteMode.WriteSchema)
+            If Loaded Then
+                dsSifrarnici.WriteXml(System.IO.Path.Combine(DataPath, "dsSifrarnici.xml"), XmlWriteMode.WriteSchema)
+                dsPrometi.WriteXml(System.IO.Path.Combine(DataPath, "dsPrometi.xml"), XmlWriteMode.WriteSchema)
+            End If
             Application.Exit()
         End If
 
@@ -195,9 +198,10 @@ Public Class RalveVio
                 column = New DataColumn("PDV") : column.DataType = GetType(System.Decimal) : .Columns.Add(column)
             End With
 
-            ' Convert's result is not checked here. Only an exception makes RestoreTxt return
-            ' False.
-            Convert(dsImported.Tables("Zelina"), pickedFileStavke)
+            ' A failed conversion or an exception makes RestoreTxt return False.
+            If Not Convert(dsImported.Tables("Zelina"), pickedFileStavke) Then
+                Return False
+            End If
 
         Catch ex As Exception
             MsgBox(ex.Message & ex.StackTrace, MsgBoxStyle.Critical, "Greška")
@@ -235,6 +239,8 @@ Public Class RalveVio
             import_id = System.Guid.NewGuid.ToString
 
             Dim rowDodatnoCid As String = ""
+            Dim iraCountStart As Integer = tblIRA.Rows.Count
+            Dim ostaloCountStart As Integer = tblIraOstalo.Rows.Count
 
             brojRedova = tblDodatnoIznosi.Rows.Count
             For RedniBroj = 0 To brojRedova - 1
@@ -288,8 +294,9 @@ Public Class RalveVio
                             If bsPartneri.List.Count = 0 Then
 
                                 MsgBox("Partner sa šifrom " & CStr(RowDodatno.Item("SIFRA")) & " nije pronađen." & vbNewLine & "Prijenos je prekinut", MsgBoxStyle.OkOnly, "Greška")
-                                ' Rows added to IRA and IRA_OSTALO before this point are not
-                                ' removed.
+                                ' Rows added to IRA and IRA_OSTALO in this run are removed.
+                                TrimRows(tblIRA, iraCountStart)
+                                TrimRows(tblIraOstalo, ostaloCountStart)
                                 Return False
                             End If
 
@@ -347,6 +354,12 @@ Public Class RalveVio
         End Try
 
     End Function
+
+    Private Sub TrimRows(ByVal tbl As DataTable, ByVal keepCount As Integer)
+        For k As Integer = tbl.Rows.Count - 1 To keepCount Step -1
+            tbl.Rows.RemoveAt(k)
+        Next
+    End Sub
 
     Private Sub MakeGrid()
 

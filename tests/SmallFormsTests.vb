@@ -206,6 +206,36 @@ Public Class SmallFormsTests
     End Sub
 
     <Fact>
+    Public Sub RalveVio_Domino_after_a_failed_load_leaves_the_hand_over_files_as_they_were()
+        Gui.Run(Sub()
+                    ' A bad amount in the file's last record: none of its records is taken.
+                    Dim dir = Erp.HandOver()
+                    Dim txt = Path.Combine(dir, "RalveVio", "IRA_2401.txt")
+                    IO.File.WriteAllText(txt, IO.File.ReadAllText(txt).Replace("-     100,00", "-     1x0,00"))
+                    Dim file = Path.Combine(dir, "dsPrometi.xml")
+                    Dim before = Lines(Table(file, "IRA"), "OPIS")
+                    Dim form As New RalveVio With {.DataPath = dir & "\"}
+                    Gui.Answer(txt)
+                    Gui.Open(form)
+                    Assert.StartsWith("Dogodila se greška i nisu preuzete sve stavke.", Gui.Messages.Single())
+                    Gui.Press(form.txtPodaci, "Domino")
+                    Assert.Equal(before, Lines(Table(file, "IRA"), "OPIS"))
+
+                    ' dsPrometi.xml missing: nothing is loaded, and Domino writes nothing.
+                    dir = Erp.HandOver()
+                    IO.File.Delete(Path.Combine(dir, "dsPrometi.xml"))
+                    Dim sifrarnici = IO.File.ReadAllText(Path.Combine(dir, "dsSifrarnici.xml"))
+                    form = New RalveVio With {.DataPath = dir & "\"}
+                    Gui.Answer()
+                    Gui.Open(form)
+                    Assert.Equal({"Datoteka " & dir & "\dsPrometi.xml nije pronađena!"}, Gui.Messages)
+                    Gui.Press(form.txtPodaci, "Domino")
+                    Assert.Equal(sifrarnici, IO.File.ReadAllText(Path.Combine(dir, "dsSifrarnici.xml")))
+                    Assert.False(IO.File.Exists(Path.Combine(dir, "dsPrometi.xml")))
+                End Sub)
+    End Sub
+
+    <Fact>
     Public Sub RalveVio_record_layout()
         Gui.Run(Sub()
                     Dim head = Function(code As String, broj As String, datum As String, valuta As String, iznos As String) _
