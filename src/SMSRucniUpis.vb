@@ -34,9 +34,9 @@ Public Class SMSRucniUpis
     End Sub
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
 
-        ' Checks the name label, which icPartner_Validated fills; it stays empty only until a
-        ' lookup has run.
-        If Me.lblPartner_Naziv.Text.Trim().Equals("") Then
+        ' Checks the name label, which icPartner_Validated fills; it is empty until a lookup has
+        ' run and holds the error text after a failed one.
+        If Me.lblPartner_Naziv.Text.Trim().Equals("") OrElse Me.lblPartner_Naziv.Text.Equals("NEISPRAVNA ŠIFRA DISTRIBUTERA") Then
             MsgBox("Morate upisati partner-a", MsgBoxStyle.OkOnly, "Upozorenje")
             Exit Sub
         ElseIf Me.icNarudzba.Text.Trim().Equals("") Then
