@@ -45,18 +45,20 @@ Public Class SyneliaKasa
     Private Sub svc_DohvatiRacuneCompleted(ByVal sender As Object, ByVal e As SyneliaWDSLService.DohvatiRacuneCompletedEventArgs) Handles svc.DohvatiRacuneCompleted
         If e.Error IsNot Nothing Then
             MsgBox(e.Error.Message, MsgBoxStyle.OkOnly, "Greška")
+            btnGetUsingService.Text = "Dohvati sa Web-a"
             Return
         End If
         If e.Cancelled Then
             Return
         End If
+        btnGetUsingService.Text = "Dohvati sa Web-a"
         FillDatasets(e.Result)
     End Sub
 
     ''' <summary>
     ''' Rebuilds the grid's dataset from the downloaded receipts. CIDs here are local sequence
-    ''' numbers starting at 1 for each download. Processing stops at the first payment, item or
-    ''' tax code missing from the catalog, and rows added before that stay in the dataset.
+    ''' numbers starting at 1 for each download. Processing stops at the first payment, item,
+    ''' tax or warehouse code missing from the catalog, and rows added before that stay in the dataset.
     ''' </summary>
     Private Sub FillDatasets(ByRef obj As SyneliaWDSLService.Racun())
         Dim racunCounter, staCid As Integer
@@ -78,7 +80,7 @@ Public Class SyneliaKasa
         DsSynelia1.SYNELIA_KASA_STA.Rows.Clear()
         DsSynelia1.SYNELIA_KASA_STA.AcceptChanges()
         DsSynelia1.SYNELIA_KASA_STA.CIDColumn.ReadOnly = False
-        racunCounter = 1
+        racunCounter = 0
         ' For an empty download the tables are already cleared, so the grid ends up empty.
         If obj.Length = 0 Then
             Return
@@ -172,9 +174,13 @@ Public Class SyneliaKasa
                 staRow = CType(DsSynelia1.SYNELIA_KASA_STA.NewRow(), dsSynelia.SYNELIA_KASA_STARow)
                 skladisteRow = Nothing
                 ' ClearBeforeFill is set, so the table holds only the rows for this warehouse
-                ' code. An unknown code leaves it empty, and Rows(0) then raises an exception
-                ' instead of showing a message.
+                ' code. An unknown code leaves it empty, and the operation then stops with a
+                ' message.
                 SyneLia_SKLADISTATableAdapter1.Fill(DsSynelia1.SYNELIA_SKLADISTA, stavka.SKLADISTE_SIFRA)
+                If DsSynelia1.SYNELIA_SKLADISTA.Rows.Count = 0 Then
+                    MsgBox("Skladište sa šifrom " & stavka.SKLADISTE_SIFRA & " nije pronađeno u Domino IS bazi podataka." & vbCrLf & "Operacija je prekinuta.", MsgBoxStyle.OkOnly, "Greška")
+                    Return
+                End If
                 skladisteRow = CType(DsSynelia1.SYNELIA_SKLADISTA.Rows(0), dsSynelia.SYNELIA_SKLADISTARow)
                 With staRow
                     artiklRow = Nothing

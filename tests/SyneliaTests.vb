@@ -159,6 +159,7 @@ Public Class SyneliaTests
                     Assert.Equal(0, form.DsSynelia1.SYNELIA_KASA_ZAG.Count)
                     Assert.Equal(0, form.DsSynelia1.SYNELIA_KASA_STA.Count)
                     Assert.Empty(Gui.Messages)
+                    Assert.Equal("Dohvati sa Web-a", form.btnGetUsingService.Text)
                 End Sub)
     End Sub
 
@@ -190,6 +191,7 @@ Public Class SyneliaTests
                     ' Receipt 104 stays in the grid with the item read before X9.
                     Assert.Equal({104L}, form.DsSynelia1.SYNELIA_KASA_ZAG.Select(Function(z) z.BROJ).ToArray())
                     Assert.Equal({"1|A1|1|Artikl A1|6|1|0|1|2|PP0|1"}, Items(form))
+                    Assert.Equal("Dohvati sa Web-a", form.btnGetUsingService.Text)
                 End Sub)
     End Sub
 End Class
