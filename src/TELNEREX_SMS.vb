@@ -29,7 +29,7 @@ Public Class TELNEREX_SMS
 
         Try
 
-            Dim objMyClient As WebClient = New WebClient()
+            Using objMyClient As WebClient = New WebClient()
 
             ' Only the text is URL-encoded; "+" is stripped from the number.
             Dim Url As String = String.Concat(SMSServer, "?source=", Me.SenderInfo, "&dest=", txtMobileNumber.Text.Trim.Replace("+", ""), "&text=", HttpUtility.UrlEncode(txtSMS.Text.Trim))
@@ -47,12 +47,14 @@ Public Class TELNEREX_SMS
                     Me.Close()
                 Else
                     System.Media.SystemSounds.Exclamation.Play()
-                    MsgBox("Poruka nije uspješno poslana." & vbCrLf & "Provjerite broj telefona i tekst poruke!" & vbCrLf & "Broj telefona počinjati sa 38......., a tekst poruke ne smije sadržavati specijalne znakove.", vbCritical, vbOKOnly)
+                    MsgBox("Poruka nije uspješno poslana." & vbCrLf & "Provjerite broj telefona i tekst poruke!" & vbCrLf & "Broj telefona počinjati sa 38......., a tekst poruke ne smije sadržavati specijalne znakove.", vbCritical Or vbOKOnly, "Greška")
                 End If
             Else
                 System.Media.SystemSounds.Exclamation.Play()
-                MsgBox("Poruka nije uspješno poslana." & vbCrLf & "Provjerite broj telefona i tekst poruke!" & vbCrLf & "Broj telefona počinjati sa 38......., a tekst poruke ne smije sadržavati specijalne znakove.", vbCritical, vbOKOnly)
+                MsgBox("Poruka nije uspješno poslana." & vbCrLf & "Provjerite broj telefona i tekst poruke!" & vbCrLf & "Broj telefona počinjati sa 38......., a tekst poruke ne smije sadržavati specijalne znakove.", vbCritical Or vbOKOnly, "Greška")
             End If
+
+            End Using
 
         Catch ex As Exception
             System.Media.SystemSounds.Exclamation.Play()
