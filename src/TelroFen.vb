@@ -51,12 +51,13 @@ Partial Public Class TelroFen
                 If IzabraniDokument <> "" Then
                     Try
                         Dim myRootGroup As New DominoConverter.TelroFenImport.ArrayOfRacunZaglavlje
-                        Dim myReader As New System.IO.StreamReader(IzabraniDokument)
+                        Using myReader As New System.IO.StreamReader(IzabraniDokument)
                         Dim mySerializer As New System.Xml.Serialization.XmlSerializer(GetType(DominoConverter.TelroFenImport.ArrayOfRacunZaglavlje))
                         xmlObject = CType(mySerializer.Deserialize(myReader), DominoConverter.TelroFenImport.ArrayOfRacunZaglavlje)
                         myReader.Close()
                         txtPodaci.Text = IzabraniDokument
                         myReader.Dispose()
+                        End Using
                     Catch ex As Exception
                         MsgBox("Greška prilikom preuzimanja datoteke " & ex.Message & vbNewLine & ex.StackTrace.ToString)
                         ' After a read error the box keeps "Podaci nisu izabrani" and the current
@@ -263,9 +264,14 @@ Partial Public Class TelroFen
             End With
             FillAllNonNullColumnsWithDefaultValues(VPIZLAZI_STA)
             ' If no article has this ARTIKL_CID, Rows(0) throws here. The exception leaves
-            ' TakeData and is shown by the outer handler in GetXMLFilesLocation. The headers and
-            ' items added so far, including this invoice's header, stay in the grids.
-            ARTIKLI = DohvatiArtiklovuSifru(RACUN_STAVKA)
+            ' TakeData and is shown by the outer handler in GetXMLFilesLocation. The preview is
+            ' cleared first, so no header is left without its item.
+            Try
+                ARTIKLI = DohvatiArtiklovuSifru(RACUN_STAVKA)
+            Catch
+                DsTelroFen.Clear()
+                Throw
+            End Try
             VPIZLAZI_STA.ARTIKL_NAZIV = ARTIKLI.NAZIV
             DsTelroFen.VPIZLAZI_STA.Rows.Add(VPIZLAZI_STA)
             VPIZLAZI_STA.EndEdit()
@@ -293,7 +299,7 @@ Partial Public Class TelroFen
             ' PadRight(100) before Substring(0, 50) keeps short values from throwing. For example,
             ' a 70-character name is cut to its first 50 characters, and "ABC" stays "ABC" after
             ' Trim.
-            PartneriTableAdapter.Insert(sIduciaSifra, xmlPartner.NAZIV.PadRight(100).Substring(0, 50).Trim, "", True, False, "", xmlPartner.OIB, xmlPartner.PDVID, "", 1, xmlPartner.STRANAC, "Pravna osoba", xmlPartner.ADRESA.PadRight(100).Substring(0, 50).Trim, Nothing, "", xmlPartner.MJESTO_CID, xmlPartner.MJESTO.PadRight(100).Substring(0, 50).Trim, xmlPartner.TELEFON.PadRight(100).Substring(0, 50).Trim, "", "", "", Nothing, "", "", "", xmlPartner.EMAIL.PadRight(100).Substring(0, 50).Trim, "", 0D, 0D, False, 0, 0, 0, 0D, False, CInt(xmlZaglavlje.POREZNA_VRSTA), Nothing, "", Nothing, "", "", "", False, False, xmlZaglavlje.STRVALUTA, "SYSTEM", Now, "", Now)
+            PartneriTableAdapter.Insert(sIduciaSifra, xmlPartner.NAZIV.PadRight(100).Substring(0, 50).Trim, "", True, False, "", xmlPartner.OIB, xmlPartner.PDVID, "", 1, xmlPartner.STRANAC, "Pravna osoba", If(xmlPartner.ADRESA, "").PadRight(100).Substring(0, 50).Trim, Nothing, "", xmlPartner.MJESTO_CID, If(xmlPartner.MJESTO, "").PadRight(100).Substring(0, 50).Trim, If(xmlPartner.TELEFON, "").PadRight(100).Substring(0, 50).Trim, "", "", "", Nothing, "", "", "", If(xmlPartner.EMAIL, "").PadRight(100).Substring(0, 50).Trim, "", 0D, 0D, False, 0, 0, 0, 0D, False, CInt(xmlZaglavlje.POREZNA_VRSTA), Nothing, "", Nothing, "", "", "", False, False, xmlZaglavlje.STRVALUTA, "SYSTEM", Now, "", Now)
             If Not String.IsNullOrEmpty(xmlPartner.OIB) Then
                 PartneriTableAdapter.FillUsingOIB(tblPartneri, xmlPartner.OIB)
             Else

@@ -111,7 +111,8 @@ Public Class TelroFenTests
                     Insert(db, "PARTNERI", "SIFRA", "123456789", "OIB", "77777777777")
                     Dim file = Path.Combine(dir, "TelroFen", "Racuni.xml")
                     Dim longName = "Novi kupac j.d.o.o. za trgovinu, usluge i zastupanje"
-                    IO.File.WriteAllText(file, IO.File.ReadAllText(file).Replace("Novi kupac j.d.o.o.", longName))
+                    ' Alpen Handel comes without its optional phone and e-mail.
+                    IO.File.WriteAllText(file, IO.File.ReadAllText(file).Replace("Novi kupac j.d.o.o.", longName).Replace("<TELEFON>+43 316 555</TELEFON>", "").Replace("<EMAIL>office@alpen.example</EMAIL>", ""))
                     Load(dir, file).Dispose()
                     Load(dir, file)
                     Assert.Empty(Gui.Messages)
@@ -120,6 +121,7 @@ Public Class TelroFenTests
                     Assert.Equal(6, SqlStandIn.Execute(db, "SELECT COUNT(*) FROM PARTNERI"))
                     Assert.Equal("42|" & longName.Substring(0, 50) & "|98765432106|HR98765432106|Pravna osoba|SYSTEM|1", stored("OIB = '98765432106'"))
                     Assert.Equal("43|Alpen Handel GmbH||ATU12345678|Pravna osoba|SYSTEM|1", stored("PDVID = 'ATU12345678'"))
+                    Assert.Equal("|", SqlStandIn.Execute(db, "SELECT TELEFON + '|' + EMAIL FROM PARTNERI WHERE SIFRA = '43'"))
                 End Sub)
     End Sub
 
