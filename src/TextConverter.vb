@@ -108,6 +108,8 @@ Public Class TextConverter
 
             Next iRow
 
+            Return True
+
         Catch ex As Exception
             ' Any failure stops the import here. Rows added before it stay in the table, and the
             ' message names the line, field and value that failed.
