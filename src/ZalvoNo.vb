@@ -79,10 +79,9 @@ Public Class ZalvoNo
                                 stavka = stavka.Substring(100)
                                 .MJERA_U_TRMJERI = Int32.Parse(stavka.Substring(0, 10).Trim)
                                 stavka = stavka.Substring(10)
-                                ' The point is swapped for a comma before parsing with the current
-                                ' culture, so "12.50" reads as 12.50 only where the comma is the
-                                ' decimal separator.
-                                .IMPORT_VPC = Decimal.Parse(stavka.Trim.Replace(".", ","))
+                                ' The value is parsed with the invariant culture, so "12.50" reads as
+                                ' 12.50 whatever the machine's decimal separator is.
+                                .IMPORT_VPC = Decimal.Parse(stavka.Trim, Globalization.CultureInfo.InvariantCulture)
                                 .EndEdit()
                                 DsFreeTables1.ZALVONO.Rows.Add(rowStavka)
                             End With
@@ -91,7 +90,11 @@ Public Class ZalvoNo
 
                     Next
                     HideStatus()
-                    MsgBox("Priprema za preuzimanje je uspješno obavljena!", MsgBoxStyle.OkOnly, "Obavijest")
+                    If ind >= 0 Then
+                        MsgBox("Priprema za preuzimanje je uspješno obavljena!", MsgBoxStyle.OkOnly, "Obavijest")
+                    Else
+                        MsgBox("Ne postoji niti jedan artikl u datoteci!", MsgBoxStyle.OkOnly, "Obavijest")
+                    End If
                 Else
                     MsgBox("Ne postoji niti jedan artikl u datoteci!", MsgBoxStyle.OkOnly, "Obavijest")
                 End If
