@@ -183,7 +183,7 @@ Partial Public Class dsTelroFen
         Public Property REPLICATION_ID() As System.Guid
             Get
                 Dim value As Object = Me(Me.tableVPIZLAZI_ZAG.REPLICATION_IDColumn)
-                If (value Is Nothing) Then
+                If (value Is Nothing) OrElse Global.System.Convert.IsDBNull(value) Then
                     Return CType(System.Guid.Empty,Global.System.Guid)
                 Else
                     Return CType(value,Global.System.Guid)
