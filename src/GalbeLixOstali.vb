@@ -1883,12 +1883,11 @@ Public Class GalbeLixOstali
             ElseIf Red.Contains("ORDER ID:") Then
                 BrojNarudzbe = Red.Split(":")(1)
             ElseIf Red.Contains("TOTAL RETAIL WITH VAT:") Then
-                ' '.' is turned into ',' before parsing, so the parse expects a culture with a
-                ' comma decimal separator.
-                Total = Decimal.Parse(Red.Split(":")(1).Replace("%", "").Replace(".", ",").Trim())
+                ' Read with the invariant culture, so '.' is the decimal separator on any machine.
+                Total = Decimal.Parse(Red.Split(":")(1).Replace("%", "").Trim(), Globalization.CultureInfo.InvariantCulture)
             ElseIf Red.Contains("TOTAL VOLUME POINTS:") Then
                 ' Volume points from every matching line are summed.
-                BodovnaMasa = BodovnaMasa + Decimal.Parse(Red.Split(":")(1).Replace(".", ",").Trim)
+                BodovnaMasa = BodovnaMasa + Decimal.Parse(Red.Split(":")(1).Trim, Globalization.CultureInfo.InvariantCulture)
             End If
         Next
 

@@ -352,26 +352,25 @@ Partial Public Class GalbeLixZagreb
                 'NAPOMNA BROJ NARUDZBE
                 BrojNarudzbe = k.Split(":")(1)
             ElseIf k.Contains("DISCOUNT %:") = True Then
-                ' Only the text between the first and second colon is kept. Dots become commas
-                ' before Decimal.Parse, which reads the current culture, so this relies on a comma
-                ' decimal separator: "12.50" becomes "12,50", which parses as 12.5.
-                icDiscountRate.Text = Decimal.Parse(k.Split(":")(1).Replace("%", "").Replace(".", ",").Trim)
+                ' Only the text between the first and second colon is kept. It is read with the
+                ' invariant culture, so "12.50" parses as 12.5 whatever the machine's separator is.
+                icDiscountRate.Text = Decimal.Parse(k.Split(":")(1).Replace("%", "").Trim, Globalization.CultureInfo.InvariantCulture)
             ElseIf k.Contains("TOTAL RETAIL:") = True Then
-                icTotalRetail.Text = Decimal.Parse(k.Split(":")(1).Replace(".", ",").Trim)
+                icTotalRetail.Text = Decimal.Parse(k.Split(":")(1).Trim, Globalization.CultureInfo.InvariantCulture)
             ElseIf k.Contains("DISCOUNT AMOUNT:") = True Then
-                icDiscountAmount.Text = Decimal.Parse(k.Split(":")(1).Replace(".", ",").Trim)
+                icDiscountAmount.Text = Decimal.Parse(k.Split(":")(1).Trim, Globalization.CultureInfo.InvariantCulture)
             ElseIf k.Contains("P&H:") = True Then
-                icTotalPH.Text = Decimal.Parse(k.Split(":")(1).Replace(".", ",").Trim)
+                icTotalPH.Text = Decimal.Parse(k.Split(":")(1).Trim, Globalization.CultureInfo.InvariantCulture)
             ElseIf k.Contains("FREIGHT:") = True Then
-                icTotalFreight.Text = Decimal.Parse(k.Split(":")(1).Replace(".", ",").Trim)
+                icTotalFreight.Text = Decimal.Parse(k.Split(":")(1).Trim, Globalization.CultureInfo.InvariantCulture)
             ElseIf k.Contains("PRODUCT EARN BASE:") = True Then
-                icProductEAB.Text = Decimal.Parse(k.Split(":")(1).Replace(".", ",").Trim)
+                icProductEAB.Text = Decimal.Parse(k.Split(":")(1).Trim, Globalization.CultureInfo.InvariantCulture)
             ElseIf k.Contains("PRODUCT RETAIL:") = True Then
-                icProductRTL.Text = Decimal.Parse(k.Split(":")(1).Replace(".", ",").Trim)
+                icProductRTL.Text = Decimal.Parse(k.Split(":")(1).Trim, Globalization.CultureInfo.InvariantCulture)
             ElseIf k.Contains("PRODUCT VP:") = True Then
-                BodovnaMasa = BodovnaMasa + Decimal.Parse(k.Split(":")(1).Replace(".", ",").Trim)
+                BodovnaMasa = BodovnaMasa + Decimal.Parse(k.Split(":")(1).Trim, Globalization.CultureInfo.InvariantCulture)
             ElseIf k.Contains("PROMO VP:") = True Then
-                BodovnaMasa = BodovnaMasa + Decimal.Parse(k.Split(":")(1).Replace(".", ",").Trim)
+                BodovnaMasa = BodovnaMasa + Decimal.Parse(k.Split(":")(1).Trim, Globalization.CultureInfo.InvariantCulture)
 
             End If
 
