@@ -49,8 +49,6 @@ Public Class LanveMex
 
         Dim KomitentGodina As New dsLanveMex.KOMITENTIGODINEDataTable
 
-        Dim ValidatonFailed As Boolean = False
-
         ' Uses the current database name and the two calendar dates. Only the first returned row
         ' is used later.
         KomitentigodineTableAdapter1.Fill(KomitentGodina, GlobFunc.SQLDB, icDatumOd.Value, icDatumDo.Value)

@@ -44,11 +44,6 @@ Class MainProcMgr
         StaRow_CID = FindStaRow()
         PodStaRow_CID = FindPodStaRow()
 
-        Dim s As String = ""
-        For Each cmdarg In My.Application.CommandLineArgs
-            s += cmdarg & vbCrLf
-        Next
-
         ' Substring match, and the first hit wins: a /TYPE value containing several keywords takes
         ' the earliest one in this chain.
         If Type.ToUpper.IndexOf("RACUNI") > -1 Then
@@ -327,44 +322,36 @@ Class MainProcMgr
     ''' below.
     ''' </summary>
     Public Shared Function FindSQLHost() As String
-        Dim arg As String = ""
         For Each cmdarg As String In My.Application.CommandLineArgs
             If cmdarg.ToUpper.IndexOf("/SQLHOST=") >= 0 Then
-                arg = cmdarg.Remove(cmdarg.ToUpper.IndexOf("/SQLHOST="), "/SQLHOST=".Length)
-                Return arg
+                Return cmdarg.Remove(cmdarg.ToUpper.IndexOf("/SQLHOST="), "/SQLHOST=".Length)
             End If
         Next
         Return ""
     End Function
 
     Public Shared Function FindSQLDB() As String
-        Dim arg As String = ""
         For Each cmdarg As String In My.Application.CommandLineArgs
             If cmdarg.ToUpper.IndexOf("/SQLDB=") >= 0 Then
-                arg = cmdarg.Remove(cmdarg.ToUpper.IndexOf("/SQLDB="), "/SQLDB=".Length)
-                Return arg
+                Return cmdarg.Remove(cmdarg.ToUpper.IndexOf("/SQLDB="), "/SQLDB=".Length)
             End If
         Next
         Return ""
     End Function
 
     Public Shared Function FindSQLUSER() As String
-        Dim arg As String = ""
         For Each cmdarg As String In My.Application.CommandLineArgs
             If cmdarg.ToUpper.IndexOf("/SQLUSER=") >= 0 Then
-                arg = cmdarg.Remove(cmdarg.ToUpper.IndexOf("/SQLUSER="), "/SQLUSER=".Length)
-                Return arg
+                Return cmdarg.Remove(cmdarg.ToUpper.IndexOf("/SQLUSER="), "/SQLUSER=".Length)
             End If
         Next
         Return ""
     End Function
 
     Public Shared Function FindSQLPASSWORD() As String
-        Dim arg As String = ""
         For Each cmdarg As String In My.Application.CommandLineArgs
             If cmdarg.ToUpper.IndexOf("/SQLPASSWORD=") >= 0 Then
-                arg = cmdarg.Remove(cmdarg.ToUpper.IndexOf("/SQLPASSWORD="), "/SQLPASSWORD=".Length)
-                Return arg
+                Return cmdarg.Remove(cmdarg.ToUpper.IndexOf("/SQLPASSWORD="), "/SQLPASSWORD=".Length)
             End If
         Next
         Return ""
@@ -374,55 +361,47 @@ Class MainProcMgr
     ''' Returns -1 when the switch is absent.
     ''' </summary>
     Public Shared Function FindZagRow() As String
-        Dim arg As String = ""
-        Dim ZagRow As Int32 = "-1"
+        Dim ZagRow As Int32 = -1
 
         For Each cmdarg As String In My.Application.CommandLineArgs
             If cmdarg.ToUpper.IndexOf("/ZAGROW_CID=") >= 0 Then
                 ' TryParse sets the result to 0 when the text is not a number. So
                 ' "/ZAGROW_CID=abc" yields 0, not -1.
                 Integer.TryParse(cmdarg.ToUpper.Replace("/ZAGROW_CID=", ""), ZagRow)
-                arg = ZagRow
-                Return arg
+                Return ZagRow
             End If
         Next
         Return ZagRow
     End Function
 
     Public Shared Function FindStaRow() As String
-        Dim arg As String = ""
-        Dim StaRow As Int32 = "-1"
+        Dim StaRow As Int32 = -1
 
         For Each cmdarg As String In My.Application.CommandLineArgs
             If cmdarg.ToUpper.IndexOf("/STAROW_CID=") >= 0 Then
                 Integer.TryParse(cmdarg.ToUpper.Replace("/STAROW_CID=", ""), StaRow)
-                arg = StaRow
-                Return arg
+                Return StaRow
             End If
         Next
         Return StaRow
     End Function
 
     Public Shared Function FindPodStaRow() As String
-        Dim arg As String = ""
-        Dim PodStaRow As Int32 = "-1"
+        Dim PodStaRow As Int32 = -1
 
         For Each cmdarg As String In My.Application.CommandLineArgs
             If cmdarg.ToUpper.IndexOf("/PODSTAROW_CID=") >= 0 Then
                 Integer.TryParse(cmdarg.ToUpper.Replace("/PODSTAROW_CID=", ""), PodStaRow)
-                arg = PodStaRow
-                Return arg
+                Return PodStaRow
             End If
         Next
         Return PodStaRow
     End Function
 
     Public Shared Function FindExternalDataLocation() As String
-        Dim arg As String = ""
         For Each cmdarg As String In My.Application.CommandLineArgs
             If cmdarg.ToUpper.IndexOf("/EXTERNALDATALOCATION=") >= 0 Then
-                arg = cmdarg.Remove(cmdarg.ToUpper.IndexOf("/EXTERNALDATALOCATION="), "/EXTERNALDATALOCATION=".Length)
-                Return arg
+                Return cmdarg.Remove(cmdarg.ToUpper.IndexOf("/EXTERNALDATALOCATION="), "/EXTERNALDATALOCATION=".Length)
             End If
         Next
         Return ""
@@ -433,7 +412,6 @@ Class MainProcMgr
     ''' stripped and a trailing backslash is ensured, so "/PATH="C:\Data"" gives C:\Data\.
     ''' </summary>
     Public Shared Function FindDataPath() As String
-        Dim arg As String = ""
         Dim sArg As String = ""
         For Each cmdarg As String In My.Application.CommandLineArgs
             If cmdarg.ToUpper.IndexOf("/PATH") >= 0 Then
@@ -443,8 +421,7 @@ Class MainProcMgr
                 If sArg.Length > 0 AndAlso sArg.Substring(sArg.Length - 1) <> "\" Then
                     sArg += "\"
                 End If
-                arg = sArg
-                Return arg
+                Return sArg
             End If
         Next
         Return sArg
@@ -455,7 +432,6 @@ Class MainProcMgr
     ''' waiting off.
     ''' </summary>
     Public Shared Function FindWaitForExit() As Boolean
-        Dim arg As String = ""
         For Each cmdarg As String In My.Application.CommandLineArgs
             If cmdarg.ToUpper.IndexOf("/WAITFOREXIT=FALSE") >= 0 Then
                 Return False
@@ -469,30 +445,26 @@ Class MainProcMgr
     ''' "RACUNI".
     ''' </summary>
     Public Shared Function FindType() As String
-        Dim arg As String = ""
         Dim sArg As String = ""
         For Each cmdarg As String In My.Application.CommandLineArgs
             If cmdarg.ToUpper.IndexOf("/TYPE") >= 0 Then
                 ' Everything after the prefix is kept as it is; matching in Main is done on its
                 ' upper-case form.
                 sArg = cmdarg.Trim.Substring(6)
-                arg = sArg
-                Return arg
+                Return sArg
             End If
         Next
         Return sArg
     End Function
 
     Public Shared Function FindSubType() As String
-        Dim arg As String = ""
         Dim sArg As String = ""
         For Each cmdarg As String In My.Application.CommandLineArgs
             If cmdarg.ToUpper.IndexOf("/SUBTYPE") >= 0 Then
                 ' Nine characters covers "/SUBTYPE=". "/SubType=RACUNI:VRSTA" gives
                 ' "RACUNI:VRSTA".
                 sArg = cmdarg.Trim.Substring(9)
-                arg = sArg
-                Return arg
+                Return sArg
             End If
         Next
         Return sArg
