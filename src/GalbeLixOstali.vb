@@ -1672,7 +1672,7 @@ Public Class GalbeLixOstali
         End If
     End Function
 
-    Private Sub GalbeLix_Shown(sender As Object, e As System.EventArgs) Handles Me.Shown
+    Private Sub GalbeLixOstali_Shown(sender As Object, e As System.EventArgs) Handles Me.Shown
         ' In import mode the file picker opens as soon as the form is shown.
         If WaitForExit Then PerformButtonClick()
     End Sub

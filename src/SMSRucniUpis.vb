@@ -1,7 +1,7 @@
 Imports Infragistics.Win.UltraWinEditors
 Public Class SMSRucniUpis
 
-    Private Sub icPartner_Naziv_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles icPartner.KeyDown
+    Private Sub icPartner_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles icPartner.KeyDown
 
         ' Enter moves to the next control by TabIndex, Up to the previous one.
         If e.KeyData = Keys.Enter Then

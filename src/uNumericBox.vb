@@ -10,7 +10,7 @@ Public Class uNumericBox
         Me.SelectAll()
     End Sub
 
-    Private Sub uTextBox_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles Me.KeyDown
+    Private Sub uNumericBox_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles Me.KeyDown
         ' Handled stops the editor acting on the key itself. Enter moves to the next control and
         ' Up moves to the previous one.
         If e.KeyData = Keys.Enter Then
