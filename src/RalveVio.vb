@@ -332,7 +332,7 @@ Public Class RalveVio
                         tblIraOstalo.Rows.Add(RowIraDodatno)
 
                     Catch ex As Exception
-                        MsgBox("Podaci o računu br. " & CStr(RowDodatno.Item("BROJ").ToString) & " su neispravni! " & vbNewLine & ex.Message & " " & ex.StackTrace, MsgBoxStyle.OkOnly, "Obavijest")
+                        MsgBox("Podaci o računu br. " & RowDodatno.Item("BROJ").ToString & " su neispravni! " & vbNewLine & ex.Message & " " & ex.StackTrace, MsgBoxStyle.OkOnly, "Obavijest")
                         Return False
                     End Try
                 End If
