@@ -121,8 +121,6 @@ Class MainProcMgr
                 End If
                 Application.Run(importData)
             Case InterfaceTypeEnum.TelroFen
-                Dim subInterfaceType As String = ""
-                subInterfaceType = FindSubType()
                 ' Unlike the other branches, this first test looks at the database name, not the
                 ' host.
                 If SQLDB.ToUpper.IndexOf("BRADAZA") > -1 Then
@@ -144,8 +142,6 @@ Class MainProcMgr
                 importData.Type = targetType
                 Application.Run(importData)
             Case InterfaceTypeEnum.GalbelixZg
-                Dim subInterfaceType As String = ""
-                subInterfaceType = FindSubType()
                 If SQLHost.ToUpper.IndexOf(".TELNEREX.") > -1 Then
                     Dim ConnectionStringSpecific As String = "Data Source=" & SQLHost & ";Initial Catalog=" & SQLDB & ";application name=DOMINO BYPASS TRIGGERS;Persist Security Info=False;User ID=" & SQLUSER & ";Password=" & SQLPASSWORD
                     My.Settings("TELNEREX_SpecificConnectionString") = ConnectionStringSpecific.ToString
@@ -166,8 +162,6 @@ Class MainProcMgr
                 Application.Run(importData)
 
             Case InterfaceTypeEnum.Synelia
-                Dim subInterfaceType As String = ""
-                subInterfaceType = FindSubType()
 
                 ' Synelia writes its connection string for every host and has only a SQL-login
                 ' form.
@@ -180,50 +174,36 @@ Class MainProcMgr
                 importData.DataPath = FindDataPath()
                 Application.Run(importData)
             Case InterfaceTypeEnum.Norvotix
-                Dim subInterfaceType As String = ""
-                subInterfaceType = FindSubType()
                 Dim importData As New DominoConverter.Norvotix
                 importData.WaitForExit = FindWaitForExit()
                 importData.DataPath = FindDataPath()
                 Application.Run(importData)
             Case InterfaceTypeEnum.RalveVio
-                Dim subInterfaceType As String = ""
-                subInterfaceType = FindSubType()
                 Dim importData As New DominoConverter.RalveVio
                 importData.WaitForExit = FindWaitForExit()
                 importData.DataPath = FindDataPath()
                 Application.Run(importData)
             Case InterfaceTypeEnum.TaskInterface
-                Dim subInterfaceType As String = ""
-                subInterfaceType = FindSubType()
                 Dim importData As New DominoConverter.TaskInterface
                 importData.WaitForExit = FindWaitForExit()
                 importData.DataPath = FindDataPath()
                 Application.Run(importData)
             Case InterfaceTypeEnum.VelsaLix
-                Dim subInterfaceType As String = ""
-                subInterfaceType = FindSubType()
                 Dim importData As New DominoConverter.VelsaLix
                 importData.WaitForExit = FindWaitForExit()
                 importData.DataPath = FindDataPath()
                 Application.Run(importData)
             Case InterfaceTypeEnum.AlroRen
-                Dim subInterfaceType As String = ""
-                subInterfaceType = FindSubType()
                 Dim importData As New DominoConverter.AlroRen
                 importData.WaitForExit = FindWaitForExit()
                 importData.DataPath = FindDataPath()
                 Application.Run(importData)
             Case InterfaceTypeEnum.ZalvoNo
-                Dim subInterfaceType As String = ""
-                subInterfaceType = FindSubType()
                 Dim importData As New DominoConverter.ZalvoNo
                 importData.WaitForExit = FindWaitForExit()
                 importData.DataPath = FindDataPath()
                 Application.Run(importData)
             Case InterfaceTypeEnum.Lanvemex
-                Dim subInterfacytype As String = ""
-                subInterfacytype = FindSubType()
 
                 ' This client and VelveLor receive no data path, only the target type.
                 Dim importData As New LanveMex
@@ -231,16 +211,12 @@ Class MainProcMgr
                 importData.TargetType = targetType
                 Application.Run(importData)
             Case InterfaceTypeEnum.VelveLor
-                Dim subInterfacytype As String = ""
-                subInterfacytype = FindSubType()
 
                 Dim importData As New VelveLor
                 importData.WaitForExit = FindWaitForExit()
                 importData.TargetType = targetType
                 Application.Run(importData)
             Case InterfaceTypeEnum.Galsalio
-                Dim subInterfacytype As String = ""
-                subInterfacytype = FindSubType()
                 Dim importData As New DominoConverter.Galsalio
                 importData.WaitForExit = FindWaitForExit()
                 importData.DataPath = FindDataPath()
