@@ -785,25 +785,25 @@ Public Class GalbeLixOstali
                 If bsZaglavlja.Count > 0 Then
                     Do
                         Dim svota As Decimal = 0
-                        Dim DadaRow As DataRow = CType(bsZaglavlja.Current, DataRowView).Row
+                        Dim drZaglavlje As DataRow = CType(bsZaglavlja.Current, DataRowView).Row
                         ' Repoints bsStavke at the current header's lines before they are summed.
                         FilterRow()
                         For Each Stavka As DataRowView In bsStavke.List
                             svota = svota + Stavka.Row("UKUPNO")
                         Next Stavka
-                        DadaRow("PLACANJE_A_IZNOS_BRUTO") = svota
-                        DadaRow("PLACANJE_A_POPUST") = 0
-                        DadaRow("PLACANJE_A_IZNOS") = svota
-                        DadaRow("PLACANJE_B_IZNOS_BRUTO") = 0
-                        DadaRow("PLACANJE_B_POPUST") = 0
-                        DadaRow("PLACANJE_B_IZNOS") = 0
-                        DadaRow("PLACANJE_C_IZNOS_BRUTO") = 0
-                        DadaRow("PLACANJE_C_POPUST") = 0
-                        DadaRow("PLACANJE_C_IZNOS") = 0
-                        DadaRow("IZNOS_RACUNA") = svota
-                        DadaRow("PLACANJE_POPUST") = 0
-                        DadaRow("UKUPNO") = svota
-                        DadaRow.EndEdit()
+                        drZaglavlje("PLACANJE_A_IZNOS_BRUTO") = svota
+                        drZaglavlje("PLACANJE_A_POPUST") = 0
+                        drZaglavlje("PLACANJE_A_IZNOS") = svota
+                        drZaglavlje("PLACANJE_B_IZNOS_BRUTO") = 0
+                        drZaglavlje("PLACANJE_B_POPUST") = 0
+                        drZaglavlje("PLACANJE_B_IZNOS") = 0
+                        drZaglavlje("PLACANJE_C_IZNOS_BRUTO") = 0
+                        drZaglavlje("PLACANJE_C_POPUST") = 0
+                        drZaglavlje("PLACANJE_C_IZNOS") = 0
+                        drZaglavlje("IZNOS_RACUNA") = svota
+                        drZaglavlje("PLACANJE_POPUST") = 0
+                        drZaglavlje("UKUPNO") = svota
+                        drZaglavlje.EndEdit()
                         ' BindingSource.MoveNext does not move past the last row, so the loop must
                         ' stop on position rather than on a failed move.
                         If bsZaglavlja.Position = bsZaglavlja.Count - 1 Then Exit Do
@@ -873,11 +873,11 @@ Public Class GalbeLixOstali
     ''' Returns the first TIPOVI row matching both group and type, or Nothing.
     ''' </summary>
     Private Function FindTip(ByVal tbl As DataTable, ByVal Grupa As String, ByVal Tip As String) As DataRow
-        For Each DadaRow As DataRow In tbl.Rows
-            If DadaRow("GRUPA") = Grupa AndAlso DadaRow.Item("TIP") = Tip Then
-                Return DadaRow
+        For Each dr As DataRow In tbl.Rows
+            If dr("GRUPA") = Grupa AndAlso dr.Item("TIP") = Tip Then
+                Return dr
             End If
-        Next DadaRow
+        Next dr
         Return Nothing
     End Function
 
@@ -886,9 +886,9 @@ Public Class GalbeLixOstali
         Try
             If Not (bsZaglavlja.Current Is Nothing) Then
                 'display stavke
-                Dim DadaRow As DataRow = CType(bsZaglavlja.Current, DataRowView).Row
+                Dim drZaglavlje As DataRow = CType(bsZaglavlja.Current, DataRowView).Row
                 ' Filters lines by their header's GUID.
-                bsStavke.Filter = "PARENT_REPLICATION_ID=CONVERT('{" & DadaRow.Item("REPLICATION_ID").ToString & "}','System.Guid')"
+                bsStavke.Filter = "PARENT_REPLICATION_ID=CONVERT('{" & drZaglavlje.Item("REPLICATION_ID").ToString & "}','System.Guid')"
             Else
                 ' With no current header a fresh random GUID matches no line, so the lines grid
                 ' shows empty.

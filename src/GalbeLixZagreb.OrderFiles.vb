@@ -106,13 +106,13 @@ Partial Public Class GalbeLixZagreb
                     End If
 
                     Dim row As DataRow
-                    Dim RemoveTablee As DataTable
+                    Dim RemoveTable As DataTable
 
                     ' The file queue is filled only after conversion succeeds. It is cleared so it
                     ' holds just this header and items pair.
-                    RemoveTablee = dsPrometi.Tables("FileRemoveHolder")
-                    row = RemoveTablee.NewRow()
-                    RemoveTablee.Rows.Clear()
+                    RemoveTable = dsPrometi.Tables("FileRemoveHolder")
+                    row = RemoveTable.NewRow()
+                    RemoveTable.Rows.Clear()
 
                     ' Creates the Backup folder now so the move target for both queued files
                     ' exists.
@@ -124,15 +124,15 @@ Partial Public Class GalbeLixZagreb
                     row("FullPath") = NewPath
                     row("MoveToPath") = Path.Combine(NewPath, "Backup")
                     row.EndEdit()
-                    RemoveTablee.Rows.Add(row)
+                    RemoveTable.Rows.Add(row)
 
-                    row = RemoveTablee.NewRow()
+                    row = RemoveTable.NewRow()
                     row("FileName") = justfname(sOdabranaDatoteka)
                     row("DeleteFile") = False
                     row("FullPath") = NewPath
                     row("MoveToPath") = Path.Combine(NewPath, "Backup")
                     row.EndEdit()
-                    RemoveTablee.Rows.Add(row)
+                    RemoveTable.Rows.Add(row)
 
                 End If
             End If

@@ -357,7 +357,6 @@ Public Class Norvotix
             Dim irarow As DataRow
             Dim tmp_index As Integer
             Dim partnerirow As DataRow
-            Dim parener_tbl As DataTable = dsSifrarnici.Tables("PARTNERI")
             Dim kupci_tbl As DataTable = dsImported.Tables("KUPCI")
             Dim schkr_tbl As DataTable = dsImported.Tables("SCHKR")
             Dim head_index As Integer = 0
