@@ -54,9 +54,7 @@ Partial Public Class TelroFen
                         Using myReader As New System.IO.StreamReader(IzabraniDokument)
                         Dim mySerializer As New System.Xml.Serialization.XmlSerializer(GetType(DominoConverter.TelroFenImport.ArrayOfRacunZaglavlje))
                         xmlObject = CType(mySerializer.Deserialize(myReader), DominoConverter.TelroFenImport.ArrayOfRacunZaglavlje)
-                        myReader.Close()
                         txtPodaci.Text = IzabraniDokument
-                        myReader.Dispose()
                         End Using
                     Catch ex As Exception
                         MsgBox("Greška prilikom preuzimanja datoteke " & ex.Message & vbNewLine & ex.StackTrace.ToString)
