@@ -1634,7 +1634,7 @@ Public Class GalbeLixOstali
                 'nema više u skladištu
                 UzetoIzSkladista = CDec(LagerDataRow("KOLICINA"))
                 With LagerDataRow
-                    .Item("KOLICINA") = .Item("KOLICINA") - PotrebnaKolicina
+                    .Item("KOLICINA") = .Item("KOLICINA") - UzetoIzSkladista
                     .EndEdit()
                 End With
                 Return UzetoIzSkladista

@@ -227,7 +227,7 @@ Partial Public Class GalbeLixZagreb : Inherits BaseImporterForm
     End Function
     ''' <summary>
     ''' Takes the needed quantity from the LAGER row and returns how much could be supplied. With 3
-    ''' in stock and 5 needed, it returns 3 and leaves KOLICINA at -2. A later call for that article
+    ''' in stock and 5 needed, it returns 3 and leaves KOLICINA at 0. A later call for that article
     ''' then returns 0, as does a missing article.
     ''' </summary>
     Private Function OnStock(ByVal SifraArtikla As String, ByVal PotrebnaKolicina As Decimal) As Decimal
@@ -242,7 +242,7 @@ Partial Public Class GalbeLixZagreb : Inherits BaseImporterForm
                 Return PotrebnaKolicina
             ElseIf drLager("KOLICINA") < PotrebnaKolicina And drLager("KOLICINA") > 0 Then
                 DostupnaKolicina = drLager("KOLICINA")
-                drLager("KOLICINA") -= PotrebnaKolicina
+                drLager("KOLICINA") -= DostupnaKolicina
                 drLager.EndEdit()
                 Return DostupnaKolicina
             Else

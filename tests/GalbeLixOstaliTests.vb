@@ -31,6 +31,8 @@ Public Class GalbeLixOstaliTests
                     Assert.Equal({"A100 2 157,00", "A200 1 30,00", "U900 1 10,00"}, lines(zag(0)))
                     Assert.Equal({"A200 3 90,00"}, lines(zag(1)))
                     Assert.Equal(8D, CDec(prometi.Tables("LAGER").Select("ARTIKL_SIFRA='A100'")(0)("KOLICINA")))
+                    ' 4 A200 ordered with 1 on hand: the stock line takes 1 and leaves none.
+                    Assert.Equal(0D, CDec(prometi.Tables("LAGER").Select("ARTIKL_SIFRA='A200'")(0)("KOLICINA")))
                     Dim partner = sifrarnici.Tables("PARTNERI").Select("SIFRA='D777'").Single()
                     Assert.Equal("Amra Hodžić", partner("NAZIV"))
                     Assert.Equal("71000", partner("POSTA"))
