@@ -221,58 +221,59 @@ Partial Public Class TelroFen
             FillAllNonNullColumnsWithDefaultValues(VPIZLAZI_ZAG)
             DsTelroFen.VPIZLAZI_ZAG.Rows.Add(VPIZLAZI_ZAG)
             VPIZLAZI_ZAG.EndEdit()
-            ' Each header gets exactly one item row, taken from RACUN.RacunStavka.
-            RACUN_STAVKA = RACUN.RacunStavka
-            VPIZLAZI_STA = DsTelroFen.VPIZLAZI_STA.NewVPIZLAZI_STARow
-            With VPIZLAZI_STA
-                .ARTIKL_MJERA_U_VPMJERI = CDec(RACUN_STAVKA.ARTIKL_MJERA_U_VPMJERI)
-                .ARTIKL_MJERA = RACUN_STAVKA.ARTIKL_MJERA
-                .ARTIKL_VPMJERA = RACUN_STAVKA.ARTIKL_VPMJERA
-                .KOLICINA = RACUN_STAVKA.KOLICINA
-                .REZERVACIJA = RACUN_STAVKA.REZERVACIJA
-                .FPCBOD = RACUN_STAVKA.FPCBOD
-                .CIJENA = RACUN_STAVKA.CIJENA
-                .CIJENA_BOD = RACUN_STAVKA.CIJENA_BOD
-                .RABAT_A = RACUN_STAVKA.RABAT_A
-                .RABAT_A_KOMAD = RACUN_STAVKA.RABAT_A_KOMAD
-                .RABAT_A_IZNOS = RACUN_STAVKA.RABAT_A_IZNOS
-                .RABAT_B = RACUN_STAVKA.RABAT_B
-                .RABAT_B_KOMAD = RACUN_STAVKA.RABAT_B_KOMAD
-                .RABAT_B_IZNOS = RACUN_STAVKA.RABAT_B_IZNOS
-                .PDV_CID = RACUN_STAVKA.PDV_CID
-                .PDV_SIFRA = RACUN_STAVKA.PDV_SIFRA
-                .POVRATNA_NAKNADA = RACUN_STAVKA.POVRATNA_NAKNADA
-                .SKLADISTE_CID = RACUN_STAVKA.SKLADISTE_CID
-                .SKLADISTE_SIFRA = RACUN_STAVKA.SKLADISTE_SIFRA
-                .ISPISANO = RACUN_STAVKA.ISPISANO
-                .SLIKA_IZBOR = RACUN_STAVKA.SLIKA_IZBOR
-                .ARTIKL_CID = RACUN_STAVKA.ARTIKL_CID
-                .ARTIKL_SIFRA = RACUN_STAVKA.ARTIKL_SIFRA
-                .ARTIKL_NAZIV = RACUN_STAVKA.ARTIKL_NAZIV
-                .ARTIKL_OPIS = RACUN_STAVKA.ARTIKL_OPIS
-                .FPC = RACUN_STAVKA.FPC
-                .FPW = RACUN_STAVKA.FPW
-                .PC = RACUN_STAVKA.PC
-                .PW = RACUN_STAVKA.PW
-                .PDV_STOPA = RACUN_STAVKA.PDV_STOPA
-                .REPLICATION_ID = Guid.NewGuid
-                ' Items are tied to their header only through this Guid, and FilterRow filters
-                ' bsStavke on it.
-                .PARENT_REPLICATION_ID = VPIZLAZI_ZAG.REPLICATION_ID
-            End With
-            FillAllNonNullColumnsWithDefaultValues(VPIZLAZI_STA)
-            ' If no article has this ARTIKL_CID, Rows(0) throws here. The exception leaves
-            ' TakeData and is shown by the outer handler in GetXMLFilesLocation. The preview is
-            ' cleared first, so no header is left without its item.
-            Try
-                ARTIKLI = DohvatiArtiklovuSifru(RACUN_STAVKA)
-            Catch
-                DsTelroFen.Clear()
-                Throw
-            End Try
-            VPIZLAZI_STA.ARTIKL_NAZIV = ARTIKLI.NAZIV
-            DsTelroFen.VPIZLAZI_STA.Rows.Add(VPIZLAZI_STA)
-            VPIZLAZI_STA.EndEdit()
+            ' Each line item in RACUN.RacunStavka becomes an item row of this header.
+            For Each RACUN_STAVKA In RACUN.RacunStavka
+                VPIZLAZI_STA = DsTelroFen.VPIZLAZI_STA.NewVPIZLAZI_STARow
+                With VPIZLAZI_STA
+                    .ARTIKL_MJERA_U_VPMJERI = CDec(RACUN_STAVKA.ARTIKL_MJERA_U_VPMJERI)
+                    .ARTIKL_MJERA = RACUN_STAVKA.ARTIKL_MJERA
+                    .ARTIKL_VPMJERA = RACUN_STAVKA.ARTIKL_VPMJERA
+                    .KOLICINA = RACUN_STAVKA.KOLICINA
+                    .REZERVACIJA = RACUN_STAVKA.REZERVACIJA
+                    .FPCBOD = RACUN_STAVKA.FPCBOD
+                    .CIJENA = RACUN_STAVKA.CIJENA
+                    .CIJENA_BOD = RACUN_STAVKA.CIJENA_BOD
+                    .RABAT_A = RACUN_STAVKA.RABAT_A
+                    .RABAT_A_KOMAD = RACUN_STAVKA.RABAT_A_KOMAD
+                    .RABAT_A_IZNOS = RACUN_STAVKA.RABAT_A_IZNOS
+                    .RABAT_B = RACUN_STAVKA.RABAT_B
+                    .RABAT_B_KOMAD = RACUN_STAVKA.RABAT_B_KOMAD
+                    .RABAT_B_IZNOS = RACUN_STAVKA.RABAT_B_IZNOS
+                    .PDV_CID = RACUN_STAVKA.PDV_CID
+                    .PDV_SIFRA = RACUN_STAVKA.PDV_SIFRA
+                    .POVRATNA_NAKNADA = RACUN_STAVKA.POVRATNA_NAKNADA
+                    .SKLADISTE_CID = RACUN_STAVKA.SKLADISTE_CID
+                    .SKLADISTE_SIFRA = RACUN_STAVKA.SKLADISTE_SIFRA
+                    .ISPISANO = RACUN_STAVKA.ISPISANO
+                    .SLIKA_IZBOR = RACUN_STAVKA.SLIKA_IZBOR
+                    .ARTIKL_CID = RACUN_STAVKA.ARTIKL_CID
+                    .ARTIKL_SIFRA = RACUN_STAVKA.ARTIKL_SIFRA
+                    .ARTIKL_NAZIV = RACUN_STAVKA.ARTIKL_NAZIV
+                    .ARTIKL_OPIS = RACUN_STAVKA.ARTIKL_OPIS
+                    .FPC = RACUN_STAVKA.FPC
+                    .FPW = RACUN_STAVKA.FPW
+                    .PC = RACUN_STAVKA.PC
+                    .PW = RACUN_STAVKA.PW
+                    .PDV_STOPA = RACUN_STAVKA.PDV_STOPA
+                    .REPLICATION_ID = Guid.NewGuid
+                    ' Items are tied to their header only through this Guid, and FilterRow filters
+                    ' bsStavke on it.
+                    .PARENT_REPLICATION_ID = VPIZLAZI_ZAG.REPLICATION_ID
+                End With
+                FillAllNonNullColumnsWithDefaultValues(VPIZLAZI_STA)
+                ' If no article has this ARTIKL_CID, Rows(0) throws here. The exception leaves
+                ' TakeData and is shown by the outer handler in GetXMLFilesLocation. The preview is
+                ' cleared first, so no header is left without its items.
+                Try
+                    ARTIKLI = DohvatiArtiklovuSifru(RACUN_STAVKA)
+                Catch
+                    DsTelroFen.Clear()
+                    Throw
+                End Try
+                VPIZLAZI_STA.ARTIKL_NAZIV = ARTIKLI.NAZIV
+                DsTelroFen.VPIZLAZI_STA.Rows.Add(VPIZLAZI_STA)
+                VPIZLAZI_STA.EndEdit()
+            Next
         Next
     End Sub
 

@@ -80,7 +80,12 @@ Public Class TelroFenTests
         Gui.Run(Sub()
                     Dim dir = Erp.HandOver()
                     Database()
-                    Dim form = Load(dir, Path.Combine(dir, "TelroFen", "Racuni.xml"))
+                    ' The last invoice gets a second line item, that of the second invoice.
+                    Dim file = Path.Combine(dir, "TelroFen", "Racuni.xml")
+                    Dim text = IO.File.ReadAllText(file)
+                    Dim items = Regex.Matches(text, "<RacunStavka>.*?</RacunStavka>", RegexOptions.Singleline)
+                    IO.File.WriteAllText(file, text.Insert(items(2).Index + items(2).Length, items(1).Value))
+                    Dim form = Load(dir, file)
                     Gui.Press(form, "Uvezi")
                     Assert.Empty(Gui.Messages)
                     Assert.Empty(Application.OpenForms)
@@ -89,9 +94,10 @@ Public Class TelroFenTests
                     Dim zag = prometi.Tables("VPIZLAZI_ZAG").Rows.Cast(Of DataRow)().ToList()
                     Dim sta = prometi.Tables("VPIZLAZI_STA").Rows.Cast(Of DataRow)().ToList()
                     ' The ERP's own row stays first; each new header keeps its typed columns and is
-                    ' followed by its item through REPLICATION_ID.
+                    ' followed by its items through REPLICATION_ID.
                     Assert.Equal({"7", "41", "42", "43"}, zag.Select(Function(r) CStr(r("PARTNER"))))
-                    Assert.Equal({"A100", "A100", "B200", "A100"}, sta.Select(Function(r) CStr(r("ARTIKL_SIFRA"))))
+                    Assert.Equal({"A100", "A100", "B200", "A100", "B200"}, sta.Select(Function(r) CStr(r("ARTIKL_SIFRA"))))
+                    Assert.Equal(zag(3)("REPLICATION_ID"), sta(4)("PARENT_REPLICATION_ID"))
                     Assert.Equal(New Date(2024, 3, 5), CDate(zag(2)("DATUM")))
                     Assert.Equal(30D, CDec(sta(2)("PW")))
                     For i = 1 To 3

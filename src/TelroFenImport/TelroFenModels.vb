@@ -137,10 +137,10 @@ Partial Public Class ArrayOfRacunZaglavljeRacunZaglavlje
     Private oIBField As String
     
     ''' <summary>
-    ''' This is a single object, not an array, so the model holds one line item per header. It is
-    ''' Nothing when the element is absent.
+    ''' Every RacunStavka element of the header is read into this array, one entry per line item.
+    ''' It is Nothing when the element is absent.
     ''' </summary>
-    Private racunStavkaField As ArrayOfRacunZaglavljeRacunZaglavljeRacunStavka
+    Private racunStavkaField() As ArrayOfRacunZaglavljeRacunZaglavljeRacunStavka
     
     '''<remarks/>
     Public Property TIPDOKUMENTA() As String
@@ -427,7 +427,8 @@ Partial Public Class ArrayOfRacunZaglavljeRacunZaglavlje
     End Property
     
     '''<remarks/>
-    Public Property RacunStavka() As ArrayOfRacunZaglavljeRacunZaglavljeRacunStavka
+    <System.Xml.Serialization.XmlElementAttribute("RacunStavka")>  _
+    Public Property RacunStavka() As ArrayOfRacunZaglavljeRacunZaglavljeRacunStavka()
         Get
             Return Me.racunStavkaField
         End Get
