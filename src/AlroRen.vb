@@ -104,16 +104,17 @@ Public Class AlroRen
                         strBuilder.Append("ZA")
                         ' PadRight only pads and never truncates, so a longer invoice number
                         ' widens the record and shifts every later column. The same holds for
-                        ' every PadRight field below.
+                        ' every PadRight field below but the customer's name, town and street,
+                        ' which are cut to their width.
                         strBuilder.Append((.Broj.ToString & "-VP0-1").PadRight(25))
                         strBuilder.Append(.Datum_Slanja.ToString("yyyyMMddHHmmss"))
                         strBuilder.Append(.Datum.ToString("yyyyMMdd"))
                         strBuilder.Append(.Datum.ToString("yyyyMMdd"))
                         strBuilder.Append(.Dospijece.ToString("yyyyMMdd"))
                         strBuilder.Append(_Row.OIB.PadRight(11))
-                        strBuilder.Append(_Row.KOMITENT.PadRight(30))
-                        strBuilder.Append(_Row.MJESTO.PadRight(20))
-                        strBuilder.Append(_Row.ULICA.PadRight(50))
+                        strBuilder.Append(_Row.KOMITENT.PadRight(30).Substring(0, 30))
+                        strBuilder.Append(_Row.MJESTO.PadRight(20).Substring(0, 20))
+                        strBuilder.Append(_Row.ULICA.PadRight(50).Substring(0, 50))
                         strBuilder.Append("11") 'RCA SIFRA - HRK
                         strBuilder.Append("00000".PadRight(6)) 'SIFRA PREDMETA
                         ' Padding to 50 and then cutting to 5 always yields "R1" followed by three
@@ -205,7 +206,7 @@ Public Class AlroRen
                 End Try
 
 
-            MsgBox("Podaci su uspješno izvezeni!", MsgBoxStyle.Critical + MsgBoxStyle.Question + MsgBoxStyle.Information, "Informacija")
+            MsgBox("Podaci su uspješno izvezeni!", MsgBoxStyle.Information, "Informacija")
             Application.Exit()
             End If
 

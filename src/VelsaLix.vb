@@ -131,7 +131,7 @@ Public Class VelsaLix
                 Next
 
 
-            MsgBox("Podaci su uspješno izvezeni!", MsgBoxStyle.Critical Or MsgBoxStyle.Question Or MsgBoxStyle.Information, "Informacija")
+            MsgBox("Podaci su uspješno izvezeni!", MsgBoxStyle.Information, "Informacija")
             Application.Exit()
             End If
 
