@@ -36,6 +36,8 @@ Public Class Norvotix
         If e.Button Is txtPodaci.ButtonsRight(0) Then
             Dim PickedFileZaglavlja As String = ""
             PickedFileZaglavlja = VFPToolkit.VFPToolkit.dialogs.PutFile("Izaberite ime i lokaciju datoteke !", "Podaci", "xml")
+            ' A cancelled dialog gives an empty name, and nothing is written.
+            If PickedFileZaglavlja = "" Then Exit Sub
             Dim book As New Infragistics.Documents.Excel.Workbook
             ExcelGridExporter.Export(Me.gridZaglavlja, book)
             book.Save(PickedFileZaglavlja)
@@ -394,17 +396,16 @@ Public Class Norvotix
                 ' row is skipped at the check below and never reaches IRA.
                 If irarow.Item(0) Is DBNull.Value = False Then
 
-                    ' This is a substring test, so an OZNAKA of BAR, BA, AR, B, A, R or an empty
-                    ' value (null becomes "") also drops the row.
-                    If "BAR".IndexOf(NullFunc.ToString(irarow.Item("OZNAKA"), "")) > -1 Then
+                    ' Only an OZNAKA of BAR drops the row.
+                    If NullFunc.ToString(irarow.Item("OZNAKA"), "") = "BAR" Then
                         irarow.Item(0) = DBNull.Value
                     End If
 
 
-                    ' Same substring test against "BRU"; a matching row is dropped only up to
-                    ' number 100000, so BRU 100000 is dropped and BRU 100001 is kept. A null BROJ
-                    ' makes Integer.Parse throw and aborts the conversion.
-                    If "BRU".IndexOf(NullFunc.ToString(irarow.Item("OZNAKA"), "")) > -1 _
+                    ' A BRU row is dropped only up to number 100000, so BRU 100000 is dropped and
+                    ' BRU 100001 is kept. A null BROJ makes Integer.Parse throw and aborts the
+                    ' conversion.
+                    If NullFunc.ToString(irarow.Item("OZNAKA"), "") = "BRU" _
                     AndAlso Integer.Parse(NullFunc.ToString(irarow.Item("BROJ"), "")) <= 100000 Then
                         irarow.Item(0) = DBNull.Value
                     End If
@@ -497,10 +498,10 @@ Public Class Norvotix
                             ' and 1.80, and negative amounts keep their sign.
                             .Item("OSNOVICA_PDV_B") = Math.Round(Convert.ToDouble(NullFunc.ToDecimal(irarow.Item("MPW"))) / 1.22, 2)
                             .Item("PDVB") = NullFunc.ToDecimal(.Item("IZNOSRACUNA")) - NullFunc.ToDecimal(.Item("OSNOVICA_PDV_B"))
-                            ' ",BAZ,BRU," is also a substring test, so an empty OZNAKA gets TIP 1.
-                            ' Otherwise PDVB 0 gives TIP 4, which happens for MPW 0 and for MPW
-                            ' 0.01, since 0.01 / 1.22 rounds back to 0.01.
-                            .Item("TIP") = IIf(",BAZ,BRU,".IndexOf(NullFunc.ToString(irarow.Item("OZNAKA"), "")) = -1, IIf(.Item("PDVB") = 0, "4", "2"), "1")
+                            ' An OZNAKA of BAZ or BRU gets TIP 1. Otherwise PDVB 0 gives TIP 4,
+                            ' which happens for MPW 0 and for MPW 0.01, since 0.01 / 1.22 rounds
+                            ' back to 0.01.
+                            .Item("TIP") = IIf(",BAZ,BRU,".IndexOf("," & NullFunc.ToString(irarow.Item("OZNAKA"), "") & ",") = -1, IIf(.Item("PDVB") = 0, "4", "2"), "1")
                             .Item("JEDINICA") = 0
                             .Item("IMPORT_ID") = import_id
                             .Item("USERCREATED") = "SYSTEM"

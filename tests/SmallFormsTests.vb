@@ -110,6 +110,10 @@ Public Class SmallFormsTests
         Gui.Run(Sub()
                     Dim dir = Erp.HandOver()
                     Dim form = Norvotix(dir)
+                    ' a cancelled save dialog writes nothing and leaves the screen open
+                    Gui.Answer(New Object() {Nothing})
+                    Gui.Press(form.txtPodaci, "Excel")
+                    Assert.False(form.IsDisposed)
                     Dim file = Path.Combine(dir, "Podaci.xml")
                     Gui.Answer(file)
                     Gui.Press(form.txtPodaci, "Excel")
@@ -170,8 +174,11 @@ Public Class SmallFormsTests
                     Gui.Answer()
                     Gui.Press(form.txtPodaci, "Domino")
                     Dim ira = Table(Path.Combine(dir, "dsPrometi.xml"), "IRA")
-                    ' Empty, AR and k2 = k4 = 000 rows are left out; GUS is BGU only for 870100.
-                    Assert.Equal({"Račun 2004|AS|K-00101|OJ-87|1200|7611|10,00|2",
+                    ' k2 = k4 = 000 rows are left out; AR becomes AS; an empty OZNAKA is no BAZ or BRU;
+                    ' GUS is BGU only for 870100.
+                    Assert.Equal({"Račun 2001||K-00101|OJ-87|1200|7611|10,00|2",
+                                  "Račun 2002|AS|K-00101|OJ-87|1200|7611|10,00|2",
+                                  "Račun 2004|AS|K-00101|OJ-87|1200|7611|10,00|2",
                                   "Račun 2005|BAZ|K-00101|OJ-87|1800|2800|10,00|1",
                                   "Utržak S-KKG870100/OJ-87/15.1.2024.|BGU|S-KKG870100|OJ-87|1204|7612|-61,00|2",
                                   "Račun 2007|GUS|K-00101|OJ-87|1200|7611|-12,20|2",
