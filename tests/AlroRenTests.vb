@@ -31,7 +31,7 @@ Public Class AlroRenTests
 
     ''' <summary>The company's working period for the year database, in the company database AlroRen.</summary>
     Private Shared Sub Period(db As String)
-        ErpDb.Insert(SqlStandIn.ConnectionString("AlroRen"), New dsAlroRen.KOMITENTIGODINEDataTable, "KOMITENT", "Alroren d.o.o.", "DATABASENAME", ErpDb.Catalog(db), "OIB", "12345678901",
+        ErpDb.Insert(SqlStandIn.ConnectionString("AlroRen"), New dsAlroRen.KOMITENTIGODINEDataTable, "KOMITENT", "Alroren d.o.o. za proizvodnju i trgovinu hrane", "DATABASENAME", ErpDb.Catalog(db), "OIB", "12345678901",
                  "MJESTO", "Zagreb", "ULICA", "Ilica 1", "DATUMPG_OD", #1/1/2024#, "DATUMPG_DO", #12/31/2024#)
     End Sub
 
@@ -67,10 +67,11 @@ Public Class AlroRenTests
                     Assert.Contains(CByte(&HC8), bytes)     ' "Č" in windows-1250
                     Dim lines = Encoding.GetEncoding(1250).GetString(bytes).Replace(vbCr, "").TrimEnd(ChrW(10)).Split(ChrW(10))
                     ' ZA: the send time (GETDATE) sits at 32..45; the totals PW 30,60 + VAT 7,22 + deposits
-                    ' 6 x 0,07 = 38,24 carry two implied decimals; the notes lose their line break.
+                    ' 6 x 0,07 = 38,24 carry two implied decimals; the notes lose their line break; the
+                    ' company name is cut to its 30 characters.
                     Assert.Matches("^\d{14}$", lines(0).Substring(32, 14))
                     Assert.Equal(String.Concat("00001ZA", "17-VP0-1".PadRight(25), "<sent>", "20240305", "20240305", "20240404",
-                                               "12345678901", "Alroren d.o.o.".PadRight(30), "Zagreb".PadRight(20), "Ilica 1".PadRight(50),
+                                               "12345678901", "Alroren d.o.o. za proizvodnju ", "Zagreb".PadRight(20), "Ilica 1".PadRight(50),
                                                "11", "00000 ", "R1   ", "1000072005", "EUR",
                                                "00000003060 ", "00000000722 ", "00000000042 ", "00000003824 ",
                                                "01", "17-2024".PadRight(22), "Isporuka u skladišteZagreb".PadRight(70), "".PadRight(70), "00003"),
