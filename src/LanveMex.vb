@@ -44,7 +44,8 @@ Public Class LanveMex
         'sa calendar contola treba povući datum poslovne godine, sa tim da je prvo for prvi dan poslovne godine, a drugo for zadnji dan poslovne
         My.Settings.Item("LanveMexSpecificConnectionString") = "Data Source=" + SQLHost + ";Initial Catalog=" + SQLDB + ";application name=DOMINO BYPASS TRIGGERS;Persist Security Info=False;User ID=" + SQLUSER + ";Password=" + SQLPASSWORD
         My.Settings.Item("LanveMexConnectionString") = "Data Source=" + SQLHost + ";Initial Catalog=LanveMex;application name=DOMINO BYPASS TRIGGERS;Persist Security Info=False;User ID=" + SQLUSER + ";Password=" + SQLPASSWORD
-        ' Save persists both strings to the user settings, so they outlive this run.
+        ' Both are application-scoped settings, which Save does not write, so they hold for this
+        ' run only.
         My.Settings.Save()
 
         Dim KomitentGodina As New dsLanveMex.KOMITENTIGODINEDataTable

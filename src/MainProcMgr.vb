@@ -80,8 +80,7 @@ Class MainProcMgr
                 subInterfaceType = FindSubType()
 
                 ' Only hosts containing ".TELNEREX." or "QUATANEX" get new connection strings. For
-                ' any other host nothing is saved, and the screen uses whatever settings were last
-                ' persisted.
+                ' any other host the screen uses those of the config file.
                 If SQLHost.ToUpper.IndexOf(".TELNEREX.") > -1 Then
                     ' This branch uses a SQL login built from /SQLUSER and /SQLPASSWORD. The
                     ' QUATANEX branch uses Windows integrated security instead.
@@ -91,8 +90,8 @@ Class MainProcMgr
                     ' the same host, whatever /SQLDB says.
                     ConnectionStringSpecific = "Data Source=" & SQLHost & ";Initial Catalog=TELNEREX_Interface" & ";application name=DOMINO BYPASS TRIGGERS;Persist Security Info=False;User ID=" & SQLUSER & ";Password=" & SQLPASSWORD
                     My.Settings("TELNEREX_InterfaceConnectionString") = ConnectionStringSpecific.ToString
-                    ' Save persists the user settings, so these strings stay in effect for later
-                    ' runs that match neither host.
+                    ' The connection strings are application-scoped settings, which Save does not
+                    ' write, so they hold for this run only.
                     My.Settings.Save()
                 ElseIf SQLHost.ToUpper.IndexOf("QUATANEX") > -1 Then
                     Dim ConnectionStringSpecific As String = "Data Source=" & SQLHost & ";Initial Catalog=" & SQLDB & ";application name=DOMINO BYPASS TRIGGERS;Persist Security Info=False;Integrated Security=YES"

@@ -32,8 +32,8 @@ Public Class VelveLor
             ";application name=DOMINO BYPASS TRIGGERS" & _
             ";Persist Security Info=False;User ID=" & SQLUSER & _
             ";Password=" & SQLPASSWORD
-        ' Both strings are persisted before the period lookup, so they stay saved even if the
-        ' steps below stop early.
+        ' Both are application-scoped settings, which Save does not write, so they hold for this
+        ' run only.
         My.Settings.Save()
 
         Dim dtRadniPeriod As New dsVelveLor.KOMITENTIGODINEDataTable
